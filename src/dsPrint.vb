@@ -1,0 +1,6 @@
+Partial Class dsPrint
+    Partial Class defective_partsDataTable
+
+    End Class
+
+End Class

@@ -1,0 +1,42 @@
+Imports System.Data.OleDb
+
+Public Class frmCustomerSalesHistory
+
+    ' Name of the Customer
+    Public CustomerName As String
+
+    Private Sub frmCustomerSalesHistory_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim oleConnect As OleDbConnection
+        Dim oleCommand As OleDbDataAdapter
+        Dim dsOrders As New dsOrders
+
+        'Open the local database connection
+        connPart.Open()
+
+        'Get the sales history for the customer
+        sSQL = "SELECT * FROM sales_analysis where customer_name = ? ORDER BY line_code, part_number"
+
+        'Create an ADO.net connection for reading the report data
+        oleConnect = New OleDbConnection
+        oleConnect.ConnectionString = strConn
+
+        'Create the adapter that will go and get all of the parts based on the query clause passed into the adapter.
+        'Then, open and fill the dataset with the sales history information
+        oleCommand = New OleDbDataAdapter(sSQL, oleConnect)
+        ' OleDb binds the ? placeholder by position, not by name; a name that was never set is
+        ' sent as an empty string rather than Nothing.
+        oleCommand.SelectCommand.Parameters.AddWithValue("@customer_name", If(CustomerName, ""))
+        dsOrders.EnforceConstraints = False
+        ' Rows from sales_analysis are stored under the dataset table name customer_sales_history,
+        ' not under their source table name.
+        oleCommand.Fill(dsOrders, "customer_sales_history")
+
+        crSalesHistory.DataDefinition.FormulaFields("CompanyName").Text = "'" & BlessSQL(CompName) & "'"
+
+        crSalesHistory.SetDataSource(dsOrders)
+
+        connPart.Close()
+        oleConnect.Close()
+    End Sub
+
+End Class

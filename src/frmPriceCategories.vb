@@ -1,0 +1,23 @@
+Public Class frmPriceCategories
+
+    Private Sub frmCategories_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Must precede Fill, which opens this connection.
+        Me.Price_categoriesTableAdapter.Connection.ConnectionString = strPartsConn
+        Me.Price_categoriesTableAdapter.Fill(Me.DsLists.price_categories)
+
+    End Sub
+
+    Private Sub btnDone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDone.Click
+        Me.Close()
+
+    End Sub
+
+    Private Sub Price_categoriesBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Price_categoriesBindingNavigatorSaveItem.Click
+        ' Commits the pending text box edit to the row first, or Update would skip it.
+        Me.Validate()
+        Me.Price_categoriesBindingSource.EndEdit()
+        Me.Price_categoriesTableAdapter.Update(Me.DsLists.price_categories)
+
+    End Sub
+
+End Class
