@@ -600,6 +600,32 @@ Partial Public Class dsLists
         Return type
     End Function
     
+    Public Delegate Sub customersRowChangeEventHandler(ByVal sender As Object, ByVal e As customersRowChangeEvent)
+    
+    Public Delegate Sub line_codesRowChangeEventHandler(ByVal sender As Object, ByVal e As line_codesRowChangeEvent)
+    
+    Public Delegate Sub price_categoriesRowChangeEventHandler(ByVal sender As Object, ByVal e As price_categoriesRowChangeEvent)
+    
+    Public Delegate Sub company_dataRowChangeEventHandler(ByVal sender As Object, ByVal e As company_dataRowChangeEvent)
+    
+    Public Delegate Sub percent_price_levelsRowChangeEventHandler(ByVal sender As Object, ByVal e As percent_price_levelsRowChangeEvent)
+    
+    Public Delegate Sub product_categoriesRowChangeEventHandler(ByVal sender As Object, ByVal e As product_categoriesRowChangeEvent)
+    
+    Public Delegate Sub vendorsRowChangeEventHandler(ByVal sender As Object, ByVal e As vendorsRowChangeEvent)
+    
+    Public Delegate Sub discount_levelsRowChangeEventHandler(ByVal sender As Object, ByVal e As discount_levelsRowChangeEvent)
+    
+    Public Delegate Sub master_percent_levelsRowChangeEventHandler(ByVal sender As Object, ByVal e As master_percent_levelsRowChangeEvent)
+    
+    Public Delegate Sub salespeopleRowChangeEventHandler(ByVal sender As Object, ByVal e As salespeopleRowChangeEvent)
+    
+    Public Delegate Sub periodsRowChangeEventHandler(ByVal sender As Object, ByVal e As periodsRowChangeEvent)
+    
+    Public Delegate Sub periods2RowChangeEventHandler(ByVal sender As Object, ByVal e As periods2RowChangeEvent)
+    
+    Public Delegate Sub customer_adjustmentsRowChangeEventHandler(ByVal sender As Object, ByVal e As customer_adjustmentsRowChangeEvent)
+    
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>

@@ -423,6 +423,20 @@ Partial Public Class dsOrders
         Return type
     End Function
     
+    Public Delegate Sub order_header_listRowChangeEventHandler(ByVal sender As Object, ByVal e As order_header_listRowChangeEvent)
+    
+    Public Delegate Sub invoice_headersRowChangeEventHandler(ByVal sender As Object, ByVal e As invoice_headersRowChangeEvent)
+    
+    Public Delegate Sub invoice_detailsRowChangeEventHandler(ByVal sender As Object, ByVal e As invoice_detailsRowChangeEvent)
+    
+    Public Delegate Sub paymentsRowChangeEventHandler(ByVal sender As Object, ByVal e As paymentsRowChangeEvent)
+    
+    Public Delegate Sub invoice_printRowChangeEventHandler(ByVal sender As Object, ByVal e As invoice_printRowChangeEvent)
+    
+    Public Delegate Sub payment_printRowChangeEventHandler(ByVal sender As Object, ByVal e As payment_printRowChangeEvent)
+    
+    Public Delegate Sub invoice_header_reprintRowChangeEventHandler(ByVal sender As Object, ByVal e As invoice_header_reprintRowChangeEvent)
+    
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>

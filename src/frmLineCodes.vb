@@ -275,4 +275,9 @@ Public Class frmLineCodes
 
     End Sub
 
+    Private Sub Line_codesBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Line_codesBindingSource.ListChanged
+        ' Add New must show the new blank row; Mono's BindingSource stays on the old one.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Line_codesBindingSource(e.NewIndex), DataRowView).IsNew Then Line_codesBindingSource.Position = e.NewIndex
+    End Sub
+
 End Class

@@ -4,6 +4,23 @@ Partial Public Class frmSales
 
 #Region " Windows Form Designer generated code "
 
+    Public Sub New()
+        MyBase.New()
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
     ''' <summary>
     ''' WithEvents lets methods declared with Handles on these fields receive their events;
     ''' assigning a new object to a field moves those handlers to the new object. Friend scope lets
@@ -95,6 +112,23 @@ Partial Public Class frmSales
     Friend WithEvents numPrint As System.Windows.Forms.NumericUpDown
     Friend WithEvents lblPrint As System.Windows.Forms.Label
     Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents txtSalesperson As System.Windows.Forms.TextBox
+    Friend WithEvents txtAmount1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAmount2 As System.Windows.Forms.TextBox
+    Friend WithEvents cmbPaymentType1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbPaymentType2 As System.Windows.Forms.ComboBox
+    Friend WithEvents trans_type As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents line_code As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents part_number As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents description As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents quantity As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents retail_price As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents selling_price As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents cost As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents core As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents taxable As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents crInvoice As BRALENO.crInvoice
 #End Region
 
 

@@ -1,0 +1,5 @@
+' Sales by customer (sales_analysis), shown by frmSalesbyCustomer.
+Public Class crSalesbyCustomer
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+End Class

@@ -1,0 +1,9 @@
+''' <summary>
+''' Shown when an unlicensed install reaches the demo limit.
+''' </summary>
+Public Class frmDemo
+
+    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
+        Me.Close()
+    End Sub
+End Class

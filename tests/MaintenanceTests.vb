@@ -1,0 +1,91 @@
+''' <summary>
+''' The BindingNavigator maintenance screens and the TableAdapters under them.
+''' </summary>
+Public Class MaintenanceTests
+
+    <Fact>
+    Public Sub VendorsLoadAddAndEdit()
+        NewDatabase()
+        Exec("INSERT INTO vendors (name, city) VALUES ('Acme', 'Regina')")
+        Exec("INSERT INTO vendors (name, city) VALUES ('Bolt', 'Moose Jaw')")
+        Dim f As New frmVendors
+        f.Show() : Application.DoEvents()
+        Assert.Equal(2, f.DsLists.vendors.Count)
+        Assert.Equal("Acme", f.NameTextBox.Text)
+
+        f.BindingNavigatorAddNewItem.PerformClick() : Application.DoEvents()
+        Assert.Equal("", f.NameTextBox.Text)
+        f.NameTextBox.Text = "Cog Co"
+        f.CityTextBox.Text = "Estevan"
+        f.VendorsBindingNavigatorSaveItem.PerformClick() : Application.DoEvents()
+        Assert.Equal("Estevan", Scalar("SELECT city FROM vendors WHERE name = 'Cog Co'"))
+
+        f.VendorsBindingSource.Position = 0 : Application.DoEvents()
+        f.NameTextBox.Text = "Acme Ltd"
+        f.VendorsBindingNavigatorSaveItem.PerformClick() : Application.DoEvents()
+        Assert.Equal("Acme Ltd", Scalar("SELECT name FROM vendors WHERE ID = 1"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ProductCategoryAdded()
+        NewDatabase()
+        Exec("INSERT INTO product_categories (description) VALUES ('Filters')")
+        Dim f As New frmCategories
+        f.Show() : Application.DoEvents()
+        Assert.Equal(1, f.DsLists.product_categories.Count)
+        f.BindingNavigatorAddNewItem.PerformClick() : Application.DoEvents()
+        f.DescriptionTextBox.Text = "Belts"
+        f.Product_categoriesBindingNavigatorSaveItem.PerformClick() : Application.DoEvents()
+        Assert.Equal("Filters|Belts", Scalar("SELECT group_concat(description, '|') FROM product_categories"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PriceCategoriesEditDeleteAndAdd()
+        NewDatabase()
+        Exec("INSERT INTO price_categories (description) VALUES ('Retail')")
+        Exec("INSERT INTO price_categories (description) VALUES ('Jobber')")
+        Dim f As New frmPriceCategories
+        f.Show() : Application.DoEvents()
+        f.DescriptionTextBox.Text = "Retail 2"
+        f.Price_categoriesBindingNavigatorSaveItem.PerformClick() : Application.DoEvents()
+        f.Price_categoriesBindingSource.Position = 1 : Application.DoEvents()
+        f.BindingNavigatorDeleteItem.PerformClick() : Application.DoEvents()
+        f.Price_categoriesBindingNavigatorSaveItem.PerformClick() : Application.DoEvents()
+        f.BindingNavigatorAddNewItem.PerformClick() : Application.DoEvents()
+        f.DescriptionTextBox.Text = "Fleet"
+        f.Price_categoriesBindingNavigatorSaveItem.PerformClick() : Application.DoEvents()
+        Assert.Equal("Retail 2|Fleet", Scalar("SELECT group_concat(description, '|') FROM price_categories"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub LineCodeAddedWithItsDiscount()
+        NewDatabase()
+        Exec("INSERT INTO line_codes (line_code, description) VALUES ('AB', 'Abc')")
+        Dim f As New frmLineCodes
+        f.Show() : Application.DoEvents()
+        Assert.Equal("AB", f.Line_codeTextBox.Text)
+        f.BindingNavigatorAddNewItem.PerformClick() : Application.DoEvents()
+        f.Line_codeTextBox.Text = "CD"
+        f.DescriptionTextBox.Text = "Cde"
+        f.Level_a_discountTextBox.Text = "5%"
+        f.Line_codesBindingNavigatorSaveItem.PerformClick() : Application.DoEvents()
+        Assert.Equal(0.05, CDbl(Scalar("SELECT level_a_discount FROM line_codes WHERE line_code = 'CD'")), 6)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub FillClosedReturnsOnlyClosedPeriods()
+        NewDatabase()
+        Exec("INSERT INTO periods (period_end, closed) VALUES ('2025-01-31 00:00:00', 1)")
+        Exec("INSERT INTO periods (period_end, closed) VALUES ('2025-02-28 00:00:00', 1)")
+        Exec("INSERT INTO periods (period_end, closed) VALUES ('2025-03-31 00:00:00', 0)")
+        Dim ta As New dsListsTableAdapters.periodsTableAdapter
+        ta.Connection.ConnectionString = strPartsConn
+        Dim t As New dsLists.periodsDataTable
+        Assert.Equal(2, ta.FillClosed(t))
+        Assert.Equal(#2/28/2025#, t(1).period_end)
+    End Sub
+End Class
