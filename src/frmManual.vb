@@ -4,7 +4,7 @@
 Public Class frmManual
 
     Private Sub frmManual_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        txtText.Text = IO.File.ReadAllText(IO.Path.Combine(Application.StartupPath, "Help", "Manual.txt"))
+        txtText.Text = IO.File.ReadAllText(IO.Path.Combine(My.Application.Info.DirectoryPath, "Help", "Manual.txt"))
         txtText.Select(0, 0)
     End Sub
 

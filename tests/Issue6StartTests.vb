@@ -1,0 +1,79 @@
+Imports Microsoft.Win32
+Imports BRALENO.My
+
+Public Class Issue6StartTests
+
+    <Fact>
+    Public Sub StandAloneWizardWritesTheCompanyTheSeedsTheNumbersAndTheRegistryKey()
+        NewDatabase()
+        Registry.LocalMachine.CreateSubKey("Software\BRALENO").SetValue("version", 1)
+        IsLAN = False
+        Dim forms = MyProject.Forms
+        forms.frmInitialSetup.Show() : Application.DoEvents()
+        forms.frmInitialSetup.cmbInstallType.Text = "Stand-Alone Installation"
+        forms.frmInitialSetup.btnNext.PerformClick() : Application.DoEvents()
+
+        ' An empty company name stops at its message and writes nothing.
+        forms.frmSetupCompany.btnNext.PerformClick() : Application.DoEvents()
+        Assert.Equal({"Please Enter a Company Name!"}, Messages)
+        Assert.Equal(0L, Scalar("SELECT count(*) FROM company_data"))
+
+        forms.frmSetupCompany.txtName.Text = "O'Neil Auto Parts"
+        forms.frmSetupCompany.txtCity.Text = "Regina"
+        forms.frmSetupCompany.btnNext.PerformClick() : Application.DoEvents()
+        forms.frmSetupInitValues.txtVendor.Text = "Acme Supply"
+        forms.frmSetupInitValues.btnNext.PerformClick() : Application.DoEvents()
+        forms.frmInvoiceNumber.txtInvoice.Text = "1001"
+        forms.frmInvoiceNumber.txtPayment.Text = "501"
+        forms.frmInvoiceNumber.txtPO.Text = "2001"
+        forms.frmInvoiceNumber.btnNext.PerformClick() : Application.DoEvents()
+        Dim complete = forms.frmSetupComplete
+        complete.btnFinish.PerformClick() : Application.DoEvents()
+        Assert.False(complete.Visible, "complete closed")
+
+        Assert.Equal("O'Neil Auto Parts|Regina", Scalar("SELECT company_name || '|' || company_city FROM company_data"))
+        Assert.Equal("999", Scalar("SELECT line_code FROM line_codes"))
+        Assert.Equal(1L, Scalar("SELECT count(*) FROM product_categories"))
+        Assert.Equal(1L, Scalar("SELECT count(*) FROM price_categories"))
+        Assert.Equal("Acme Supply", Scalar("SELECT name FROM vendors"))
+        Assert.Equal("1001|501|2001", Scalar("SELECT next_invoice || '|' || next_payment || '|' || next_po FROM system_numbers"))
+        ' The old key is replaced: a stand-alone install is version 0.
+        Assert.Equal(0, Registry.LocalMachine.OpenSubKey("Software\BRALENO").GetValue("version"))
+        Assert.Equal({"Please Enter a Company Name!"}, Messages)
+        Assert.True(forms.frmQuickStart.Visible)
+        Assert.Contains("Sales and Returns", forms.frmQuickStart.txtText.Text)
+        forms.frmQuickStart.Close()
+    End Sub
+
+    <Fact>
+    Public Sub RegistrationRefusesAWrongKeyAndStaysDemo()
+        NewDatabase()
+        Registry.LocalMachine.CreateSubKey("Software\BRALENO").DeleteValue("licensekey", False)
+        CompName = "Ace Auto Parts"
+        IsLAN = False
+        IsDemo = True
+        Dim f As New frmRegistration
+        f.Show() : Application.DoEvents()
+        For Each key In {"0900-0900-0900-0900-0900-0900", "12-34", "abc"}
+            f.txtLicenseKey.Text = key
+            f.btnActivate.PerformClick() : Application.DoEvents()
+        Next
+        Assert.Equal(3, Messages.Count)
+        Assert.All(Messages, Sub(m) Assert.StartsWith("The licence key is not valid", m))
+        Assert.True(IsDemo)
+        Assert.Null(Registry.LocalMachine.OpenSubKey("Software\BRALENO").GetValue("licensekey"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub NetworkSettingStoresTheChosenDatabaseForEveryConnection()
+        NewDatabase()
+        Dim f As New frmNetSetting
+        f.Show() : Application.DoEvents()
+        f.txtDataLocation.Text = DbFile
+        f.btnNext.PerformClick() : Application.DoEvents()
+        Assert.Equal(DbFile, Registry.LocalMachine.OpenSubKey("Software\BRALENO").GetValue("datalocation"))
+        Assert.Equal("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & DbFile, connHistory.ConnectionString)
+        Assert.Equal(strConn, strPartsConn)
+    End Sub
+End Class
