@@ -156,6 +156,8 @@ Module modCommon
             dgMessage.ShowDialog()
             If IsLAN Then
                 frmNetSetting.ShowDialog()
+                ' The rest of SetDefaults reads through connPart, now pointed at the chosen file.
+                connPart.Open()
             End If
 
         End Try

@@ -76,4 +76,26 @@ Public Class Issue6StartTests
         Assert.Equal("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & DbFile, connHistory.ConnectionString)
         Assert.Equal(strConn, strPartsConn)
     End Sub
+
+    <Fact>
+    Public Sub SetDefaultsAsksForTheDatabaseWhenTheStoredOneCannotBeOpened()
+        NewDatabase()
+        Dim key = Registry.LocalMachine.CreateSubKey("Software\BRALENO")
+        key.SetValue("version", 1)
+        key.SetValue("datalocation", DbFile & ".moved")
+        Dim answer As New Timer With {.Interval = 50}
+        AddHandler answer.Tick, Sub()
+                                    Dim f = MyProject.Forms.frmNetSetting
+                                    If f.Visible Then
+                                        f.txtDataLocation.Text = DbFile
+                                        f.btnNext.PerformClick()
+                                    End If
+                                End Sub
+        answer.Start()
+        SetDefaults()
+        answer.Stop()
+        Assert.Equal("Unable to Connect to Database!" & vbCrLf, Messages(0))
+        Assert.Equal(DbFile, key.GetValue("datalocation"))
+        Assert.Equal(1L, Scalar("SELECT count(*) FROM periods"))
+    End Sub
 End Class
