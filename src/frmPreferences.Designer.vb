@@ -40,6 +40,7 @@ Partial Class frmPreferences
         Me.btnSystem = New System.Windows.Forms.Button
         Me.pnlSystem = New System.Windows.Forms.Panel
         Me.btnUpdateSystem = New System.Windows.Forms.Button
+        Me.btnUserManager = New System.Windows.Forms.Button
         Me.txtPassword = New System.Windows.Forms.TextBox
         Me.Label13 = New System.Windows.Forms.Label
         Me.txtUserName = New System.Windows.Forms.TextBox
@@ -253,6 +254,7 @@ Partial Class frmPreferences
         '
         'pnlSystem
         '
+        Me.pnlSystem.Controls.Add(Me.btnUserManager)
         Me.pnlSystem.Controls.Add(Me.btnUpdateSystem)
         Me.pnlSystem.Controls.Add(Me.txtPassword)
         Me.pnlSystem.Controls.Add(Me.Label13)
@@ -276,6 +278,15 @@ Partial Class frmPreferences
         Me.btnUpdateSystem.Text = "Update"
         Me.btnUpdateSystem.UseVisualStyleBackColor = True
         Me.btnUpdateSystem.Visible = False
+        '
+        'btnUserManager
+        '
+        Me.btnUserManager.Location = New System.Drawing.Point(149, 97)
+        Me.btnUserManager.Name = "btnUserManager"
+        Me.btnUserManager.Size = New System.Drawing.Size(114, 27)
+        Me.btnUserManager.TabIndex = 8
+        Me.btnUserManager.Text = "User Manager"
+        Me.btnUserManager.UseVisualStyleBackColor = True
         '
         'txtPassword
         '
@@ -786,4 +797,5 @@ Partial Class frmPreferences
     Friend WithEvents btnUpdateSystem As System.Windows.Forms.Button
     Friend WithEvents txtAddress2 As System.Windows.Forms.TextBox
     Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents btnUserManager As System.Windows.Forms.Button
 End Class

@@ -23,6 +23,10 @@ Public Class frmPreferences
         pnlSystem.Visible = True
     End Sub
 
+    Private Sub btnUserManager_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUserManager.Click
+        frmUserManager.Show()
+    End Sub
+
     Private Sub btnCompany_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCompany.Click
         Call HidePanels()
         pnlCompany.Visible = True

@@ -115,6 +115,8 @@ Public Class frmUserManager
             cmd.Connection = connPart
             cmd.ExecuteNonQuery()
             connPart.Close()
+            bAddUser = False
+            txtUserName.Enabled = False
             PopulateUserList()
         Else
             sSQL = "UPDATE users SET password = '" & SqlText(txtPass1.Text) & "',"
