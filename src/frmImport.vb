@@ -26,6 +26,7 @@ Public Class frmImport
         Dim iRow As Integer
         Dim iCol As Integer
         Dim iParts As Integer = 0
+        Dim blnLimit As Boolean = False
 
         If txtFileName.Text = "" OrElse Not IO.File.Exists(txtFileName.Text) Then
             dgMessage.MessageText = "Please Select the File to Import!"
@@ -104,6 +105,16 @@ Public Class frmImport
             cmd.CommandType = CommandType.Text
             cmd.Connection = connPart
             If cmd.ExecuteNonQuery() = 0 Then
+                ' An unlicensed copy adds no part past the demo limit; CheckDemo opens connPart itself.
+                If IsDemo Then
+                    connPart.Close()
+                    blnLimit = (CheckDemo() <> 0)
+                    connPart.Open()
+                End If
+                If blnLimit Then
+                    frmImportErrors.lstImportErrors.Items.Add("Row " & iRow & ": " & sFields(0) & " " & sFields(1) & " - Demo Limit Reached")
+                    Continue While
+                End If
                 ' Same values in the same order as the UPDATE above.
                 sSQL = "INSERT INTO inventory (description, unit_cost, core_charge, retail_price, minimum_quantity,"
                 sSQL = sSQL & " absolute_minimum, line_code, part_number) VALUES (@description, @unit_cost, @core_charge,"
@@ -132,6 +143,10 @@ Public Class frmImport
         dgMessage.MessageText = iParts & " Parts Imported"
         dgMessage.MessageType = "OK"
         dgMessage.ShowDialog()
+
+        If blnLimit Then
+            frmDemo.Show()
+        End If
 
         If frmImportErrors.lstImportErrors.Items.Count > 0 Then
             frmImportErrors.Show()

@@ -63,6 +63,30 @@ Public Class Issue13ImportExportTests
     End Sub
 
     <Fact>
+    Public Sub UnlicensedImportStopsAtTheDemoLimit()
+        NewDatabase()
+        IsDemo = True
+        Exec("INSERT INTO line_codes (line_code, description) VALUES ('AB', 'Abc')")
+        For i = 1 To 100
+            Exec("INSERT INTO inventory (line_code, part_number) VALUES ('AB', ?)", "P" & i)
+        Next
+        Dim file As String = Path.Combine(Path.GetDirectoryName(DbFile), "parts.csv")
+        System.IO.File.WriteAllLines(file, {"Line Code,Product Code", "AB,N1", "AB,N2", "AB,P1"})
+        Dim fi As New frmImport
+        fi.Show() : Application.DoEvents()
+        fi.txtFileName.Text = file
+        fi.btnImport.PerformClick() : Application.DoEvents()
+        fi.Close()
+        ' The 101st part is the last one an unlicensed copy adds; an existing part is still updated.
+        Assert.Equal(101L, Scalar("SELECT count(*) FROM inventory"))
+        Assert.Equal({"Row 3: AB N2 - Demo Limit Reached"}, BRALENO.My.MyProject.Forms.frmImportErrors.lstImportErrors.Items.Cast(Of String)().ToArray())
+        Assert.True(BRALENO.My.MyProject.Forms.frmDemo.Visible)
+        BRALENO.My.MyProject.Forms.frmDemo.Close()
+        BRALENO.My.MyProject.Forms.frmImportErrors.Close()
+        IsDemo = False
+    End Sub
+
+    <Fact>
     Public Sub UserAddedInUserManagerFromPreferencesIsInUsers()
         NewDatabase()
         Dim p As New frmPreferences
