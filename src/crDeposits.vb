@@ -1,0 +1,5 @@
+' Deposit report (deposits), shown by frmDepositSelect.
+Public Class crDeposits
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+End Class
