@@ -1,4 +1,28 @@
-' Placeholder so that frmMain builds: this form is not yet done (issue 11 writes it).
+Imports System.Data.OleDb
+
 Public Class frmInventoryMaster
-    Inherits System.Windows.Forms.Form
+
+    Private Sub frmInventoryMaster_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim oleConnect As OleDbConnection
+        Dim oleCommand As OleDbDataAdapter
+        Dim dsReport As New dsInventoryReports
+
+        'Get every part with its category, vendor, costs, prices and quantities
+        sSQL = "SELECT * FROM master_inventory ORDER BY line_code, part_number"
+
+        'Create an ADO.net connection for reading the report data
+        oleConnect = New OleDbConnection
+        oleConnect.ConnectionString = strConn
+
+        'Fill the dataset with the master inventory listing
+        oleCommand = New OleDbDataAdapter(sSQL, oleConnect)
+        dsReport.EnforceConstraints = False
+        oleCommand.Fill(dsReport, "master_inventory")
+
+        crInventoryMaster.DataDefinition.FormulaFields("CompanyName").Text = "'" & BlessSQL(CompName) & "'"
+
+        crInventoryMaster.SetDataSource(dsReport)
+
+        oleConnect.Close()
+    End Sub
 End Class
