@@ -317,7 +317,8 @@ CREATE TABLE order_details (
     retail_price CURRENCY DEFAULT 0,
     sell_price CURRENCY DEFAULT 0,
     qty INTEGER DEFAULT 0,
-    extended CURRENCY DEFAULT 0
+    extended CURRENCY DEFAULT 0,
+    trans_type TEXT DEFAULT ''
 );
 
 CREATE TABLE payments (
