@@ -158,7 +158,8 @@ CREATE TABLE customer_adjustments (
     postal_code TEXT DEFAULT ''
 );
 
--- One row per customer and closed period: balances and aging buckets at the end of the period.
+-- One row per customer and period, made again each time Print Account Statements prints the period:
+-- balances and aging buckets at the end of the period (closing = opening + the period's transactions).
 CREATE TABLE customer_transaction_headers (
     ID INTEGER PRIMARY KEY AUTOINCREMENT,
     customer_id INTEGER DEFAULT 0,

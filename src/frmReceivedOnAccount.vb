@@ -1,4 +1,161 @@
-' Placeholder so that frmMain builds: this form is not yet done (issue 9 writes it).
+Imports System.Data.OleDb
+
 Public Class frmReceivedOnAccount
-    Inherits System.Windows.Forms.Form
+
+    Private Sub frmReceivedOnAccount_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Set the parts connection before Fill, or the adapter uses its built-in connection.
+        Me.CustomersTableAdapter.Connection.ConnectionString = strPartsConn
+        Me.CustomersTableAdapter.Fill(Me.DsLists.customers)
+
+        dtPaymentDate.Value = Now
+        cmbPaymentType.SelectedIndex = 0
+        ShowBalance()
+    End Sub
+
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        Me.Close()
+    End Sub
+
+    Private Sub cmbCustomer_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbCustomer.SelectedIndexChanged
+        ShowBalance()
+    End Sub
+
+    Private Sub ShowBalance()
+
+        txtBalance.Text = ""
+
+        connPart.Open()
+        sSQL = "SELECT current_balance FROM customers WHERE customer_id = @customer_id"
+        cmd.Parameters.Clear()
+        cmd.Parameters.AddWithValue("@customer_id", CInt(cmbCustomer.SelectedValue))
+        cmd.CommandText = sSQL
+        cmd.CommandType = CommandType.Text
+        cmd.Connection = connPart
+        reader = cmd.ExecuteReader()
+        If reader.HasRows Then
+            reader.Read()
+            txtBalance.Text = CDbl(reader("current_balance")).ToString("C")
+        End If
+        reader.Close()
+        cmd.Parameters.Clear()
+        connPart.Close()
+
+    End Sub
+
+    Private Sub btnProcess_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProcess.Click
+
+        Dim intCustomer As Integer
+        Dim intPeriod As Integer
+        Dim intPayment As Integer
+        Dim dblAmount As Double
+
+        If cmbCustomer.SelectedValue Is Nothing Then
+            dgMessage.MessageType = "OK"
+            dgMessage.MessageText = "Please Choose a Customer!"
+            dgMessage.ShowDialog()
+            Exit Sub
+        End If
+
+        ' TrimDollar takes a leading $ off, and would throw on text that is not a number.
+        If Not IsNumeric(Trim(txtAmount.Text).TrimStart("$"c)) Then
+            dgMessage.MessageType = "OK"
+            dgMessage.MessageText = "Please Enter the Amount of the Payment!"
+            dgMessage.ShowDialog()
+            Exit Sub
+        End If
+
+        intPeriod = GetCurrentPeriod(dtPaymentDate.Value)
+        If intPeriod = 0 Then
+            dgMessage.MessageType = "OK"
+            dgMessage.MessageText = "There is no Open Period for the Payment Date!"
+            dgMessage.ShowDialog()
+            Exit Sub
+        End If
+
+        intCustomer = CInt(cmbCustomer.SelectedValue)
+        dblAmount = TrimDollar(txtAmount.Text)
+        intPayment = GetNextPaymentNumber()
+
+        connPart.Open()
+
+        'Store the payment
+        sSQL = "INSERT INTO payments (payment_number, period, payment_date, customer_id, amount_received)"
+        sSQL = sSQL & " VALUES (@payment_number, @period, @payment_date, @customer_id, @amount_received)"
+        cmd.Parameters.Clear()
+        cmd.Parameters.AddWithValue("@payment_number", intPayment)
+        cmd.Parameters.AddWithValue("@period", intPeriod)
+        cmd.Parameters.AddWithValue("@payment_date", dtPaymentDate.Value.Date)
+        cmd.Parameters.AddWithValue("@customer_id", intCustomer)
+        cmd.Parameters.AddWithValue("@amount_received", dblAmount)
+        cmd.CommandText = sSQL
+        cmd.CommandType = CommandType.Text
+        cmd.Connection = connPart
+        cmd.ExecuteNonQuery()
+
+        'Lower the customer's balance
+        sSQL = "UPDATE customers SET current_balance = current_balance - @amount WHERE customer_id = @customer_id"
+        cmd.Parameters.Clear()
+        cmd.Parameters.AddWithValue("@amount", dblAmount)
+        cmd.Parameters.AddWithValue("@customer_id", intCustomer)
+        cmd.CommandText = sSQL
+        cmd.ExecuteNonQuery()
+
+        'Account transaction for the statement and the aged report (payments are negative)
+        sSQL = "INSERT INTO customer_transaction_details (customer_id, period, transaction_type,"
+        sSQL = sSQL & " transaction_number, po_number, transaction_date, amount)"
+        sSQL = sSQL & " VALUES (@customer_id, @period, 'Payment', @transaction_number, '', @transaction_date, @amount)"
+        cmd.Parameters.Clear()
+        cmd.Parameters.AddWithValue("@customer_id", intCustomer)
+        cmd.Parameters.AddWithValue("@period", intPeriod)
+        cmd.Parameters.AddWithValue("@transaction_number", intPayment)
+        cmd.Parameters.AddWithValue("@transaction_date", dtPaymentDate.Value.Date)
+        cmd.Parameters.AddWithValue("@amount", -dblAmount)
+        cmd.CommandText = sSQL
+        cmd.ExecuteNonQuery()
+
+        'Money taken for the cash drawer, by payment type
+        sSQL = "INSERT INTO daily_summary (transaction_number, customer_id, transaction_type, payment_type, amount)"
+        sSQL = sSQL & " VALUES (@transaction_number, @customer_id, 'Payment', @payment_type, @amount)"
+        cmd.Parameters.Clear()
+        cmd.Parameters.AddWithValue("@transaction_number", intPayment)
+        cmd.Parameters.AddWithValue("@customer_id", intCustomer)
+        cmd.Parameters.AddWithValue("@payment_type", cmbPaymentType.Text)
+        cmd.Parameters.AddWithValue("@amount", dblAmount)
+        cmd.CommandText = sSQL
+        cmd.ExecuteNonQuery()
+        cmd.Parameters.Clear()
+
+        connPart.Close()
+
+        PrintReceipt(intPayment)
+
+        txtAmount.Text = ""
+        ShowBalance()
+
+    End Sub
+
+    Private Sub PrintReceipt(ByVal PaymentNumber As Integer)
+
+        Dim oleConnect As OleDbConnection
+        Dim oleCommand As OleDbDataAdapter
+        Dim dsOrders As New dsOrders
+
+        sSQL = "SELECT * FROM payment_print WHERE payment_number = ?"
+
+        'Create an ADO.net connection for reading the report data
+        oleConnect = New OleDbConnection
+        oleConnect.ConnectionString = strConn
+
+        oleCommand = New OleDbDataAdapter(sSQL, oleConnect)
+        oleCommand.SelectCommand.Parameters.AddWithValue("@payment_number", PaymentNumber)
+        dsOrders.EnforceConstraints = False
+        oleCommand.Fill(dsOrders, "payment_print")
+
+        crReceipt.DataDefinition.FormulaFields("CompanyName").Text = "'" & BlessSQL(CompName) & "'"
+
+        crReceipt.SetDataSource(dsOrders)
+
+        oleConnect.Close()
+
+    End Sub
 End Class
