@@ -80,6 +80,9 @@ Public Class frmMonthEnd
         cmd.ExecuteNonQuery()
         connPart.Close()
 
+        ' The aged report starts the next period from the balances aged at this close.
+        frmPrintStatements.CreateStatements(PeriodID)
+
         dgMessage.MessageText = "Period Closed!"
         dgMessage.MessageType = "OK"
         dgMessage.ShowDialog()

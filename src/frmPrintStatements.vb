@@ -42,7 +42,7 @@ Public Class frmPrintStatements
     ''' Makes the period's customer_transaction_headers again: one row per customer with an
     ''' opening or closing balance or a transaction in the period.
     ''' </summary>
-    Private Sub CreateStatements(ByVal Period As Integer)
+    Friend Sub CreateStatements(ByVal Period As Integer)
 
         Dim oleConnect As OleDbConnection
         Dim oleCommand As OleDbDataAdapter

@@ -110,6 +110,8 @@ Public Class Issue12CashTests
         NewDatabase()
         Exec("INSERT INTO periods (period_end, closed) VALUES (?, 0)", "2026-01-31 00:00:00")
         Exec("INSERT INTO inventory (line_code, part_number, mtd_sales, ytd_sales) VALUES ('AB', '100', 75, 300)")
+        Exec("INSERT INTO customers (customer_id, name, current_balance) VALUES (7, 'Ace Garage', 40)")
+        Exec("INSERT INTO customer_transaction_details (customer_id, period, transaction_type, amount) VALUES (7, 1, 'Invoice', 40)")
         Assert.Equal(1, GetCurrentPeriod(#1/15/2026#))
 
         Dim f As New frmMonthEnd
@@ -126,6 +128,8 @@ Public Class Issue12CashTests
         Assert.Equal(2, GetCurrentPeriod(#2/10/2026#))
         Assert.Equal("0.00|300.00", Scalar("SELECT printf('%.2f|%.2f', mtd_sales, ytd_sales) FROM inventory"))
         Assert.Equal("Feb - 2026", f.txtPeriodEnd.Text)
+        ' The closed period's aged balances, where the aged report starts the next period from.
+        Assert.Equal("40.0|40.0", Scalar("SELECT closing_balance || '|' || days_0_30 FROM customer_transaction_headers WHERE period = 1"))
 
         ' The next close opens March once, even if its period is already there.
         Exec("INSERT INTO periods (period_end, closed) VALUES (?, 0)", "2026-03-31 00:00:00")
