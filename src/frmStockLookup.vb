@@ -172,8 +172,7 @@ Public Class frmStockLookup
                 sSQL = sSQL & " WHERE line_code = @line_code"
         End Select
 
-        ' Parameters are not cleared first, so @customer_id is still attached alongside
-        ' @line_code.
+        cmd.Parameters.Clear()
         cmd.Parameters.AddWithValue("@line_code", Trim(GetLineCode(txtLineCode.Text)))
         cmd.CommandText = sSQL
         cmd.CommandType = CommandType.Text
