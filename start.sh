@@ -12,4 +12,6 @@ if [ ! -f "$db" ]; then
   mkdir -p "$(dirname "$db")"
   sqlite3 "$db" < src/braleno.sql
 fi
+# The code reads and writes dates and money in the US forms (M/d/yyyy, $).
+export LANG=en_US.UTF-8
 MONO_IOMAP=all exec mono "$exe" "$@"
