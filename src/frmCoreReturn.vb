@@ -7,6 +7,8 @@ Public Class frmCoreReturn
     Private Sub frmCoreReturn_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.VendorsTableAdapter.Connection.ConnectionString = strPartsConn
         Me.VendorsTableAdapter.Fill(Me.DsLists.vendors)
+        ' Mono drops the combo's selection when two or more rows arrive after binding.
+        cmbVendor.SelectedIndex = VendorsBindingSource.Position
 
         Call LoadGrid()
     End Sub
@@ -84,9 +86,6 @@ Public Class frmCoreReturn
                     sSQL = sSQL & "'" & BlessSQL(gridReturn.Rows(iRow).Cells(3).Value) & "', "
                     sDesc = gridReturn.Rows(iRow).Cells(4).Value
                     sDesc = Trim(sDesc)
-                    ' Drops the last 14 characters of the trimmed description. A description
-                    ' shorter than 14 characters makes Substring throw and stops the loop partway.
-                    sDesc = sDesc.Substring(0, sDesc.Length - 14)
                     sSQL = sSQL & "'" & BlessSQL(sDesc) & "', "
                     sSQL = sSQL & CStr(iReturnQty) & ", "
                     sSQL = sSQL & CStr(dCost) & ", "

@@ -223,7 +223,7 @@ Partial Class frmDefectiveReturn
         Me.Controls.Add(Me.GroupBox2)
         Me.Name = "frmDefectiveReturn"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "Prepaer Defective Part Return"
+        Me.Text = "Prepare Defective Part Return"
         Me.GroupBox2.ResumeLayout(False)
         CType(Me.VendorsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DsLists, System.ComponentModel.ISupportInitialize).EndInit()

@@ -4,6 +4,8 @@ Public Class frmDefectiveReturn
 
         VendorsTableAdapter.Connection.ConnectionString = strPartsConn
         VendorsTableAdapter.Fill(DsLists.vendors)
+        ' Mono drops the combo's selection when two or more rows arrive after binding.
+        cmbVendor.SelectedIndex = VendorsBindingSource.Position
 
         FillGrid()
 

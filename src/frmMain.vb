@@ -136,6 +136,7 @@ Public Class frmMain
         frmReceivePO.Show()
     End Sub
     Private Sub picEditPO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picEditPO.Click
+        frmEditPO.bNewPO = False
         frmEditPO.Show()
     End Sub
     Private Sub picCreatePO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picCreatePO.Click

@@ -7,6 +7,8 @@ Public Class frmReceivePO
 
         Purchase_order_listTableAdapter.Connection.ConnectionString = PartsConn
         Purchase_order_listTableAdapter.Fill(DsPurchases.purchase_order_list)
+        ' Mono drops the combo's selection when two or more rows arrive after binding.
+        cmbPO.SelectedIndex = PurchaseorderlistBindingSource.Position
 
     End Sub
 

@@ -68,6 +68,40 @@ Module modSales
 
     End Function
 
+    Public Function GetNextPONumber()
+
+        Dim intNextPO As Integer
+
+        connPart.Open()
+        sSQL = "SELECT next_po FROM system_numbers"
+        cmd.Parameters.Clear()
+        cmd.CommandText = sSQL
+        cmd.CommandType = CommandType.Text
+        cmd.Connection = connPart
+        reader = cmd.ExecuteReader
+
+        If reader.HasRows Then
+            reader.Read()
+            intNextPO = reader.Item("next_po")
+        Else
+            intNextPO = 10001
+        End If
+
+        reader.Close()
+
+        GetNextPONumber = intNextPO
+
+        sSQL = "UPDATE system_numbers SET next_po = ?"
+        cmd.Parameters.AddWithValue("@next_po", intNextPO + 1)
+        cmd.CommandText = sSQL
+        cmd.CommandType = CommandType.Text
+        cmd.Connection = connPart
+        cmd.ExecuteNonQuery()
+        cmd.Parameters.Clear()
+        connPart.Close()
+
+    End Function
+
     Public Function TrimDollar(DollarString As String) As Double
 
         Dim DollarAmount As Double
