@@ -147,27 +147,7 @@ Public Class frmCustomerAdjustment
         cmd.ExecuteNonQuery()
 
         'Apply it to the customer's balance
-        sSQL = "UPDATE customers SET current_balance = current_balance + @amount WHERE customer_id = @customer_id"
-        cmd.Parameters.Clear()
-        cmd.Parameters.AddWithValue("@amount", dblAmount)
-        cmd.Parameters.AddWithValue("@customer_id", drCustomer("customer_id"))
-        cmd.CommandText = sSQL
-        cmd.ExecuteNonQuery()
-
-        'Account transaction for the statement and the aged report
-        sSQL = "INSERT INTO customer_transaction_details (customer_id, period, transaction_type,"
-        sSQL = sSQL & " transaction_number, po_number, transaction_date, amount)"
-        sSQL = sSQL & " VALUES (@customer_id, @period, @transaction_type, @transaction_number, '', @transaction_date, @amount)"
-        cmd.Parameters.Clear()
-        cmd.Parameters.AddWithValue("@customer_id", drCustomer("customer_id"))
-        cmd.Parameters.AddWithValue("@period", intPeriod)
-        cmd.Parameters.AddWithValue("@transaction_type", strTransType)
-        cmd.Parameters.AddWithValue("@transaction_number", intAdjustment)
-        cmd.Parameters.AddWithValue("@transaction_date", dtAdjustmentDate.Value.Date)
-        cmd.Parameters.AddWithValue("@amount", dblAmount)
-        cmd.CommandText = sSQL
-        cmd.ExecuteNonQuery()
-        cmd.Parameters.Clear()
+        PostToAccount(drCustomer("customer_id"), intPeriod, strTransType, intAdjustment, "", dtAdjustmentDate.Value.Date, dblAmount)
 
         connPart.Close()
 

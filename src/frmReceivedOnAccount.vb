@@ -92,26 +92,8 @@ Public Class frmReceivedOnAccount
         cmd.Connection = connPart
         cmd.ExecuteNonQuery()
 
-        'Lower the customer's balance
-        sSQL = "UPDATE customers SET current_balance = current_balance - @amount WHERE customer_id = @customer_id"
-        cmd.Parameters.Clear()
-        cmd.Parameters.AddWithValue("@amount", dblAmount)
-        cmd.Parameters.AddWithValue("@customer_id", intCustomer)
-        cmd.CommandText = sSQL
-        cmd.ExecuteNonQuery()
-
-        'Account transaction for the statement and the aged report (payments are negative)
-        sSQL = "INSERT INTO customer_transaction_details (customer_id, period, transaction_type,"
-        sSQL = sSQL & " transaction_number, po_number, transaction_date, amount)"
-        sSQL = sSQL & " VALUES (@customer_id, @period, 'Payment', @transaction_number, '', @transaction_date, @amount)"
-        cmd.Parameters.Clear()
-        cmd.Parameters.AddWithValue("@customer_id", intCustomer)
-        cmd.Parameters.AddWithValue("@period", intPeriod)
-        cmd.Parameters.AddWithValue("@transaction_number", intPayment)
-        cmd.Parameters.AddWithValue("@transaction_date", dtPaymentDate.Value.Date)
-        cmd.Parameters.AddWithValue("@amount", -dblAmount)
-        cmd.CommandText = sSQL
-        cmd.ExecuteNonQuery()
+        'Lower the customer's balance; payments are negative on the account
+        PostToAccount(intCustomer, intPeriod, "Payment", intPayment, "", dtPaymentDate.Value.Date, -dblAmount)
 
         'Money taken for the cash drawer, by payment type
         sSQL = "INSERT INTO daily_summary (transaction_number, customer_id, transaction_type, payment_type, amount)"

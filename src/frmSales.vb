@@ -582,24 +582,7 @@ Partial Public Class frmSales
         cmd.ExecuteNonQuery()
 
         If sType = "Charge" Then
-            sSQL = "UPDATE customers SET current_balance = current_balance + ? WHERE customer_id = ?"
-            cmd.Parameters.Clear()
-            cmd.Parameters.AddWithValue("@amount", dAmount)
-            cmd.Parameters.AddWithValue("@customer_id", intCustomer)
-            cmd.CommandText = sSQL
-            cmd.ExecuteNonQuery()
-
-            sSQL = "INSERT INTO customer_transaction_details (customer_id, period, transaction_type,"
-            sSQL = sSQL & " transaction_number, po_number, transaction_date, amount) VALUES (?, ?, 'Invoice', ?, ?, ?, ?)"
-            cmd.Parameters.Clear()
-            cmd.Parameters.AddWithValue("@customer_id", intCustomer)
-            cmd.Parameters.AddWithValue("@period", intPeriod)
-            cmd.Parameters.AddWithValue("@transaction_number", intInvoice)
-            cmd.Parameters.AddWithValue("@po_number", txtPO.Text)
-            cmd.Parameters.AddWithValue("@transaction_date", dtOrderDate.Value.Date)
-            cmd.Parameters.AddWithValue("@amount", dAmount)
-            cmd.CommandText = sSQL
-            cmd.ExecuteNonQuery()
+            PostToAccount(intCustomer, intPeriod, "Invoice", intInvoice, txtPO.Text, dtOrderDate.Value.Date, dAmount)
         End If
     End Sub
 

@@ -129,4 +129,38 @@ Module modSales
 
     End Function
 
+    ''' <summary>
+    ''' Charges (positive) and payments or credits (negative) to a customer's account: the balance
+    ''' changes by Amount, and the account line is what statements and the aged report read.
+    ''' connPart must be open; cmd's parameters are cleared afterwards.
+    ''' </summary>
+    Public Sub PostToAccount(ByVal CustomerNumber As Integer, ByVal Period As Integer, ByVal TransactionType As String,
+                             ByVal TransactionNumber As Integer, ByVal PONumber As String, ByVal TransactionDate As Date, ByVal Amount As Double)
+
+        sSQL = "UPDATE customers SET current_balance = current_balance + @amount WHERE customer_id = @customer_id"
+        cmd.Parameters.Clear()
+        cmd.Parameters.AddWithValue("@amount", Amount)
+        cmd.Parameters.AddWithValue("@customer_id", CustomerNumber)
+        cmd.CommandText = sSQL
+        cmd.CommandType = CommandType.Text
+        cmd.Connection = connPart
+        cmd.ExecuteNonQuery()
+
+        sSQL = "INSERT INTO customer_transaction_details (customer_id, period, transaction_type,"
+        sSQL = sSQL & " transaction_number, po_number, transaction_date, amount)"
+        sSQL = sSQL & " VALUES (@customer_id, @period, @transaction_type, @transaction_number, @po_number, @transaction_date, @amount)"
+        cmd.Parameters.Clear()
+        cmd.Parameters.AddWithValue("@customer_id", CustomerNumber)
+        cmd.Parameters.AddWithValue("@period", Period)
+        cmd.Parameters.AddWithValue("@transaction_type", TransactionType)
+        cmd.Parameters.AddWithValue("@transaction_number", TransactionNumber)
+        cmd.Parameters.AddWithValue("@po_number", PONumber)
+        cmd.Parameters.AddWithValue("@transaction_date", TransactionDate)
+        cmd.Parameters.AddWithValue("@amount", Amount)
+        cmd.CommandText = sSQL
+        cmd.ExecuteNonQuery()
+        cmd.Parameters.Clear()
+
+    End Sub
+
 End Module
