@@ -98,4 +98,80 @@ Public Class Issue6StartTests
         Assert.Equal(DbFile, key.GetValue("datalocation"))
         Assert.Equal(1L, Scalar("SELECT count(*) FROM periods"))
     End Sub
+
+    <Fact>
+    Public Sub ServerSetupCopiesTheDatabaseAndMakesALanInstall()
+        NewDatabase()
+        ' The installer's database, which the server setup copies to the shared folder.
+        Dim installed = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "braleno", "braleno.srs")
+        Dim made = Not IO.File.Exists(installed)
+        If made Then
+            IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(installed))
+            IO.File.Copy(DbFile, installed)
+        End If
+        Dim folder = IO.Path.GetDirectoryName(DbFile) & "/shared"
+        IO.Directory.CreateDirectory(folder)
+        Dim f As New frmServerSetup
+        f.Show() : Application.DoEvents()
+        f.txtDataLocation.Text = folder
+        f.btnNext.PerformClick() : Application.DoEvents()
+        If made Then IO.File.Delete(installed)
+        Assert.True(IO.File.Exists(folder & "/braleno.srs"))
+        Assert.True(IsLAN)
+        Assert.Equal("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & folder & "\braleno.srs", strConn)
+        Assert.True(MyProject.Forms.frmSetupCompany.Visible)
+        MyProject.Forms.frmSetupCompany.Close()
+    End Sub
+
+    <Fact>
+    Public Sub WorkstationSetupPointsAtTheServersDatabase()
+        NewDatabase()
+        IsLAN = False
+        Dim f As New frmWorkstationSetup
+        f.Show() : Application.DoEvents()
+        f.btnNext.PerformClick() : Application.DoEvents()
+        Assert.Equal({"Please enter the location of the server's database"}, Messages)
+        f.txtDataLocation.Text = DbFile
+        f.btnNext.PerformClick() : Application.DoEvents()
+        Dim key = Registry.LocalMachine.OpenSubKey("Software\BRALENO")
+        Assert.Equal(1, key.GetValue("version"))
+        Assert.Equal(DbFile, key.GetValue("datalocation"))
+        MyProject.Forms.frmSetupComplete.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PreferencesTaxesAndMessageReachTheProgram()
+        NewDatabase()
+        Dim key = Registry.LocalMachine.CreateSubKey("Software\BRALENO")
+        key.SetValue("version", 1)
+        key.SetValue("datalocation", DbFile)
+        Dim p As New frmPreferences
+        p.Show() : Application.DoEvents()
+        p.btnTax.PerformClick() : Application.DoEvents()
+        p.txtTax1Name.Text = "GST"
+        p.txtTax1Number.Text = "123"
+        p.txtTax1Rate.Text = "5%"
+        p.txtTax2Name.Text = "PST"
+        p.txtTax2Rate.Text = "6"
+        p.chkPiggyBack.Checked = True
+        p.btnUpdateTaxes.PerformClick() : Application.DoEvents()
+        p.btnMessages.PerformClick() : Application.DoEvents()
+        p.txtInvoiceMessage.Text = "Thank you!"
+        p.btnUpdateMessages.PerformClick() : Application.DoEvents()
+        Assert.Equal(0.05, Tax1Rate, 6)
+        Assert.Equal(0.06, Tax2Rate, 6)
+        Assert.Equal(1, PiggyBackTax)
+        Assert.Equal("GST  # 123", Tax1Print)
+        Assert.Equal("PST", Tax2Print)
+        Assert.Equal("Thank you!", InvoiceMessage)
+        p.Close()
+    End Sub
+
+    <Fact>
+    Public Sub UserManualOpensFromTheHelpMenu()
+        MyProject.Forms.frmMain.UserManualToolStripMenuItem.PerformClick() : Application.DoEvents()
+        Assert.True(MyProject.Forms.frmManual.Visible)
+        Assert.Contains("Close Cash Drawer", MyProject.Forms.frmManual.txtText.Text)
+        MyProject.Forms.frmManual.Close()
+    End Sub
 End Class
