@@ -67,7 +67,7 @@ Public Class frmCustomerSalesSelect
         sSQL &= " AND (customer_name IN("
         For x = 0 To gridCustomers.Rows.Count - 1
             If CBool(gridCustomers.Rows(x).Cells(2).Value) Then
-                sSQL &= "'" & Replace(gridCustomers.Rows(x).Cells(1).Value & "", "'", "''") & "', "
+                sSQL &= "'" & BlessSQL(gridCustomers.Rows(x).Cells(1).Value & "") & "', "
             End If
         Next
         sSQL = sSQL.Substring(0, sSQL.Length - 2)
