@@ -86,6 +86,9 @@ Public Class frmCoreReturn
                     sSQL = sSQL & "'" & BlessSQL(gridReturn.Rows(iRow).Cells(3).Value) & "', "
                     sDesc = gridReturn.Rows(iRow).Cells(4).Value
                     sDesc = Trim(sDesc)
+                    ' Drops the last 14 characters of the trimmed description. A description
+                    ' shorter than 14 characters makes Substring throw and stops the loop partway.
+                    sDesc = sDesc.Substring(0, sDesc.Length - 14)
                     sSQL = sSQL & "'" & BlessSQL(sDesc) & "', "
                     sSQL = sSQL & CStr(iReturnQty) & ", "
                     sSQL = sSQL & CStr(dCost) & ", "

@@ -526,7 +526,8 @@ Partial Public Class frmSales
         End If
 
         If row.Cells("trans_type").Value = "Sale" And row.Cells("core").Value > 0 Then
-            AddToStockTable("core_inventory", sLineCode, sPartNumber, sDescription, iQty)
+            ' Core Return sends the description back to the vendor without this 14-character mark.
+            AddToStockTable("core_inventory", sLineCode, sPartNumber, sDescription & " - Core Return", iQty)
         End If
 
         'Units sold in the period, net of returns

@@ -123,7 +123,7 @@ Public Class Issue10PurchasingTests
         Exec("INSERT INTO vendors (name, city) VALUES ('Acme', 'Regina')")
         Exec("INSERT INTO vendors (name, city) VALUES ('Bolt', 'Estevan')")
         AddPart("P1", 1, 0, 1, 0, 0, 0)
-        Exec("INSERT INTO core_inventory (line_code, part_number, description, quantity) VALUES ('AC', 'P1', 'Alt', 3)")
+        Exec("INSERT INTO core_inventory (line_code, part_number, description, quantity) VALUES ('AC', 'P1', 'Alt - Core Return', 3)")
         Exec("INSERT INTO defective_parts (line_code, part_number, description, quantity) VALUES ('AC', 'P1', 'Alternator', 2)")
 
         Dim core As New frmCoreReturn
