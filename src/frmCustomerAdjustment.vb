@@ -34,25 +34,7 @@ Public Class frmCustomerAdjustment
     End Sub
 
     Private Sub ShowBalance()
-
-        txtBalance.Text = ""
-
-        connPart.Open()
-        sSQL = "SELECT current_balance FROM customers WHERE customer_id = @customer_id"
-        cmd.Parameters.Clear()
-        cmd.Parameters.AddWithValue("@customer_id", CInt(cmbCustomer.SelectedValue))
-        cmd.CommandText = sSQL
-        cmd.CommandType = CommandType.Text
-        cmd.Connection = connPart
-        reader = cmd.ExecuteReader()
-        If reader.HasRows Then
-            reader.Read()
-            txtBalance.Text = CDbl(reader("current_balance")).ToString("C")
-        End If
-        reader.Close()
-        cmd.Parameters.Clear()
-        connPart.Close()
-
+        txtBalance.Text = GetCustomerBalance(CInt(cmbCustomer.SelectedValue))
     End Sub
 
     ''' <summary>

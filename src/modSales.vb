@@ -163,4 +163,30 @@ Module modSales
 
     End Sub
 
+    ''' <summary>
+    ''' The customer's current balance as currency, or "" for an unknown customer. It opens and
+    ''' closes connPart itself.
+    ''' </summary>
+    Public Function GetCustomerBalance(ByVal CustomerNumber As Integer) As String
+
+        GetCustomerBalance = ""
+
+        connPart.Open()
+        sSQL = "SELECT current_balance FROM customers WHERE customer_id = @customer_id"
+        cmd.Parameters.Clear()
+        cmd.Parameters.AddWithValue("@customer_id", CustomerNumber)
+        cmd.CommandText = sSQL
+        cmd.CommandType = CommandType.Text
+        cmd.Connection = connPart
+        reader = cmd.ExecuteReader()
+        If reader.HasRows Then
+            reader.Read()
+            GetCustomerBalance = CDbl(reader("current_balance")).ToString("C")
+        End If
+        reader.Close()
+        cmd.Parameters.Clear()
+        connPart.Close()
+
+    End Function
+
 End Module
