@@ -40,10 +40,6 @@ Public Class frmAdjustMins
         Dim iInc As Integer = 0
         Dim iTax As Integer
 
-        connPart.Open()
-        connHistory.Open()
-        connUpdate.Open()
-
         'build the period string for the lookups
         gridPeriods.EndEdit()
         ' The EndEdit above commits a checkbox still being edited. Column 2 is Include and column
@@ -62,6 +58,10 @@ Public Class frmAdjustMins
         End If
         ' Drops the trailing comma, so "3,4,7," becomes "3,4,7" for the IN list.
         sPeriods = sPeriods.Substring(0, sPeriods.Length - 1)
+
+        connPart.Open()
+        connHistory.Open()
+        connUpdate.Open()
 
         'clear the report table
         gridLineCodes.EndEdit()

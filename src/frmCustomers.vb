@@ -34,6 +34,7 @@ Public Class frmCustomers
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(CustomersBindingSource(e.NewIndex), DataRowView).IsNew Then
             NewCustomer(CType(CustomersBindingSource(e.NewIndex), DataRowView))
             CustomersBindingSource.Position = e.NewIndex
+            CustomersBindingSource.ResetBindings(False)
         End If
     End Sub
 
@@ -54,7 +55,9 @@ Public Class frmCustomers
         End If
         Customer("discount_basis") = "A"
 
-        ' The new row itself already holds 0, so the first customer gets number 1.
-        Customer("customer_id") = DsLists.customers.Compute("MAX(customer_id)", "") + 1
+        ' The new row is not in the table yet: an empty table's maximum counts as 0, so the first
+        ' customer gets number 1.
+        Dim maxID As Object = DsLists.customers.Compute("MAX(customer_id)", "")
+        Customer("customer_id") = IIf(IsDBNull(maxID), 0, maxID) + 1
     End Sub
 End Class

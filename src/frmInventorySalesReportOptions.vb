@@ -85,4 +85,8 @@ Public Class frmInventorySalesReportOptions
 
     End Sub
 
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        Me.Close()
+    End Sub
+
 End Class

@@ -208,7 +208,18 @@ Public Class frmLineCodes
         Line_codeTextBox.Enabled = False
         lblCharge1.Text = Charge1Text
         lblCharge2.Text = Charge2Text
+        ' The boxes show their fractions as "p" text ("10.00 %"), which the bindings read back
+        ' through TrimPercent; otherwise validation fails and the form won't close.
+        For Each box As TextBox In New TextBox() {Level_a_discountTextBox, Level_b_discountTextBox, Level_c_discountTextBox, Level_d_discountTextBox, Level_e_discountTextBox}
+            AddHandler box.DataBindings("Text").Parse, AddressOf Percent_Parse
+        Next
         FillLineCodes()
+
+    End Sub
+
+    Private Sub Percent_Parse(ByVal sender As Object, ByVal e As ConvertEventArgs)
+
+        e.Value = TrimPercent(e.Value)
 
     End Sub
 

@@ -181,6 +181,9 @@ Public Class Issue8InventoryTests
         Exec("INSERT INTO sales_history (period, line_code, part_number, sales) VALUES (1, 'AB', 'P1', 10), (2, 'AB', 'P1', 0), (3, 'AB', 'P1', 5)")
         Dim f As New frmAdjustMins
         f.Show() : Application.DoEvents()
+        ' With no period ticked Adjust only tells so, and leaves the connections to the next Adjust.
+        f.btnAdjust.PerformClick() : Application.DoEvents()
+        Assert.Equal({"Please Select at Least One Period!"}, Messages)
         For Each row As DataGridViewRow In f.gridPeriods.Rows
             row.Cells(2).Value = True
         Next

@@ -39,6 +39,24 @@ Public Class Issue9CustomerTests
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub FirstCustomersOfAnEmptyListAreNumberedFromOne()
+        NewDatabase()
+        Exec("INSERT INTO price_categories (description) VALUES ('Retail')")
+        Dim f As New frmCustomers
+        f.Show() : Application.DoEvents()
+        For Each name In {"Ace Garage", "Bolt Trucking"}
+            f.BindingNavigatorAddNewItem.PerformClick() : Application.DoEvents()
+            Assert.Equal(f.CustomersBindingSource.Count.ToString(), f.Customer_idTextBox.Text)
+            f.NameTextBox.Text = name
+            f.CityTextBox.Text = "Regina"
+            f.CustomersBindingNavigatorSaveItem.PerformClick() : Application.DoEvents()
+        Next
+        Assert.Equal("1|Ace Garage|Regina|1|A;2|Bolt Trucking|Regina|1|A", Scalar("SELECT group_concat(customer_id || '|' || name || '|' || city || '|' || price_category || '|' || discount_basis, ';') FROM customers"))
+        Assert.Empty(Messages)
+        f.Close()
+    End Sub
+
     ''' <summary>Makes the open period of this month (the one GetCurrentPeriod finds) and returns its ID.</summary>
     Private Function OpenThisPeriod() As Integer
         Return AddPeriod(0, 0)

@@ -63,7 +63,7 @@ Public Class MaintenanceTests
     <Fact>
     Public Sub LineCodeAddedWithItsDiscount()
         NewDatabase()
-        Exec("INSERT INTO line_codes (line_code, description) VALUES ('AB', 'Abc')")
+        Exec("INSERT INTO line_codes (line_code, description, level_a_discount) VALUES ('AB', 'Abc', 0.1)")
         Dim f As New frmLineCodes
         f.Show() : Application.DoEvents()
         Assert.Equal("AB", f.Line_codeTextBox.Text)
@@ -73,7 +73,18 @@ Public Class MaintenanceTests
         f.Level_a_discountTextBox.Text = "5%"
         f.Line_codesBindingNavigatorSaveItem.PerformClick() : Application.DoEvents()
         Assert.Equal(0.05, CDbl(Scalar("SELECT level_a_discount FROM line_codes WHERE line_code = 'CD'")), 6)
-        f.Close()
+        ' Done closes after an add, and after a pick and an edit; the shown "10.00 %" stays 0.1.
+        f.btnDone.PerformClick() : Application.DoEvents()
+        Assert.True(f.IsDisposed)
+        f = New frmLineCodes
+        f.Show() : Application.DoEvents()
+        f.tscmbLineCodes.SelectedItem = "AB - Abc" : Application.DoEvents()
+        f.DescriptionTextBox.Text = "Abcd"
+        f.Line_codesBindingNavigatorSaveItem.PerformClick() : Application.DoEvents()
+        f.btnDone.PerformClick() : Application.DoEvents()
+        Assert.True(f.IsDisposed)
+        Assert.Equal("Abcd|0.1", Scalar("SELECT description || '|' || level_a_discount FROM line_codes WHERE line_code = 'AB'"))
+        Assert.Equal(0.1, f.DsLists.line_codes(0).level_a_discount, 6)
     End Sub
 
     <Fact>
