@@ -34,33 +34,7 @@ Public Class frmReprintInvoice
             Exit Sub
         End If
 
-        PrintInvoice(CType(Invoice_header_reprintBindingSource.Current, DataRowView)("invoice_number"))
-
-    End Sub
-
-    Private Sub PrintInvoice(ByVal InvoiceNumber As Integer)
-
-        Dim oleConnect As OleDbConnection
-        Dim oleCommand As OleDbDataAdapter
-        Dim dsOrders As New dsOrders
-
-        sSQL = "SELECT * FROM invoice_print WHERE invoice_number = ? ORDER BY ID"
-
-        'Create an ADO.net connection for reading the report data
-        oleConnect = New OleDbConnection
-        oleConnect.ConnectionString = strConn
-
-        oleCommand = New OleDbDataAdapter(sSQL, oleConnect)
-        oleCommand.SelectCommand.Parameters.AddWithValue("@invoice_number", InvoiceNumber)
-        dsOrders.EnforceConstraints = False
-        oleCommand.Fill(dsOrders, "invoice_print")
-
-        crInvoice.DataDefinition.FormulaFields("CompanyName").Text = "'" & BlessSQL(CompName) & "'"
-        crInvoice.DataDefinition.FormulaFields("InvoiceMessage").Text = "'" & BlessSQL(InvoiceMessage) & "'"
-
-        crInvoice.SetDataSource(dsOrders)
-
-        oleConnect.Close()
+        FillInvoice(crInvoice, CType(Invoice_header_reprintBindingSource.Current, DataRowView)("invoice_number"))
 
     End Sub
 End Class

@@ -619,38 +619,9 @@ Partial Public Class frmSales
         Return GetSalespersonID()
     End Function
 
-    ''' <summary>
-    ''' Under the report stand-in a printed copy is a viewer window showing the invoice.
-    ''' </summary>
     Private Sub PrintInvoice(ByVal intInvoice As Integer)
-        Dim oleConnect As OleDbConnection
-        Dim oleCommand As OleDbDataAdapter
-        Dim dsInvoice As New dsOrders
-        Dim frmPrint As frmInvoicePrint
-        Dim i As Integer
-
-        oleConnect = New OleDbConnection
-        oleConnect.ConnectionString = strConn
-
-        sSQL = "SELECT * FROM invoice_print WHERE invoice_number = ? ORDER BY ID"
-        oleCommand = New OleDbDataAdapter(sSQL, oleConnect)
-        oleCommand.SelectCommand.Parameters.AddWithValue("@invoice_number", intInvoice)
-        dsInvoice.EnforceConstraints = False
-        oleCommand.Fill(dsInvoice, "invoice_print")
-        oleConnect.Close()
-
-        ' Formula texts are Crystal string literals, so each value is wrapped in single quotes.
-        crInvoice.DataDefinition.FormulaFields("CompanyName").Text = "'" & BlessSQL(CompName) & "'"
-        crInvoice.DataDefinition.FormulaFields("InvoiceMessage").Text = "'" & BlessSQL(InvoiceMessage) & "'"
-        crInvoice.DataDefinition.FormulaFields("Tax1Name").Text = "'" & BlessSQL(Tax1Print) & "'"
-        crInvoice.DataDefinition.FormulaFields("Tax2Name").Text = "'" & BlessSQL(Tax2Print) & "'"
-        crInvoice.SetDataSource(dsInvoice)
-
-        For i = 1 To CInt(numPrint.Value)
-            frmPrint = New frmInvoicePrint
-            frmPrint.crvInvoice.ReportSource = crInvoice
-            frmPrint.Show()
-        Next
+        FillInvoice(crInvoice, intInvoice)
+        crInvoice.PrintToPrinter(numPrint.Value, False, 0, 0)
     End Sub
 
     Private Sub ClearOrder()

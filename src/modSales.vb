@@ -189,4 +189,33 @@ Module modSales
 
     End Function
 
+    ''' <summary>
+    ''' Fills an invoice report for one invoice: its lines (invoice_print), the company name, the
+    ''' invoice message and the two tax names. The sales screen prints it; Reprint Invoices shows it.
+    ''' </summary>
+    Public Sub FillInvoice(ByVal Invoice As crInvoice, ByVal InvoiceNumber As Integer)
+
+        Dim oleConnect As OleDb.OleDbConnection
+        Dim oleCommand As OleDb.OleDbDataAdapter
+        Dim dsInvoice As New dsOrders
+
+        oleConnect = New OleDb.OleDbConnection
+        oleConnect.ConnectionString = strConn
+
+        sSQL = "SELECT * FROM invoice_print WHERE invoice_number = ? ORDER BY ID"
+        oleCommand = New OleDb.OleDbDataAdapter(sSQL, oleConnect)
+        oleCommand.SelectCommand.Parameters.AddWithValue("@invoice_number", InvoiceNumber)
+        dsInvoice.EnforceConstraints = False
+        oleCommand.Fill(dsInvoice, "invoice_print")
+        oleConnect.Close()
+
+        ' Formula texts are Crystal string literals, so each value is wrapped in single quotes.
+        Invoice.DataDefinition.FormulaFields("CompanyName").Text = "'" & BlessSQL(CompName) & "'"
+        Invoice.DataDefinition.FormulaFields("InvoiceMessage").Text = "'" & BlessSQL(InvoiceMessage) & "'"
+        Invoice.DataDefinition.FormulaFields("Tax1Name").Text = "'" & BlessSQL(Tax1Print) & "'"
+        Invoice.DataDefinition.FormulaFields("Tax2Name").Text = "'" & BlessSQL(Tax2Print) & "'"
+        Invoice.SetDataSource(dsInvoice)
+
+    End Sub
+
 End Module

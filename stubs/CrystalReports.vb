@@ -2,7 +2,9 @@
 ' replacement: it defines only the CrystalDecisions types and members that the project uses. A
 ' report keeps the formula field texts and the data set it is given, and the viewer shows them
 ' as they are: the report's name, every formula field as "name = text", and each table of the
-' data set with a caption and a read-only grid of its rows.
+' data set with a caption and a read-only grid of its rows. A printer is a device, so
+' PrintToPrinter is its stand-in: it opens one viewer window a copy, each showing the report as it
+' is at that moment.
 
 Namespace Global.CrystalDecisions.Shared
 End Namespace
@@ -35,6 +37,27 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
         Public Sub SetDataSource(ByVal dataSet As DataSet)
             m_data = dataSet
             OnChanged()
+        End Sub
+
+        ' Each copy is a report of the same class holding the formula texts and a copy of the data,
+        ' so a later SetDataSource on this report leaves the printed copies as they were. The
+        ' stand-in has no pages: collated and the page range change nothing.
+        Public Sub PrintToPrinter(ByVal nCopies As Integer, ByVal collated As Boolean, ByVal startPageN As Integer, ByVal endPageN As Integer)
+            For copy As Integer = 1 To nCopies
+                Dim printed As ReportDocument = DirectCast(Activator.CreateInstance(Me.GetType()), ReportDocument)
+                For Each field As FormulaFieldDefinition In m_definition.FormulaFields
+                    printed.DataDefinition.FormulaFields(field.Name).Text = field.Text
+                Next
+                If m_data IsNot Nothing Then printed.SetDataSource(m_data.Copy())
+                Dim viewer As New Global.CrystalDecisions.Windows.Forms.CrystalReportViewer()
+                viewer.Dock = DockStyle.Fill
+                viewer.ReportSource = printed
+                Dim window As New Form()
+                window.Text = Me.GetType().Name & " - printed copy " & copy
+                window.Size = New Size(800, 600)
+                window.Controls.Add(viewer)
+                window.Show()
+            Next
         End Sub
 
         Friend Sub OnChanged()

@@ -45,7 +45,8 @@ Public Class Issue7SalesTests
         AddLine(f, "P1", "2", "Sale")
         AddLine(f, "P2", "1", "Sale")
         Assert.Equal(2, f.gridOrder.Rows.Count)
-        f.numPrint.Value = 1
+        f.numPrint.Value = 2
+        Tax1Print = "GST"
         f.btnProcess.PerformClick() : Application.DoEvents()
 
         Assert.Equal(1L, Scalar("SELECT count(*) FROM invoice_headers"))
@@ -57,11 +58,17 @@ Public Class Issue7SalesTests
         Assert.Equal(44.8, CDbl(Scalar("SELECT current_balance FROM customers WHERE customer_id = 7")), 6)
         Assert.Equal(0, f.gridOrder.Rows.Count)
 
-        ' The printed copy is the report viewer with the invoice's lines.
-        Dim printed = Application.OpenForms.OfType(Of frmInvoicePrint)().Single()
-        Dim report = DirectCast(printed.crvInvoice.ReportSource, crInvoice)
-        Assert.Equal(2, report.Data.Tables("invoice_print").Rows.Count)
-        printed.Close()
+        ' Two printed copies of invoice 5001 that stay so after the next sale fills the invoice.
+        Dim copies = (From w In Application.OpenForms.OfType(Of Form)() From v In w.Controls.OfType(Of CrystalDecisions.Windows.Forms.CrystalReportViewer)() Select w, report = DirectCast(v.ReportSource, crInvoice)).ToList()
+        f.numPrint.Value = 0
+        AddLine(f, "P1", "1", "Sale")
+        f.btnProcess.PerformClick() : Application.DoEvents()
+        Assert.Equal(2, copies.Count)
+        For Each copy In copies
+            Dim lines As DataTable = copy.report.Data.Tables("invoice_print")
+            Assert.Equal("5001|5001|'GST'", lines.Rows(0)("invoice_number") & "|" & lines.Rows(1)("invoice_number") & "|" & copy.report.DataDefinition.FormulaFields("Tax1Name").Text)
+            copy.w.Close()
+        Next
         f.Close()
     End Sub
 

@@ -144,6 +144,8 @@ Public Class Issue9CustomerTests
         Exec("INSERT INTO invoice_details (invoice_number, line_code, part_number, qty, extended) VALUES (1001, 'AB', 'F-2', 1, 10)")
         Exec("INSERT INTO invoice_details (invoice_number, line_code, part_number, qty, extended) VALUES (1002, 'CD', 'B-9', 1, 10)")
         InvoiceMessage = "Thank you"
+        Tax1Print = "GST  # 123"
+        Tax2Print = "PST"
         Dim f As New frmReprintInvoice
         f.Show() : Application.DoEvents()
         Assert.Equal(2, f.gridInvoices.Rows.Count)
@@ -154,7 +156,7 @@ Public Class Issue9CustomerTests
         Dim lines As DataTable = f.crInvoice.Data.Tables("invoice_print")
         Assert.Equal("F-1|F-2", String.Join("|", lines.Rows.Cast(Of DataRow).Select(Function(r) r("part_number").ToString())))
         Assert.Equal("1001|Ace Garage|Dana", lines.Rows(0)("invoice_number") & "|" & lines.Rows(0)("name") & "|" & lines.Rows(0)("salesperson"))
-        Assert.Equal("'Thank you'", f.crInvoice.DataDefinition.FormulaFields("InvoiceMessage").Text)
+        Assert.Equal("'Thank you'|'GST  # 123'|'PST'", String.Join("|", From name In {"InvoiceMessage", "Tax1Name", "Tax2Name"} Select f.crInvoice.DataDefinition.FormulaFields(name).Text))
         f.Close()
     End Sub
 
