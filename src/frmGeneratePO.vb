@@ -48,8 +48,6 @@ Public Class frmGeneratePO
     Private Function GenerateOrder(ByVal VendorID As Integer, ByVal VendorName As String) As Integer
         Dim lstLines As New List(Of Object())
         Dim intAvailable As Integer
-        Dim intMinimum As Integer
-        Dim intMultiple As Integer
         Dim intQty As Integer
         Dim intPO As Integer
 
@@ -69,15 +67,8 @@ Public Class frmGeneratePO
         reader = cmd.ExecuteReader()
         Do While reader.Read()
             intAvailable = reader("qty_on_hand") - reader("qty_on_hold") + reader("qty_on_order")
-            intMinimum = reader("minimum_quantity")
-            If intAvailable < intMinimum Then
-                ' A multiple below 1 orders single units.
-                intMultiple = reader("product_multiple")
-                If intMultiple < 1 Then
-                    intMultiple = 1
-                End If
-                ' E.g. minimum 10, available 3, multiple 4: 7 are short, so 8 are ordered.
-                intQty = ((intMinimum - intAvailable + intMultiple - 1) \ intMultiple) * intMultiple
+            intQty = OrderQuantity(intAvailable, reader("minimum_quantity"), reader("product_multiple"))
+            If intQty > 0 Then
                 lstLines.Add(New Object() {reader("line_code"), reader("part_number"), reader("description"), reader("unit_cost"), reader("core_charge"), intQty})
             End If
         Loop

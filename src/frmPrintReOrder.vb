@@ -32,7 +32,6 @@ Public Class frmPrintReOrder
         Dim iAvailable As Integer
         Dim iOnOrder As Integer
         Dim iMinimum As Integer
-        Dim iMult As Integer
         Dim iSuggested As Integer
 
         gridLineCodes.EndEdit()
@@ -75,12 +74,8 @@ Public Class frmPrintReOrder
                 iAvailable = reader("qty_on_hand") - reader("qty_on_hold")
                 iOnOrder = reader("qty_on_order")
                 iMinimum = reader("minimum_quantity")
-                If iAvailable + iOnOrder < iMinimum Then
-                    iMult = reader("product_multiple")
-                    If iMult < 1 Then
-                        iMult = 1
-                    End If
-                    iSuggested = ((iMinimum - iAvailable - iOnOrder + iMult - 1) \ iMult) * iMult
+                iSuggested = OrderQuantity(iAvailable + iOnOrder, iMinimum, reader("product_multiple"))
+                If iSuggested > 0 Then
 
                     sSQL = "INSERT INTO re_order_report (line_code, part_number, description, on_hand,"
                     sSQL = sSQL & " on_hold, available, on_order, minimum, suggested_order)"

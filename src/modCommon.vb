@@ -19,7 +19,7 @@ Module modCommon
     Public readerUpdate As OleDbDataReader
     Public readerHistory As OleDbDataReader
     Public sSQL As String
-    Public IsDemo As Boolean
+    Public IsDemo As Boolean = True
     Public IsLAN As Boolean 'Used if version 1, which allows multiple users
     Public strConn As String
     Public strPartsConn As String

@@ -218,4 +218,21 @@ Module modSales
 
     End Sub
 
+    ''' <summary>
+    ''' What to order of a part whose available quantity is short of its minimum: the shortfall
+    ''' rounded up to the product multiple (below 1, single units), or 0 when it isn't short. E.g.
+    ''' minimum 10, available 3, multiple 4: 7 are short, so 8 are ordered.
+    ''' </summary>
+    Public Function OrderQuantity(ByVal Available As Integer, ByVal Minimum As Integer, ByVal Multiple As Integer) As Integer
+
+        If Available >= Minimum Then
+            Return 0
+        End If
+        If Multiple < 1 Then
+            Multiple = 1
+        End If
+        Return ((Minimum - Available + Multiple - 1) \ Multiple) * Multiple
+
+    End Function
+
 End Module

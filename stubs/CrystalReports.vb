@@ -6,12 +6,6 @@
 ' PrintToPrinter is its stand-in: it opens one viewer window a copy, each showing the report as it
 ' is at that moment.
 
-Namespace Global.CrystalDecisions.Shared
-End Namespace
-
-Namespace Global.CrystalDecisions.ReportSource
-End Namespace
-
 Namespace Global.CrystalDecisions.CrystalReports.Engine
 
     Public Class ReportDocument

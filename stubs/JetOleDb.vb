@@ -5,8 +5,8 @@
 '   #date# literals -> 'yyyy-MM-dd HH:mm:ss'; a quoted literal that is a whole date (the culture's
 '   short date or general form, or ISO) -> 'yyyy-MM-dd HH:mm:ss'; ? and @name markers -> ?, bound by
 '   position in the order the parameters were added, as Jet does.
-' Date parameter values are bound as the same ISO text; Boolean as 1/0. Values are read back as the
-' column's declared type (see JetSql.DeclaredType), expression columns as SQLite stored them.
+' Date parameter values are bound as the same ISO text. Values are read back as the column's
+' declared type (see JetSql.DeclaredType), expression columns as SQLite stored them.
 ' Readers are read to the end at once, so no SQLite lock outlives ExecuteReader.
 Option Strict On
 
@@ -466,19 +466,11 @@ Namespace Global.System.Data.OleDb
             Me.Value = value
         End Sub
 
-        Public Sub New(ByVal name As String, ByVal dataType As OleDbType)
-            ParameterName = name
-            OleDbType = dataType
-        End Sub
-
-        Public Sub New(ByVal name As String, ByVal dataType As OleDbType, ByVal size As Integer, ByVal sourceColumn As String)
-            Me.New(name, dataType)
-            Me.Size = size
-            Me.SourceColumn = sourceColumn
-        End Sub
-
         Public Sub New(ByVal parameterName As String, ByVal dbType As OleDbType, ByVal size As Integer, ByVal direction As ParameterDirection, ByVal isNullable As Boolean, ByVal precision As Byte, ByVal scale As Byte, ByVal srcColumn As String, ByVal srcVersion As DataRowVersion, ByVal value As Object)
-            Me.New(parameterName, dbType, size, srcColumn)
+            Me.ParameterName = parameterName
+            OleDbType = dbType
+            Me.Size = size
+            SourceColumn = srcColumn
             Me.Direction = direction
             Me.IsNullable = isNullable
             Me.Precision = precision
@@ -499,41 +491,10 @@ Namespace Global.System.Data.OleDb
         Public Overrides Property SourceVersion As DataRowVersion = DataRowVersion.Current
         Public Overrides Property SourceColumnNullMapping As Boolean
 
-        Public Overrides Property DbType As DbType
-            Get
-                Select Case OleDbType
-                    Case OleDbType.Integer : Return DbType.Int32
-                    Case OleDbType.SmallInt : Return DbType.Int16
-                    Case OleDbType.UnsignedTinyInt : Return DbType.Byte
-                    Case OleDbType.BigInt : Return DbType.Int64
-                    Case OleDbType.Double : Return DbType.Double
-                    Case OleDbType.Single : Return DbType.Single
-                    Case OleDbType.Currency : Return DbType.Currency
-                    Case OleDbType.Decimal, OleDbType.Numeric : Return DbType.Decimal
-                    Case OleDbType.Boolean : Return DbType.Boolean
-                    Case OleDbType.Date, OleDbType.DBDate, OleDbType.DBTimeStamp : Return DbType.DateTime
-                    Case Else : Return DbType.String
-                End Select
-            End Get
-            Set(ByVal value As DbType)
-                Select Case value
-                    Case DbType.Int32 : OleDbType = OleDbType.Integer
-                    Case DbType.Int16 : OleDbType = OleDbType.SmallInt
-                    Case DbType.Byte : OleDbType = OleDbType.UnsignedTinyInt
-                    Case DbType.Int64 : OleDbType = OleDbType.BigInt
-                    Case DbType.Double : OleDbType = OleDbType.Double
-                    Case DbType.Single : OleDbType = OleDbType.Single
-                    Case DbType.Currency : OleDbType = OleDbType.Currency
-                    Case DbType.Decimal : OleDbType = OleDbType.Decimal
-                    Case DbType.Boolean : OleDbType = OleDbType.Boolean
-                    Case DbType.Date, DbType.DateTime : OleDbType = OleDbType.Date
-                    Case Else : OleDbType = OleDbType.VarWChar
-                End Select
-            End Set
-        End Property
+        Public Overrides Property DbType As DbType = DbType.String
 
         Public Overrides Sub ResetDbType()
-            OleDbType = OleDbType.VarWChar
+            DbType = DbType.String
         End Sub
     End Class
 
@@ -551,30 +512,9 @@ Namespace Global.System.Data.OleDb
             End Set
         End Property
 
-        Default Public Shadows Property Item(ByVal parameterName As String) As OleDbParameter
-            Get
-                Return mItems(RequireIndex(parameterName))
-            End Get
-            Set(ByVal value As OleDbParameter)
-                mItems(RequireIndex(parameterName)) = value
-            End Set
-        End Property
-
         Public Overloads Function Add(ByVal parameter As OleDbParameter) As OleDbParameter
             mItems.Add(parameter)
             Return parameter
-        End Function
-
-        Public Overloads Function Add(ByVal parameterName As String, ByVal oleDbType As OleDbType) As OleDbParameter
-            Return Add(New OleDbParameter(parameterName, oleDbType))
-        End Function
-
-        Public Overloads Function Add(ByVal parameterName As String, ByVal oleDbType As OleDbType, ByVal size As Integer) As OleDbParameter
-            Return Add(New OleDbParameter(parameterName, oleDbType, size, ""))
-        End Function
-
-        Public Overloads Function Add(ByVal parameterName As String, ByVal oleDbType As OleDbType, ByVal size As Integer, ByVal sourceColumn As String) As OleDbParameter
-            Return Add(New OleDbParameter(parameterName, oleDbType, size, sourceColumn))
         End Function
 
         Public Function AddWithValue(ByVal parameterName As String, ByVal value As Object) As OleDbParameter
@@ -712,11 +652,6 @@ Namespace Global.System.Data.OleDb
                         If j < 0 Then j = sql.Length
                         result.Append(IsoLiteral(Date.Parse(sql.Substring(i + 1, j - i - 1), CultureInfo.InvariantCulture)))
                         i = j + 1
-                    Case "["c
-                        j = sql.IndexOf("]"c, i)
-                        If j < 0 Then j = sql.Length - 1
-                        result.Append(sql, i, j - i + 1)
-                        i = j + 1
                     Case "?"c, "@"c
                         j = i + 1
                         If ch = "@"c Then
@@ -749,30 +684,22 @@ Namespace Global.System.Data.OleDb
             Return "'" & value.ToString(IsoFormat, CultureInfo.InvariantCulture) & "'"
         End Function
 
-        ' A parameter value as it is stored: dates as ISO text, Yes/No as 1/0, money as Double.
+        ' A parameter value as it is stored: dates as ISO text, money as Double.
         Public Shared Function ToStored(ByVal value As Object) As Object
             If value Is Nothing Then Return DBNull.Value
             If TypeOf value Is Date Then Return DirectCast(value, Date).ToString(IsoFormat, CultureInfo.InvariantCulture)
-            If TypeOf value Is Boolean Then Return If(DirectCast(value, Boolean), 1, 0)
             If TypeOf value Is Decimal Then Return Convert.ToDouble(value, CultureInfo.InvariantCulture)
             Return value
         End Function
 
         ' The .NET type for a declared column type of the schema; Nothing for an expression column.
         Public Shared Function DeclaredType(ByVal declared As String) As Type
-            Dim name As String = declared.ToUpperInvariant()
-            If name.IndexOf("("c) >= 0 Then name = name.Substring(0, name.IndexOf("("c))
-            Select Case name.Trim()
-                Case "INTEGER", "INT", "LONG", "COUNTER", "AUTOINCREMENT" : Return GetType(Integer)
-                Case "SMALLINT", "SHORT" : Return GetType(Short)
-                Case "BYTE", "TINYINT" : Return GetType(Byte)
-                Case "BIGINT" : Return GetType(Long)
-                Case "DOUBLE", "FLOAT", "REAL", "NUMBER" : Return GetType(Double)
-                Case "SINGLE" : Return GetType(Single)
-                Case "CURRENCY", "MONEY", "DECIMAL", "NUMERIC" : Return GetType(Decimal)
-                Case "BIT", "YESNO", "BOOLEAN", "LOGICAL" : Return GetType(Boolean)
-                Case "DATETIME", "DATE", "TIME", "TIMESTAMP" : Return GetType(Date)
-                Case "TEXT", "VARCHAR", "CHAR", "NVARCHAR", "NCHAR", "MEMO", "LONGTEXT", "STRING" : Return GetType(String)
+            Select Case declared.ToUpperInvariant()
+                Case "INTEGER" : Return GetType(Integer)
+                Case "DOUBLE" : Return GetType(Double)
+                Case "CURRENCY" : Return GetType(Decimal)
+                Case "DATETIME" : Return GetType(Date)
+                Case "TEXT" : Return GetType(String)
                 Case Else : Return Nothing
             End Select
         End Function

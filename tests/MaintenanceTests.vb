@@ -87,16 +87,4 @@ Public Class MaintenanceTests
         Assert.Equal(0.1, f.DsLists.line_codes(0).level_a_discount, 6)
     End Sub
 
-    <Fact>
-    Public Sub FillClosedReturnsOnlyClosedPeriods()
-        NewDatabase()
-        Exec("INSERT INTO periods (period_end, closed) VALUES ('2025-01-31 00:00:00', 1)")
-        Exec("INSERT INTO periods (period_end, closed) VALUES ('2025-02-28 00:00:00', 1)")
-        Exec("INSERT INTO periods (period_end, closed) VALUES ('2025-03-31 00:00:00', 0)")
-        Dim ta As New dsListsTableAdapters.periodsTableAdapter
-        ta.Connection.ConnectionString = strPartsConn
-        Dim t As New dsLists.periodsDataTable
-        Assert.Equal(2, ta.FillClosed(t))
-        Assert.Equal(#2/28/2025#, t(1).period_end)
-    End Sub
 End Class

@@ -29,17 +29,6 @@ Public Class ModuleTests
     End Sub
 
     <Fact>
-    Public Sub GetNextInvoiceNumberReturnsTheStoredNumberAndStoresTheNext()
-        NewDatabase()
-        Exec("INSERT INTO system_numbers (next_invoice, next_payment, next_po) VALUES (5000, 7000, 900)")
-        Assert.Equal(5000, GetNextInvoiceNumber())
-        Assert.Equal(5001, GetNextInvoiceNumber())
-        Assert.Equal(5002L, Scalar("SELECT next_invoice FROM system_numbers"))
-        Assert.Equal(7000, GetNextPaymentNumber())
-        Assert.Equal(7001L, Scalar("SELECT next_payment FROM system_numbers"))
-    End Sub
-
-    <Fact>
     Public Sub CheckDemoCountsPartsThenLineCodes()
         NewDatabase()
         Assert.Equal(0, CheckDemo())

@@ -2,7 +2,7 @@
 ''' Purchasing: create, edit and generate purchase orders, receive them, the re-order report and
 ''' the core and defective returns.
 ''' </summary>
-Public Class Issue10PurchasingTests
+Public Class PurchasingTests
 
     ' A part of the vendor with its quantities (description Alternator, cost 20, core 7.5).
     Private Sub AddPart(ByVal part As String, ByVal vendor As Integer, ByVal minimum As Integer, ByVal multiple As Integer,

@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Cash and month end: Close Cash Drawer, Create Deposits, the deposit report and Close Period.
 ''' </summary>
-Public Class Issue12CashTests
+Public Class CashTests
 
     Private Function MonthEnd(ByVal d As Date) As String
         Return New Date(d.Year, d.Month, Date.DaysInMonth(d.Year, d.Month)).ToString("yyyy-MM-dd 00:00:00")

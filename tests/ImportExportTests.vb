@@ -4,7 +4,7 @@ Imports System.IO
 ''' File > Import/Export (frmExport, frmImport, frmImportErrors) and the User Manager that
 ''' Preferences > System Preferences opens.
 ''' </summary>
-Public Class Issue13ImportExportTests
+Public Class ImportExportTests
 
     Private Const Parts As String = "SELECT group_concat(i.line_code || '|' || i.part_number || '|' || i.description || '|' || i.unit_cost || '|' || i.core_charge || '|' || i.retail_price || '|' || q.qty_on_hand || '|' || i.minimum_quantity || '|' || i.absolute_minimum, ';') FROM inventory i JOIN qtys q ON q.line_code = i.line_code AND q.part_number = i.part_number"
 
@@ -83,7 +83,6 @@ Public Class Issue13ImportExportTests
         Assert.True(BRALENO.My.MyProject.Forms.frmDemo.Visible)
         BRALENO.My.MyProject.Forms.frmDemo.Close()
         BRALENO.My.MyProject.Forms.frmImportErrors.Close()
-        IsDemo = False
     End Sub
 
     <Fact>

@@ -2,7 +2,7 @@
 ''' Customer jobs: Maintain Customers, Receive Account Payment, Customer Adjustment, Reprint
 ''' Invoices and Print Account Statements.
 ''' </summary>
-Public Class Issue9CustomerTests
+Public Class CustomerTests
 
     <Fact>
     Public Sub CustomerAddedEditedAndDeleted()

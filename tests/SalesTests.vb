@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Sales and Returns (frmSales) and the part search list (frmSearchList).
 ''' </summary>
-Public Class Issue7SalesTests
+Public Class SalesTests
 
     ' Customer 7, line code AB with parts P1 ($10.00) and P2 ($20.00), 10 of each on hand, an open
     ' period for this month, invoice numbers from 5001, taxes 5% and 7% on the sub-total.

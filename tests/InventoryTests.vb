@@ -2,7 +2,7 @@
 ''' Inventory jobs: Maintain Inventory, Change Product Code, Inventory Adjustment, Set Retail Price
 ''' by Line Code, the Adjust Minimums report and Stock Lookup.
 ''' </summary>
-Public Class Issue8InventoryTests
+Public Class InventoryTests
 
     Private Shared Sub AddPart(ByVal line As String, ByVal part As String, ByVal cost As Double, ByVal onHand As Integer)
         Exec("INSERT INTO inventory (line_code, part_number, description, unit_cost, retail_price) VALUES (?, ?, 'Filter', ?, 20)", line, part, cost)
@@ -77,7 +77,6 @@ Public Class Issue8InventoryTests
             Assert.True(BRALENO.My.MyProject.Forms.frmDemo.Visible)
             Assert.False(f.txtPartNumber.Enabled)
         Finally
-            IsDemo = False
             BRALENO.My.MyProject.Forms.frmDemo.Close()
             f.Close()
         End Try
@@ -194,9 +193,9 @@ Public Class Issue8InventoryTests
         Assert.Equal("AB|P1|Belt|4|2|1|8", Scalar("SELECT line_code || '|' || part_number || '|' || description || '|' || multiple || '|' || absolute_minimum || '|' || exisitng_minimum || '|' || new_minimum FROM minimum_adjust_report"))
         Dim report = BRALENO.My.MyProject.Forms.frmPrintAutoAdjust
         Assert.True(report.Visible)
-        Dim grid = report.crvAutoAdjust.Controls.OfType(Of DataGridView)().Single()
-        Assert.Equal(1, grid.Rows.Count)
-        Assert.Equal("P1", grid.Rows(0).Cells("part_number").Value)
+        Dim rows As DataTable = report.crAutoAdjust.Data.Tables("minimum_adjust_report")
+        Assert.Equal(1, rows.Rows.Count)
+        Assert.Equal("P1", rows.Rows(0)("part_number"))
         report.Close()
     End Sub
 

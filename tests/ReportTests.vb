@@ -1,17 +1,18 @@
+Imports CrystalDecisions.CrystalReports.Engine
 Imports CrystalDecisions.Windows.Forms
 
 ''' <summary>
-''' The report screens of the Reports menu, read through the report viewer: the rows of each table
-''' it shows and its heading with the formula fields.
+''' The report screens of the Reports menu, read through the report each viewer shows: the rows of
+''' its tables and its formula fields.
 ''' </summary>
-Public Class Issue11ReportTests
+Public Class ReportTests
 
     Private Function Rows(ByVal viewer As CrystalReportViewer, ByVal table As String) As DataTable
-        Return viewer.Controls.OfType(Of DataGridView)().Select(Function(g) DirectCast(g.DataSource, DataTable)).Single(Function(t) t.TableName = table)
+        Return DirectCast(viewer.ReportSource, ReportDocument).Data.Tables(table)
     End Function
 
-    Private Function Heading(ByVal viewer As CrystalReportViewer) As String
-        Return String.Join(vbLf, viewer.Controls.OfType(Of Label)().Select(Function(l) l.Text))
+    Private Function Formula(ByVal viewer As CrystalReportViewer, ByVal name As String) As String
+        Return DirectCast(viewer.ReportSource, ReportDocument).DataDefinition.FormulaFields(name).Text
     End Function
 
     Private Function Column(ByVal t As DataTable, ByVal name As String) As String
@@ -37,7 +38,7 @@ Public Class Issue11ReportTests
         Assert.Equal("100", Column(t, "part_number"))
         Assert.Equal(12.5, CDbl(t.Rows(0)("core_charge")))
         Assert.Equal(2, CInt(t.Rows(0)("quantity")))
-        Assert.Contains("CompanyName = 'Bob''s Parts'", Heading(f.crvCoreReturn))
+        Assert.Equal("'Bob''s Parts'", Formula(f.crvCoreReturn, "CompanyName"))
         f.Close()
 
         Dim d As New frmDefectivePartReport
@@ -67,7 +68,7 @@ Public Class Issue11ReportTests
 
         Dim r = BRALENO.My.MyProject.Forms.frmSalesbyLine
         Assert.Equal("1|2", Column(Rows(r.crvSalesbyLine, "sales_analysis"), "invoice_number"))
-        Assert.Contains("DateRange = '" & #3/1/2026# & " to " & #3/31/2026# & "'", Heading(r.crvSalesbyLine))
+        Assert.Equal("'" & #3/1/2026# & " to " & #3/31/2026# & "'", Formula(r.crvSalesbyLine, "DateRange"))
         r.Close()
     End Sub
 
@@ -87,7 +88,7 @@ Public Class Issue11ReportTests
         Assert.Equal("Acme", t.Rows(0)("vendor_name"))
         Assert.Equal(7, CInt(t.Rows(0)("qty_on_hand")))
         Assert.Equal(9.99, CDbl(t.Rows(0)("retail_price")), 6)
-        Assert.Contains("CompanyName = ", Heading(f.crvInventoryMaster))
+        Assert.Equal("'" & BlessSQL(CompName) & "'", Formula(f.crvInventoryMaster, "CompanyName"))
         f.Close()
 
         Dim m As New frmMinimumReport
@@ -119,7 +120,7 @@ Public Class Issue11ReportTests
         f.btnPrint.PerformClick() : Application.DoEvents()
         Dim r = BRALENO.My.MyProject.Forms.frmSalesbyCustomer
         Assert.Equal("1|2", Column(Rows(r.crvSales, "sales_analysis"), "invoice_number"))
-        Assert.Contains("DateRange = '" & #3/1/2026# & " to " & #3/31/2026# & "'", Heading(r.crvSales))
+        Assert.Equal("'" & #3/1/2026# & " to " & #3/31/2026# & "'", Formula(r.crvSales, "DateRange"))
         r.Close()
     End Sub
 
@@ -180,7 +181,7 @@ Public Class Issue11ReportTests
         f.btnPrint.PerformClick() : Application.DoEvents()
         Dim r = BRALENO.My.MyProject.Forms.frmReportViewbyDate
         Assert.Equal("1|2", Column(Rows(r.crvLostSales, "lost_sales"), "part_number"))
-        Assert.Contains("DateRange = '" & Format(#1/31/2026#, "MMM - yyyy") & " to " & Format(#2/28/2026#, "MMM - yyyy") & "'", Heading(r.crvLostSales))
+        Assert.Equal("'" & Format(#1/31/2026#, "MMM - yyyy") & " to " & Format(#2/28/2026#, "MMM - yyyy") & "'", Formula(r.crvLostSales, "DateRange"))
         r.Close()
     End Sub
 End Class

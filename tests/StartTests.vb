@@ -1,7 +1,7 @@
 Imports Microsoft.Win32
 Imports BRALENO.My
 
-Public Class Issue6StartTests
+Public Class StartTests
 
     <Fact>
     Public Sub StandAloneWizardWritesTheCompanyTheSeedsTheNumbersAndTheRegistryKey()
@@ -54,27 +54,20 @@ Public Class Issue6StartTests
         IsDemo = True
         Dim f As New frmRegistration
         f.Show() : Application.DoEvents()
+        ' No key is valid without a company name.
+        CompName = ""
+        f.txtLicenseKey.Text = "123-456-789-123-456-789"
+        f.btnActivate.PerformClick() : Application.DoEvents()
+        CompName = "Ace Auto Parts"
         For Each key In {"0900-0900-0900-0900-0900-0900", "12-34", "abc"}
             f.txtLicenseKey.Text = key
             f.btnActivate.PerformClick() : Application.DoEvents()
         Next
-        Assert.Equal(3, Messages.Count)
+        Assert.Equal(4, Messages.Count)
         Assert.All(Messages, Sub(m) Assert.StartsWith("The licence key is not valid", m))
         Assert.True(IsDemo)
         Assert.Null(Registry.LocalMachine.OpenSubKey("Software\BRALENO").GetValue("licensekey"))
         f.Close()
-    End Sub
-
-    <Fact>
-    Public Sub NetworkSettingStoresTheChosenDatabaseForEveryConnection()
-        NewDatabase()
-        Dim f As New frmNetSetting
-        f.Show() : Application.DoEvents()
-        f.txtDataLocation.Text = DbFile
-        f.btnNext.PerformClick() : Application.DoEvents()
-        Assert.Equal(DbFile, Registry.LocalMachine.OpenSubKey("Software\BRALENO").GetValue("datalocation"))
-        Assert.Equal("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & DbFile, connHistory.ConnectionString)
-        Assert.Equal(strConn, strPartsConn)
     End Sub
 
     <Fact>
@@ -96,6 +89,8 @@ Public Class Issue6StartTests
         answer.Stop()
         Assert.Equal("Unable to Connect to Database!" & vbCrLf, Messages(0))
         Assert.Equal(DbFile, key.GetValue("datalocation"))
+        Assert.Equal("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & DbFile, connHistory.ConnectionString)
+        Assert.Equal(strConn, strPartsConn)
         Assert.Equal(1L, Scalar("SELECT count(*) FROM periods"))
     End Sub
 
