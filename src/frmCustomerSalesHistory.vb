@@ -4,6 +4,9 @@ Public Class frmCustomerSalesHistory
 
     ' Name of the Customer
     Public CustomerName As String
+    ' The range of sale dates, whole days From through To
+    Public FromDate As Date
+    Public ToDate As Date
 
     Private Sub frmCustomerSalesHistory_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim oleConnect As OleDbConnection
@@ -14,7 +17,7 @@ Public Class frmCustomerSalesHistory
         connPart.Open()
 
         'Get the sales history for the customer
-        sSQL = "SELECT * FROM sales_analysis where customer_name = ? ORDER BY line_code, part_number"
+        sSQL = "SELECT * FROM sales_analysis where customer_name = ? AND sale_date >= ? AND sale_date < ? ORDER BY line_code, part_number"
 
         'Create an ADO.net connection for reading the report data
         oleConnect = New OleDbConnection
@@ -26,6 +29,8 @@ Public Class frmCustomerSalesHistory
         ' OleDb binds the ? placeholder by position, not by name; a name that was never set is
         ' sent as an empty string rather than Nothing.
         oleCommand.SelectCommand.Parameters.AddWithValue("@customer_name", If(CustomerName, ""))
+        oleCommand.SelectCommand.Parameters.AddWithValue("@from_date", FromDate.Date)
+        oleCommand.SelectCommand.Parameters.AddWithValue("@to_date", ToDate.Date.AddDays(1))
         dsOrders.EnforceConstraints = False
         ' Rows from sales_analysis are stored under the dataset table name customer_sales_history,
         ' not under their source table name.

@@ -37,9 +37,13 @@ Public Class frmDateSelect
         Select Case ReportType
             Case "CustomerSalesHistory"
                 frmCustomerSalesHistory.CustomerName = cmbCustomer.Text
+                frmCustomerSalesHistory.FromDate = dtFrom.Value
+                frmCustomerSalesHistory.ToDate = dtTo.Value
                 frmCustomerSalesHistory.Show()
             Case "VendorPurchaseHistory"
                 frmVendorHistory.VendorName = cmbVendor.Text
+                frmVendorHistory.FromDate = dtFrom.Value
+                frmVendorHistory.ToDate = dtTo.Value
                 frmVendorHistory.Show()
         End Select
 

@@ -1,9 +1,12 @@
 Imports System.Data.OleDb
 ''' <summary>
-''' Shows purchase orders for VendorName, which must be set before Show.
+''' Shows purchase orders for VendorName ordered from FromDate through ToDate (whole days), which
+''' must be set before Show.
 ''' </summary>
 Public Class frmVendorHistory
     Public VendorName As String
+    Public FromDate As Date
+    Public ToDate As Date
 
     Private Sub frmVendorHistory_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim daOrderList As OleDbDataAdapter
@@ -12,7 +15,7 @@ Public Class frmVendorHistory
 
         connPart.Open()
 
-        sSQL = "SELECT * FROM purchase_orders where vendor = ? ORDER BY line_code, part_number"
+        sSQL = "SELECT * FROM purchase_orders where vendor = ? AND order_date >= ? AND order_date < ? ORDER BY line_code, part_number"
 
         conn = New OleDbConnection()
         conn.ConnectionString = strConn
@@ -21,6 +24,8 @@ Public Class frmVendorHistory
         ' OLE DB binds parameters by position, not by the "?" name. A Nothing VendorName is sent
         ' as an empty string.
         daOrderList.SelectCommand.Parameters.AddWithValue("?", If(VendorName, ""))
+        daOrderList.SelectCommand.Parameters.AddWithValue("?", FromDate.Date)
+        daOrderList.SelectCommand.Parameters.AddWithValue("?", ToDate.Date.AddDays(1))
         dsOrderList.EnforceConstraints = False
         daOrderList.Fill(dsOrderList, "vendor_purchase_history")
 

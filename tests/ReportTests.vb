@@ -143,29 +143,40 @@ Public Class ReportTests
         f.Close()
     End Sub
 
+    ' frmDateSelect as the Reports menu opens it, with the range 1 Jan 2027 through 31 Jan 2027.
+    Private Function DateSelect(ByVal reportType As String) As frmDateSelect
+        Dim f As New frmDateSelect With {.ReportType = reportType}
+        f.Show() : Application.DoEvents()
+        f.dtFrom.Value = #1/1/2027#
+        f.dtTo.Value = #1/31/2027#
+        Return f
+    End Function
+
     <Fact>
-    Public Sub CustomerAndVendorHistoryShowTheChosenOnesRows()
+    Public Sub CustomerSalesHistoryShowsTheCustomersSalesInTheRange()
         NewDatabase()
         Exec("INSERT INTO customers (customer_id, name) VALUES (1, 'Ann'), (2, 'Ben')")
-        Exec("INSERT INTO vendors (name) VALUES ('Acme'), ('Bolt')")
-        Invoice(1, "Ann", "2026-03-02 00:00:00", "AB")
-        Invoice(2, "Ben", "2026-03-03 00:00:00", "AB")
-        Exec("INSERT INTO purchase_orders (po_number, vendor, part_number) VALUES (11, 'Acme', 'X'), (12, 'Bolt', 'Y')")
-
-        Dim f As New frmDateSelect With {.ReportType = "CustomerSalesHistory"}
-        f.Show() : Application.DoEvents()
+        Invoice(1, "Ben", "2026-12-20 00:00:00", "AB")
+        Invoice(2, "Ben", "2027-01-31 15:00:00", "AB")
+        Invoice(3, "Ann", "2027-01-10 00:00:00", "AB")
+        Dim f = DateSelect("CustomerSalesHistory")
         f.cmbCustomer.Text = "Ben"
         f.btnPrint.PerformClick() : Application.DoEvents()
         Dim c = BRALENO.My.MyProject.Forms.frmCustomerSalesHistory
         Assert.Equal("2", Column(Rows(c.crvSaleHistory, "customer_sales_history"), "invoice_number"))
         c.Close()
+    End Sub
 
-        f = New frmDateSelect With {.ReportType = "VendorPurchaseHistory"}
-        f.Show() : Application.DoEvents()
+    <Fact>
+    Public Sub VendorPurchaseHistoryShowsTheVendorsOrdersInTheRange()
+        NewDatabase()
+        Exec("INSERT INTO vendors (name) VALUES ('Acme'), ('Bolt')")
+        Exec("INSERT INTO purchase_orders (po_number, vendor, part_number, order_date) VALUES (11, 'Acme', 'X', '2026-12-20 00:00:00'), (12, 'Acme', 'X', '2027-01-05 00:00:00'), (13, 'Bolt', 'Y', '2027-01-06 00:00:00')")
+        Dim f = DateSelect("VendorPurchaseHistory")
         f.cmbVendor.Text = "Acme"
         f.btnPrint.PerformClick() : Application.DoEvents()
         Dim v = BRALENO.My.MyProject.Forms.frmVendorHistory
-        Assert.Equal("11", Column(Rows(v.crvVendorHistory, "vendor_purchase_history"), "po_number"))
+        Assert.Equal("12", Column(Rows(v.crvVendorHistory, "vendor_purchase_history"), "po_number"))
         v.Close()
     End Sub
 
