@@ -483,7 +483,8 @@ Partial Public Class frmSales
         cmd.Parameters.Clear()
         connPart.Close()
 
-        PrintInvoice(intInvoice)
+        FillInvoice(crInvoice, intInvoice)
+        crInvoice.PrintToPrinter(numPrint.Value, False, 0, 0)
         ClearOrder()
     End Sub
 
@@ -618,11 +619,6 @@ Partial Public Class frmSales
         Me.SalespeopleTableAdapter.Fill(Me.DsLists.salespeople)
         Return GetSalespersonID()
     End Function
-
-    Private Sub PrintInvoice(ByVal intInvoice As Integer)
-        FillInvoice(crInvoice, intInvoice)
-        crInvoice.PrintToPrinter(numPrint.Value, False, 0, 0)
-    End Sub
 
     Private Sub ClearOrder()
         gridOrder.Rows.Clear()
