@@ -7,7 +7,8 @@
 '   position in the order the parameters were added, as Jet does.
 ' Date parameter values are bound as the same ISO text. Values are read back as the column's
 ' declared type (see JetSql.DeclaredType), expression columns as SQLite stored them.
-' Readers are read to the end at once, so no SQLite lock outlives ExecuteReader.
+' Readers are read to the end at once, so no SQLite lock outlives ExecuteReader. A transaction is
+' SQLite's; while it runs, every command on its connection must name it.
 Option Strict On
 
 Imports System.Data.Common
@@ -84,6 +85,7 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Public Overrides Sub Close()
+            Transaction = Nothing
             mSqlite.Close()
         End Sub
 
@@ -91,8 +93,13 @@ Namespace Global.System.Data.OleDb
             Throw New NotSupportedException()
         End Sub
 
+        ' The transaction that every command on this connection must name until it ends, as the
+        ' OLE DB provider requires.
+        Friend Property Transaction As OleDbTransaction
+
         Protected Overrides Function BeginDbTransaction(ByVal isolationLevel As IsolationLevel) As DbTransaction
-            Throw New NotSupportedException()
+            Transaction = New OleDbTransaction(Me)
+            Return Transaction
         End Function
 
         Protected Overrides Function CreateDbCommand() As DbCommand
@@ -176,6 +183,9 @@ Namespace Global.System.Data.OleDb
         ' The Jet SQL rewritten for SQLite, with one value for each marker, taken by position.
         Private Function BuildCommand() As SqliteCommand
             If Connection Is Nothing Then Throw New InvalidOperationException("The Connection property has not been initialized.")
+            If Connection.Transaction IsNot Nothing AndAlso Transaction IsNot Connection.Transaction Then
+                Throw New InvalidOperationException("The command must have the transaction that its connection is in.")
+            End If
             Dim markers As Integer
             Dim command As New SqliteCommand(JetSql.Rewrite(If(CommandText, ""), markers), Connection.Sqlite)
             command.CommandTimeout = CommandTimeout
@@ -184,6 +194,41 @@ Namespace Global.System.Data.OleDb
             Next
             Return command
         End Function
+    End Class
+
+    ' A transaction of the SQLite connection, which the connection's commands run in.
+    Public NotInheritable Class OleDbTransaction
+        Inherits DbTransaction
+
+        Private ReadOnly mConnection As OleDbConnection
+        Private ReadOnly mSqlite As SqliteTransaction
+
+        Friend Sub New(ByVal connection As OleDbConnection)
+            mConnection = connection
+            mSqlite = connection.Sqlite.BeginTransaction()
+        End Sub
+
+        Protected Overrides ReadOnly Property DbConnection As DbConnection
+            Get
+                Return mConnection
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property IsolationLevel As IsolationLevel
+            Get
+                Return IsolationLevel.ReadCommitted
+            End Get
+        End Property
+
+        Public Overrides Sub Commit()
+            mSqlite.Commit()
+            mConnection.Transaction = Nothing
+        End Sub
+
+        Public Overrides Sub Rollback()
+            mSqlite.Rollback()
+            mConnection.Transaction = Nothing
+        End Sub
     End Class
 
     Public NotInheritable Class OleDbDataReader
