@@ -60,65 +60,75 @@ Public Class frmCoreReturn
         Dim sDesc As String
 
         connPart.Open()
-        ' The return list holds only the return being built now, so earlier rows are cleared
-        ' first.
-        sSQL = "DELETE FROM product_returns"
-        With cmd
-            .CommandText = sSQL
-            .CommandType = CommandType.Text
-            .Connection = connPart
-        End With
-        cmd.ExecuteNonQuery()
-        gridReturn.Update()
+        Dim trans As IDbTransaction = connPart.BeginTransaction()
+        Try
+            ' The return list holds only the return being built now, so earlier rows are cleared
+            ' first.
+            sSQL = "DELETE FROM product_returns"
+            With cmd
+                .CommandText = sSQL
+                .CommandType = CommandType.Text
+                .Connection = connPart
+                .Transaction = trans
+            End With
+            cmd.ExecuteNonQuery()
+            gridReturn.Update()
 
-        For iRow = 0 To gridReturn.Rows.Count - 1
-            ' Blank cells are skipped. Text that is not a number throws when converted below.
-            If gridReturn.Rows(iRow).Cells(6).Value <> "" Then
-                iTotReturns = gridReturn.Rows(iRow).Cells(5).Value
-                iReturnQty = gridReturn.Rows(iRow).Cells(6).Value
-                'insert return record
-                If iReturnQty > 0 Then
-                    dCost = gridReturn.Rows(iRow).Cells(1).Value
-                    ' For example, a charge of 7.333 times 3 gives 21.999, which is stored as 22.
-                    dExt = Math.Round(dCost * iReturnQty, 2)
-                    sSQL = "INSERT INTO product_returns (line_code, part_number, description, quantity, cost, extended) VALUES ("
-                    sSQL = sSQL & "'" & BlessSQL(gridReturn.Rows(iRow).Cells(2).Value) & "', "
-                    sSQL = sSQL & "'" & BlessSQL(gridReturn.Rows(iRow).Cells(3).Value) & "', "
-                    sDesc = gridReturn.Rows(iRow).Cells(4).Value
-                    sDesc = Trim(sDesc)
-                    ' Drops the last 14 characters of the trimmed description. A description
-                    ' shorter than 14 characters makes Substring throw and stops the loop partway.
-                    sDesc = sDesc.Substring(0, sDesc.Length - 14)
-                    sSQL = sSQL & "'" & BlessSQL(sDesc) & "', "
-                    sSQL = sSQL & CStr(iReturnQty) & ", "
-                    sSQL = sSQL & CStr(dCost) & ", "
-                    sSQL = sSQL & CStr(dExt) & ")"
-                    With cmd
-                        .CommandText = sSQL
-                        .CommandType = CommandType.Text
-                        .Connection = connPart
-                    End With
-                    cmd.ExecuteNonQuery()
-                    'update or delete core inventory
-                    If iTotReturns > iReturnQty Then
-                        sSQL = "UPDATE core_inventory SET quantity = quantity - " & CStr(iReturnQty)
-                        sSQL = sSQL & " WHERE line_code = '" & BlessSQL(gridReturn.Rows(iRow).Cells(2).Value) & "'"
-                        sSQL = sSQL & " AND part_number = '" & BlessSQL(gridReturn.Rows(iRow).Cells(3).Value) & "'"
-                    Else
-                        sSQL = "DELETE FROM core_inventory"
-                        sSQL = sSQL & " WHERE line_code = '" & BlessSQL(gridReturn.Rows(iRow).Cells(2).Value) & "'"
-                        sSQL = sSQL & " AND part_number = '" & BlessSQL(gridReturn.Rows(iRow).Cells(3).Value) & "'"
+            For iRow = 0 To gridReturn.Rows.Count - 1
+                ' Blank cells are skipped. Text that is not a number throws when converted below.
+                If Convert.ToString(gridReturn.Rows(iRow).Cells(6).Value) <> "" Then
+                    iTotReturns = gridReturn.Rows(iRow).Cells(5).Value
+                    iReturnQty = gridReturn.Rows(iRow).Cells(6).Value
+                    'insert return record
+                    If iReturnQty > 0 Then
+                        dCost = gridReturn.Rows(iRow).Cells(1).Value
+                        ' For example, a charge of 7.333 times 3 gives 21.999, which is stored as 22.
+                        dExt = Math.Round(dCost * iReturnQty, 2)
+                        sSQL = "INSERT INTO product_returns (line_code, part_number, description, quantity, cost, extended) VALUES ("
+                        sSQL = sSQL & "'" & BlessSQL(gridReturn.Rows(iRow).Cells(2).Value) & "', "
+                        sSQL = sSQL & "'" & BlessSQL(gridReturn.Rows(iRow).Cells(3).Value) & "', "
+                        sDesc = gridReturn.Rows(iRow).Cells(4).Value
+                        sDesc = Trim(sDesc)
+                        ' Drops the 14-character " - Core Return" mark that the sales screen adds. A
+                        ' shorter description makes Substring throw, and the whole return rolls back.
+                        sDesc = sDesc.Substring(0, sDesc.Length - 14)
+                        sSQL = sSQL & "'" & BlessSQL(sDesc) & "', "
+                        sSQL = sSQL & CStr(iReturnQty) & ", "
+                        sSQL = sSQL & CStr(dCost) & ", "
+                        sSQL = sSQL & CStr(dExt) & ")"
+                        With cmd
+                            .CommandText = sSQL
+                            .CommandType = CommandType.Text
+                            .Connection = connPart
+                        End With
+                        cmd.ExecuteNonQuery()
+                        'update or delete core inventory
+                        If iTotReturns > iReturnQty Then
+                            sSQL = "UPDATE core_inventory SET quantity = quantity - " & CStr(iReturnQty)
+                            sSQL = sSQL & " WHERE line_code = '" & BlessSQL(gridReturn.Rows(iRow).Cells(2).Value) & "'"
+                            sSQL = sSQL & " AND part_number = '" & BlessSQL(gridReturn.Rows(iRow).Cells(3).Value) & "'"
+                        Else
+                            sSQL = "DELETE FROM core_inventory"
+                            sSQL = sSQL & " WHERE line_code = '" & BlessSQL(gridReturn.Rows(iRow).Cells(2).Value) & "'"
+                            sSQL = sSQL & " AND part_number = '" & BlessSQL(gridReturn.Rows(iRow).Cells(3).Value) & "'"
+                        End If
+                        With cmd
+                            .CommandText = sSQL
+                            .CommandType = CommandType.Text
+                            .Connection = connPart
+                        End With
+                        cmd.ExecuteNonQuery()
                     End If
-                    With cmd
-                        .CommandText = sSQL
-                        .CommandType = CommandType.Text
-                        .Connection = connPart
-                    End With
-                    cmd.ExecuteNonQuery()
                 End If
-            End If
-        Next
-        connPart.Close()
+            Next
+            trans.Commit()
+        Catch
+            trans.Rollback()
+            Throw
+        Finally
+            cmd.Transaction = Nothing
+            connPart.Close()
+        End Try
 
         ' The vendor must be set before the summary is shown.
         frmCoreReturnSummary.iVendor = cmbVendor.SelectedValue
