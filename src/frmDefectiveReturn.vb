@@ -63,70 +63,80 @@ Public Class frmDefectiveReturn
 
 
         connPart.Open()
+        Dim trans As IDbTransaction = connPart.BeginTransaction()
+        Try
 
-        ' product_returns is emptied first, so it holds only the lines written by this run.
-        sSQL = "DELETE FROM product_returns"
+            ' product_returns is emptied first, so it holds only the lines written by this run.
+            sSQL = "DELETE FROM product_returns"
 
-        cmd.CommandText = sSQL
-        cmd.CommandType = CommandType.Text
-        cmd.Connection = connPart
+            cmd.CommandText = sSQL
+            cmd.CommandType = CommandType.Text
+            cmd.Connection = connPart
+            cmd.Transaction = trans
 
-        cmd.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
 
-        gridReturn.Update()
-        For Counter As Integer = 0 To gridReturn.Rows.Count - 1
-            ' Only rows with something in Returned are processed; an empty cell compares equal to
-            ' "" and is skipped. Any other value must convert to an Integer.
-            If gridReturn.Rows(Counter).Cells(6).Value <> "" Then
-                Dim iQty As Integer = gridReturn.Rows(Counter).Cells(5).Value
-                Dim iRet As Integer = gridReturn.Rows(Counter).Cells(6).Value
-                If iRet > 0 Then
-                    Dim dUnit As Double = gridReturn.Rows(Counter).Cells(1).Value
-                    ' Example: unit cost 4.99 with 3 returned gives an extended cost of 14.97.
-                    Dim dExt As Double = Math.Round((dUnit * iRet), 2)
+            gridReturn.Update()
+            For Counter As Integer = 0 To gridReturn.Rows.Count - 1
+                ' Only rows with something in Returned are processed; an empty cell compares equal to
+                ' "" and is skipped. Any other value must convert to an Integer.
+                If Convert.ToString(gridReturn.Rows(Counter).Cells(6).Value) <> "" Then
+                    Dim iQty As Integer = gridReturn.Rows(Counter).Cells(5).Value
+                    Dim iRet As Integer = gridReturn.Rows(Counter).Cells(6).Value
+                    If iRet > 0 Then
+                        Dim dUnit As Double = gridReturn.Rows(Counter).Cells(1).Value
+                        ' Example: unit cost 4.99 with 3 returned gives an extended cost of 14.97.
+                        Dim dExt As Double = Math.Round((dUnit * iRet), 2)
 
-                    sSQL = "INSERT INTO product_returns (line_code, part_number, description, quantity, cost, extended) VALUES ("
-                    sSQL = sSQL & "'" & BlessSQL(gridReturn.Rows(Counter).Cells(2).Value) & "', "
-                    sSQL = sSQL & "'" & BlessSQL(gridReturn.Rows(Counter).Cells(3).Value) & "', "
-                    Dim s As String = gridReturn.Rows(Counter).Cells(4).Value
-                    sSQL = sSQL & "'" & BlessSQL(s) & "', "
-                    sSQL = sSQL & iRet & ", "
-                    sSQL = sSQL & dUnit & ", "
-                    sSQL = sSQL & dExt & ")"
+                        sSQL = "INSERT INTO product_returns (line_code, part_number, description, quantity, cost, extended) VALUES ("
+                        sSQL = sSQL & "'" & BlessSQL(gridReturn.Rows(Counter).Cells(2).Value) & "', "
+                        sSQL = sSQL & "'" & BlessSQL(gridReturn.Rows(Counter).Cells(3).Value) & "', "
+                        Dim s As String = gridReturn.Rows(Counter).Cells(4).Value
+                        sSQL = sSQL & "'" & BlessSQL(s) & "', "
+                        sSQL = sSQL & iRet & ", "
+                        sSQL = sSQL & dUnit & ", "
+                        sSQL = sSQL & dExt & ")"
 
 
-                    cmd.CommandText = sSQL
-                    cmd.CommandType = CommandType.Text
-                    cmd.Connection = connPart
+                        cmd.CommandText = sSQL
+                        cmd.CommandType = CommandType.Text
+                        cmd.Connection = connPart
 
-                    cmd.ExecuteNonQuery()
+                        cmd.ExecuteNonQuery()
 
-                    ' Returning as many as or more than are held deletes the defective row instead
-                    ' of leaving zero or a negative count.
-                    If iQty > iRet Then
-                        sSQL = "UPDATE defective_parts SET quantity = quantity - " & iRet
-                        sSQL = sSQL & " WHERE line_code = '" & BlessSQL(gridReturn.Rows(Counter).Cells(2).Value) & "'"
-                        sSQL = sSQL & " AND part_number = '" & BlessSQL(gridReturn.Rows(Counter).Cells(3).Value) & "'"
-                    Else
-                        sSQL = "DELETE FROM defective_parts"
-                        sSQL = sSQL & " WHERE line_code = '" & BlessSQL(gridReturn.Rows(Counter).Cells(2).Value) & "'"
-                        sSQL = sSQL & " AND part_number = '" & BlessSQL(gridReturn.Rows(Counter).Cells(3).Value) & "'"
+                        ' Returning as many as or more than are held deletes the defective row instead
+                        ' of leaving zero or a negative count.
+                        If iQty > iRet Then
+                            sSQL = "UPDATE defective_parts SET quantity = quantity - " & iRet
+                            sSQL = sSQL & " WHERE line_code = '" & BlessSQL(gridReturn.Rows(Counter).Cells(2).Value) & "'"
+                            sSQL = sSQL & " AND part_number = '" & BlessSQL(gridReturn.Rows(Counter).Cells(3).Value) & "'"
+                        Else
+                            sSQL = "DELETE FROM defective_parts"
+                            sSQL = sSQL & " WHERE line_code = '" & BlessSQL(gridReturn.Rows(Counter).Cells(2).Value) & "'"
+                            sSQL = sSQL & " AND part_number = '" & BlessSQL(gridReturn.Rows(Counter).Cells(3).Value) & "'"
+
+                        End If
+
+                        cmd.CommandText = sSQL
+                        cmd.CommandType = CommandType.Text
+                        cmd.Connection = connPart
+
+                        cmd.ExecuteNonQuery()
 
                     End If
 
-                    cmd.CommandText = sSQL
-                    cmd.CommandType = CommandType.Text
-                    cmd.Connection = connPart
-
-                    cmd.ExecuteNonQuery()
-
                 End If
 
-            End If
+            Next
 
-        Next
-
-        connPart.Close()
+            trans.Commit()
+        Catch
+            trans.Rollback()
+            Throw
+        Finally
+            cmd.Transaction = Nothing
+            connPart.Close()
+        End Try
 
         ' SelectedValue is the vendor ID, set before Show so the summary opens for that vendor.
         frmDefectiveReturnSummary.iVendor = cmbVendor.SelectedValue
