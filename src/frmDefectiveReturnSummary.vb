@@ -16,26 +16,29 @@ Public Class frmDefectiveReturnSummary
 
         ' Pull in the vendor's contact information
         connPart.Open()
-        ' iVendor must be set by the caller before the form is shown. If no vendor row matches,
-        ' the name and address fields stay empty strings.
-        sSQL = "SELECT * FROM vendors WHERE ID = " & iVendor
-        cmd.CommandText = sSQL
-        cmd.CommandType = CommandType.Text
-        cmd.Connection = connPart
-        reader = cmd.ExecuteReader
-        With reader
-            If .HasRows = True Then
-                .Read()
-                sVendor = reader("name")
-                sAddress = reader("address1")
-                sCity = reader("city")
-                sProvince = reader("province")
-                sPostal = reader("postal_code")
-            End If
-        End With
+        Try
+            ' iVendor must be set by the caller before the form is shown. If no vendor row matches,
+            ' the name and address fields stay empty strings.
+            sSQL = "SELECT * FROM vendors WHERE ID = " & iVendor
+            cmd.CommandText = sSQL
+            cmd.CommandType = CommandType.Text
+            cmd.Connection = connPart
+            reader = cmd.ExecuteReader
+            With reader
+                If .HasRows = True Then
+                    .Read()
+                    sVendor = reader("name").ToString()
+                    sAddress = reader("address1").ToString()
+                    sCity = reader("city").ToString()
+                    sProvince = reader("province").ToString()
+                    sPostal = reader("postal_code").ToString()
+                End If
+            End With
 
-        reader.Close()
-        connPart.Close()
+        Finally
+            If reader IsNot Nothing Then reader.Close()
+            connPart.Close()
+        End Try
 
         sSQL = "SELECT * FROM product_returns ORDER BY line_code, part_number"
 
