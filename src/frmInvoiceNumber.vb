@@ -44,21 +44,31 @@ Public Class frmInvoiceNumber
                 Exit Sub
             End If
             connPart.Open()
-            ' Clearing the table first keeps a single row of starting numbers, even if setup is
-            ' run again.
-            sSQL = "DELETE FROM system_numbers"
-            cmd.CommandText = sSQL
-            cmd.CommandType = CommandType.Text
-            cmd.Connection = connPart
-            cmd.ExecuteNonQuery()
-            sSQL = "INSERT INTO system_numbers (next_invoice, next_payment, next_po) VALUES (" & intInvoice & "," & intPayment & "," & intPO & ")"
-            cmd.CommandText = sSQL
-            cmd.CommandType = CommandType.Text
-            cmd.Connection = connPart
-            cmd.ExecuteNonQuery()
+            Dim trans As IDbTransaction = connPart.BeginTransaction()
+            Try
+                ' Clearing the table first keeps a single row of starting numbers, even if setup is
+                ' run again.
+                sSQL = "DELETE FROM system_numbers"
+                cmd.CommandText = sSQL
+                cmd.CommandType = CommandType.Text
+                cmd.Connection = connPart
+                cmd.Transaction = trans
+                cmd.ExecuteNonQuery()
+                sSQL = "INSERT INTO system_numbers (next_invoice, next_payment, next_po) VALUES (" & intInvoice & "," & intPayment & "," & intPO & ")"
+                cmd.CommandText = sSQL
+                cmd.CommandType = CommandType.Text
+                cmd.Connection = connPart
+                cmd.ExecuteNonQuery()
+                trans.Commit()
+            Catch
+                trans.Rollback()
+                Throw
+            Finally
+                cmd.Transaction = Nothing
+            End Try
             connPart.Close()
         Catch ex As Exception
-            ' A failure after the DELETE leaves system_numbers empty; this form stays open so the
+            ' The DELETE and INSERT run in one transaction; this form stays open so the
             ' user can retry.
             If connPart.State = ConnectionState.Open Then connPart.Close()
             dgMessage.MessageText = "Please Enter a Valid Number!"
