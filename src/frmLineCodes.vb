@@ -11,121 +11,125 @@ Public Class frmLineCodes
         btnDone.Focus()
         Dim Row_count As Integer
         Dim sLineCode As String
-        If bAdd = True Then
-            connPart.Open()
+        Try
+            If bAdd = True Then
+                connPart.Open()
 
-            If CheckLicense(strLicense) = True Then
-                'Customer has a customer ID
-                IsDemo = False
+                If CheckLicense(strLicense) = True Then
+                    'Customer has a customer ID
+                    IsDemo = False
+                Else
+                    'Demo license
+                    IsDemo = True
+                End If
+
+                'If Demo then check counter
+                sSQL = "SELECT count(ID) FROM line_codes"
+                cmd.CommandText = sSQL
+                cmd.CommandType = Data.CommandType.Text
+                cmd.Connection = connPart
+                reader = cmd.ExecuteReader
+                If reader.HasRows = True Then
+                    reader.Read()
+                    Row_count = reader.Item(0)
+                End If
+                ' Only demo installs are limited. With ten rows already stored the count is 10, which
+                ' is more than 9, so the eleventh code is refused. An unlicensed install therefore
+                ' keeps at most ten codes.
+                If Row_count > 9 Then
+                    If IsDemo = True Then
+                        frmDemo.Show()
+                        connPart.Close()
+                        Exit Sub
+                    End If
+                End If
+
+                connPart.Close()
+
+                sLineCode = Line_codeTextBox.Text
+                ' Duplicates are refused because the UPDATE below matches on line_code and would
+                ' change every row sharing the code.
+                If CheckLineCode(sLineCode) = True Then
+                    dgMessage.MessageText = "Line Code Identifier in Use. Please Enter Another Value!"
+                    dgMessage.MessageType = "OK"
+                    dgMessage.ShowDialog()
+                    Exit Sub
+                End If
+
+                If Line_codeTextBox.Text = "" Then
+                    dgMessage.MessageText = "Please Enter a Line Code Identifier!"
+                    dgMessage.MessageType = "OK"
+                    dgMessage.ShowDialog()
+                    Exit Sub
+                End If
+
+                If DescriptionTextBox.Text = "" Then
+                    dgMessage.MessageText = "Please Enter a Line Code Description!"
+                    dgMessage.MessageType = "OK"
+                    dgMessage.ShowDialog()
+                    Exit Sub
+                End If
+
+                connPart.Open()
+                sSQL = "INSERT INTO line_codes (line_code, description, level_a_discount, level_b_discount,"
+                sSQL = sSQL & " level_c_discount, level_d_discount, level_e_discount, charge_1, charge_2"
+                sSQL = sSQL & ") VALUES ("
+                sSQL = sSQL & "@LineCode, @Description, @LevelA, @LevelB, @LevelC, @LevelD, @LevelE, @Charge1, @Charge2)"
+                cmd.Parameters.Clear()
+                AddParameter("@LineCode", Line_codeTextBox.Text)
+                AddParameter("@Description", DescriptionTextBox.Text)
+                ' The boxes hold text formatted with "p", so each value goes through TrimPercent
+                ' before being stored.
+                AddParameter("@LevelA", TrimPercent(Level_a_discountTextBox.Text))
+                AddParameter("@LevelB", TrimPercent(Level_b_discountTextBox.Text))
+                AddParameter("@LevelC", TrimPercent(Level_c_discountTextBox.Text))
+                AddParameter("@LevelD", TrimPercent(Level_d_discountTextBox.Text))
+                AddParameter("@LevelE", TrimPercent(Level_e_discountTextBox.Text))
+                AddParameter("@Charge1", TrimPercent(Charge_1TextBox.Text))
+                AddParameter("@Charge2", TrimPercent(Charge_2TextBox.Text))
             Else
-                'Demo license
-                IsDemo = True
+                connPart.Open()
+                sSQL = "UPDATE line_codes"
+                sSQL = sSQL & " SET description = @Description,"
+                sSQL = sSQL & " level_a_discount = @LevelA,"
+                sSQL = sSQL & " level_b_discount = @LevelB,"
+                sSQL = sSQL & " level_c_discount = @LevelC,"
+                sSQL = sSQL & " level_d_discount = @LevelD,"
+                sSQL = sSQL & " level_e_discount = @LevelE,"
+                sSQL = sSQL & " charge_1 = @Charge1,"
+                sSQL = sSQL & " charge_2 = @Charge2"
+                ' The row is found by its code, not by ID. This only holds because Line_codeTextBox
+                ' stays disabled except while adding.
+                sSQL = sSQL & " WHERE line_code = @LineCode"
+                cmd.Parameters.Clear()
+                AddParameter("@Description", DescriptionTextBox.Text)
+                AddParameter("@LevelA", TrimPercent(Level_a_discountTextBox.Text))
+                AddParameter("@LevelB", TrimPercent(Level_b_discountTextBox.Text))
+                AddParameter("@LevelC", TrimPercent(Level_c_discountTextBox.Text))
+                AddParameter("@LevelD", TrimPercent(Level_d_discountTextBox.Text))
+                AddParameter("@LevelE", TrimPercent(Level_e_discountTextBox.Text))
+                AddParameter("@Charge1", TrimPercent(Charge_1TextBox.Text))
+                AddParameter("@Charge2", TrimPercent(Charge_2TextBox.Text))
+                ' A Nothing code becomes an empty string, so the WHERE clause never compares against
+                ' NULL.
+                AddParameter("@LineCode", If(Line_codeTextBox.Text, ""))
+                sLineCode = Line_codeTextBox.Text
             End If
 
-            'If Demo then check counter
-            sSQL = "SELECT count(ID) FROM line_codes"
             cmd.CommandText = sSQL
             cmd.CommandType = Data.CommandType.Text
             cmd.Connection = connPart
-            reader = cmd.ExecuteReader
-            If reader.HasRows = True Then
-                reader.Read()
-                Row_count = reader.Item(0)
-            End If
-            ' Only demo installs are limited. With ten rows already stored the count is 10, which
-            ' is more than 9, so the eleventh code is refused. An unlicensed install therefore
-            ' keeps at most ten codes.
-            If Row_count > 9 Then
-                If IsDemo = True Then
-                    frmDemo.Show()
-                    connPart.Close()
-                    Exit Sub
-                End If
-            End If
-
+            cmd.ExecuteNonQuery()
+            cmd.Parameters.Clear()
+        Finally
             connPart.Close()
-
-            sLineCode = Line_codeTextBox.Text
-            ' Duplicates are refused because the UPDATE below matches on line_code and would
-            ' change every row sharing the code.
-            If CheckLineCode(sLineCode) = True Then
-                dgMessage.MessageText = "Line Code Identifier in Use. Please Enter Another Value!"
-                dgMessage.MessageType = "OK"
-                dgMessage.ShowDialog()
-                Exit Sub
-            End If
-
-            If Line_codeTextBox.Text = "" Then
-                dgMessage.MessageText = "Please Enter a Line Code Identifier!"
-                dgMessage.MessageType = "OK"
-                dgMessage.ShowDialog()
-                Exit Sub
-            End If
-
-            If DescriptionTextBox.Text = "" Then
-                dgMessage.MessageText = "Please Enter a Line Code Description!"
-                dgMessage.MessageType = "OK"
-                dgMessage.ShowDialog()
-                Exit Sub
-            End If
-
-            connPart.Open()
-            sSQL = "INSERT INTO line_codes (line_code, description, level_a_discount, level_b_discount,"
-            sSQL = sSQL & " level_c_discount, level_d_discount, level_e_discount, charge_1, charge_2"
-            sSQL = sSQL & ") VALUES ("
-            sSQL = sSQL & "@LineCode, @Description, @LevelA, @LevelB, @LevelC, @LevelD, @LevelE, @Charge1, @Charge2)"
-            cmd.Parameters.Clear()
-            AddParameter("@LineCode", Line_codeTextBox.Text)
-            AddParameter("@Description", DescriptionTextBox.Text)
-            ' The boxes hold text formatted with "p", so each value goes through TrimPercent
-            ' before being stored.
-            AddParameter("@LevelA", TrimPercent(Level_a_discountTextBox.Text))
-            AddParameter("@LevelB", TrimPercent(Level_b_discountTextBox.Text))
-            AddParameter("@LevelC", TrimPercent(Level_c_discountTextBox.Text))
-            AddParameter("@LevelD", TrimPercent(Level_d_discountTextBox.Text))
-            AddParameter("@LevelE", TrimPercent(Level_e_discountTextBox.Text))
-            AddParameter("@Charge1", TrimPercent(Charge_1TextBox.Text))
-            AddParameter("@Charge2", TrimPercent(Charge_2TextBox.Text))
-        Else
-            connPart.Open()
-            sSQL = "UPDATE line_codes"
-            sSQL = sSQL & " SET description = @Description,"
-            sSQL = sSQL & " level_a_discount = @LevelA,"
-            sSQL = sSQL & " level_b_discount = @LevelB,"
-            sSQL = sSQL & " level_c_discount = @LevelC,"
-            sSQL = sSQL & " level_d_discount = @LevelD,"
-            sSQL = sSQL & " level_e_discount = @LevelE,"
-            sSQL = sSQL & " charge_1 = @Charge1,"
-            sSQL = sSQL & " charge_2 = @Charge2"
-            ' The row is found by its code, not by ID. This only holds because Line_codeTextBox
-            ' stays disabled except while adding.
-            sSQL = sSQL & " WHERE line_code = @LineCode"
-            cmd.Parameters.Clear()
-            AddParameter("@Description", DescriptionTextBox.Text)
-            AddParameter("@LevelA", TrimPercent(Level_a_discountTextBox.Text))
-            AddParameter("@LevelB", TrimPercent(Level_b_discountTextBox.Text))
-            AddParameter("@LevelC", TrimPercent(Level_c_discountTextBox.Text))
-            AddParameter("@LevelD", TrimPercent(Level_d_discountTextBox.Text))
-            AddParameter("@LevelE", TrimPercent(Level_e_discountTextBox.Text))
-            AddParameter("@Charge1", TrimPercent(Charge_1TextBox.Text))
-            AddParameter("@Charge2", TrimPercent(Charge_2TextBox.Text))
-            ' A Nothing code becomes an empty string, so the WHERE clause never compares against
-            ' NULL.
-            AddParameter("@LineCode", If(Line_codeTextBox.Text, ""))
-            sLineCode = Line_codeTextBox.Text
-        End If
-
-        cmd.CommandText = sSQL
-        cmd.CommandType = Data.CommandType.Text
-        cmd.Connection = connPart
-        cmd.ExecuteNonQuery()
-        cmd.Parameters.Clear()
-        connPart.Close()
+        End Try
         Line_codesBindingNavigator.Refresh()
         FillLineCodes()
         ' Clearing the flag means the next save of this record runs the UPDATE instead of
         ' inserting again.
         bAdd = False
+        Line_codeTextBox.Enabled = False
         ' Reloading from the table shows the stored values in percent format, even right after an
         ' insert.
         GetLineCodeDetails(sLineCode)
