@@ -48,76 +48,79 @@ Public Class frmPercentPriceLevels
 
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
         connPart.Open()
-        sSQL = "UPDATE percent_price_levels"
-        ' There is no WHERE clause, so every row of percent_price_levels gets these five values.
-        sSQL = sSQL & " SET level_1 = " & PercentLiteral(Level_1TextBox.Text) & ", "
-        sSQL = sSQL & " level_2 = " & PercentLiteral(Level_2TextBox.Text) & ", "
-        sSQL = sSQL & " level_3 = " & PercentLiteral(Level_3TextBox.Text) & ", "
-        sSQL = sSQL & " level_4 = " & PercentLiteral(Level_4TextBox.Text) & ", "
-        sSQL = sSQL & " level_5 = " & PercentLiteral(Level_5TextBox.Text)
+        Try
+            sSQL = "UPDATE percent_price_levels"
+            ' There is no WHERE clause, so every row of percent_price_levels gets these five values.
+            sSQL = sSQL & " SET level_1 = " & PercentLiteral(Level_1TextBox.Text) & ", "
+            sSQL = sSQL & " level_2 = " & PercentLiteral(Level_2TextBox.Text) & ", "
+            sSQL = sSQL & " level_3 = " & PercentLiteral(Level_3TextBox.Text) & ", "
+            sSQL = sSQL & " level_4 = " & PercentLiteral(Level_4TextBox.Text) & ", "
+            sSQL = sSQL & " level_5 = " & PercentLiteral(Level_5TextBox.Text)
 
-        cmd.CommandText = sSQL
-        cmd.CommandType = CommandType.Text
-        cmd.Connection = connPart
-        cmd.ExecuteNonQuery()
+            cmd.CommandText = sSQL
+            cmd.CommandType = CommandType.Text
+            cmd.Connection = connPart
+            cmd.ExecuteNonQuery()
 
-        'Update Master Level name for percent levels
-        sSQL = "UPDATE master_percent_levels"
-        ' The product is turned into text with the current culture, unlike PercentLiteral, and is
-        ' quoted as a string for level_name.
-        sSQL = sSQL & " SET level_name = '" & TrimPercent(Level_1TextBox.Text) * 100.0 & " %'"
-        sSQL = sSQL & " WHERE level_code = 1"
+            'Update Master Level name for percent levels
+            sSQL = "UPDATE master_percent_levels"
+            ' The product is turned into text with the current culture, unlike PercentLiteral, and is
+            ' quoted as a string for level_name.
+            sSQL = sSQL & " SET level_name = '" & TrimPercent(Level_1TextBox.Text) * 100.0 & " %'"
+            sSQL = sSQL & " WHERE level_code = 1"
 
-        cmd.CommandText = sSQL
-        cmd.CommandType = CommandType.Text
-        cmd.Connection = connPart
-        cmd.ExecuteNonQuery()
+            cmd.CommandText = sSQL
+            cmd.CommandType = CommandType.Text
+            cmd.Connection = connPart
+            cmd.ExecuteNonQuery()
 
-        'Update Master Level name for percent levels
-        sSQL = "UPDATE master_percent_levels"
-        sSQL = sSQL & " SET level_name = '" & TrimPercent(Level_2TextBox.Text) * 100.0 & " %'"
-        sSQL = sSQL & " WHERE level_code = 2"
+            'Update Master Level name for percent levels
+            sSQL = "UPDATE master_percent_levels"
+            sSQL = sSQL & " SET level_name = '" & TrimPercent(Level_2TextBox.Text) * 100.0 & " %'"
+            sSQL = sSQL & " WHERE level_code = 2"
 
-        cmd.CommandText = sSQL
-        cmd.CommandType = CommandType.Text
-        cmd.Connection = connPart
-        cmd.ExecuteNonQuery()
+            cmd.CommandText = sSQL
+            cmd.CommandType = CommandType.Text
+            cmd.Connection = connPart
+            cmd.ExecuteNonQuery()
 
-        'Update Master Level name for percent levels
-        sSQL = "UPDATE master_percent_levels"
-        sSQL = sSQL & " SET level_name = '" & TrimPercent(Level_3TextBox.Text) * 100.0 & " %'"
-        sSQL = sSQL & " WHERE level_code = 3"
+            'Update Master Level name for percent levels
+            sSQL = "UPDATE master_percent_levels"
+            sSQL = sSQL & " SET level_name = '" & TrimPercent(Level_3TextBox.Text) * 100.0 & " %'"
+            sSQL = sSQL & " WHERE level_code = 3"
 
-        cmd.CommandText = sSQL
-        cmd.CommandType = CommandType.Text
-        cmd.Connection = connPart
-        cmd.ExecuteNonQuery()
+            cmd.CommandText = sSQL
+            cmd.CommandType = CommandType.Text
+            cmd.Connection = connPart
+            cmd.ExecuteNonQuery()
 
-        'Update Master Level name for percent levels
-        sSQL = "UPDATE master_percent_levels"
-        sSQL = sSQL & " SET level_name = '" & TrimPercent(Level_4TextBox.Text) * 100.0 & " %'"
-        sSQL = sSQL & " WHERE level_code = 4"
+            'Update Master Level name for percent levels
+            sSQL = "UPDATE master_percent_levels"
+            sSQL = sSQL & " SET level_name = '" & TrimPercent(Level_4TextBox.Text) * 100.0 & " %'"
+            sSQL = sSQL & " WHERE level_code = 4"
 
-        cmd.CommandText = sSQL
-        cmd.CommandType = CommandType.Text
-        cmd.Connection = connPart
-        cmd.ExecuteNonQuery()
+            cmd.CommandText = sSQL
+            cmd.CommandType = CommandType.Text
+            cmd.Connection = connPart
+            cmd.ExecuteNonQuery()
 
-        'Update Master Level name for percent levels
-        sSQL = "UPDATE master_percent_levels"
-        sSQL = sSQL & " SET level_name = '" & TrimPercent(Level_5TextBox.Text) * 100.0 & " %'"
-        sSQL = sSQL & " WHERE level_code = 5"
+            'Update Master Level name for percent levels
+            sSQL = "UPDATE master_percent_levels"
+            sSQL = sSQL & " SET level_name = '" & TrimPercent(Level_5TextBox.Text) * 100.0 & " %'"
+            sSQL = sSQL & " WHERE level_code = 5"
 
-        cmd.CommandText = sSQL
-        cmd.CommandType = CommandType.Text
-        cmd.Connection = connPart
-        cmd.ExecuteNonQuery()
+            cmd.CommandText = sSQL
+            cmd.CommandType = CommandType.Text
+            cmd.Connection = connPart
+            cmd.ExecuteNonQuery()
 
 
-        dgMessage.MessageText = "Levels Updated Successfully!"
-        dgMessage.MessageType = "OK"
-        dgMessage.ShowDialog()
-        connPart.Close()
+            dgMessage.MessageText = "Levels Updated Successfully!"
+            dgMessage.MessageType = "OK"
+            dgMessage.ShowDialog()
+        Finally
+            connPart.Close()
+        End Try
         Me.Close()
 
 
