@@ -77,36 +77,48 @@ Public Class frmPreferences
     End Sub
 
     Private Sub btnUpdateTaxes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdateTaxes.Click
+        Dim tx As IDbTransaction = Nothing
         connPart.Open()
-        sSQL = "DELETE FROM tax_authorities"
-        cmd.CommandText = sSQL
-        cmd.CommandType = CommandType.Text
-        cmd.Connection = connPart
-        cmd.ExecuteNonQuery()
+        Try
+            tx = connPart.BeginTransaction()
+            sSQL = "DELETE FROM tax_authorities"
+            cmd.CommandText = sSQL
+            cmd.CommandType = CommandType.Text
+            cmd.Connection = connPart
+            cmd.Transaction = tx
+            cmd.ExecuteNonQuery()
 
-        sSQL = "INSERT INTO tax_authorities ("
-        sSQL = sSQL & "first_tax_name, "
-        sSQL = sSQL & "first_tax_number, "
-        sSQL = sSQL & "first_tax_rate, "
-        sSQL = sSQL & "second_tax_name, "
-        sSQL = sSQL & "second_tax_number, "
-        sSQL = sSQL & "second_tax_rate, "
-        sSQL = sSQL & "piggyback) VALUES ("
-        sSQL = sSQL & "'" & BlessSQL(txtTax1Name.Text) & "',"
-        sSQL = sSQL & " '" & BlessSQL(txtTax1Number.Text) & "',"
-        sSQL = sSQL & TrimPercent(txtTax1Rate.Text) & ","
-        sSQL = sSQL & "'" & BlessSQL(txtTax2Name.Text) & "',"
-        sSQL = sSQL & " '" & BlessSQL(txtTax2Number.Text) & "',"
-        sSQL = sSQL & TrimPercent(txtTax2Rate.Text) & ","
-        If chkPiggyBack.Checked = True Then
-            sSQL = sSQL & " 1)"
-        Else : sSQL = sSQL & " 0)"
-        End If
-        cmd.CommandText = sSQL
-        cmd.CommandType = CommandType.Text
-        cmd.Connection = connPart
-        cmd.ExecuteNonQuery()
-        connPart.Close()
+            sSQL = "INSERT INTO tax_authorities ("
+            sSQL = sSQL & "first_tax_name, "
+            sSQL = sSQL & "first_tax_number, "
+            sSQL = sSQL & "first_tax_rate, "
+            sSQL = sSQL & "second_tax_name, "
+            sSQL = sSQL & "second_tax_number, "
+            sSQL = sSQL & "second_tax_rate, "
+            sSQL = sSQL & "piggyback) VALUES ("
+            sSQL = sSQL & "'" & BlessSQL(txtTax1Name.Text) & "',"
+            sSQL = sSQL & " '" & BlessSQL(txtTax1Number.Text) & "',"
+            sSQL = sSQL & TrimPercent(txtTax1Rate.Text) & ","
+            sSQL = sSQL & "'" & BlessSQL(txtTax2Name.Text) & "',"
+            sSQL = sSQL & " '" & BlessSQL(txtTax2Number.Text) & "',"
+            sSQL = sSQL & TrimPercent(txtTax2Rate.Text) & ","
+            If chkPiggyBack.Checked = True Then
+                sSQL = sSQL & " 1)"
+            Else : sSQL = sSQL & " 0)"
+            End If
+            cmd.CommandText = sSQL
+            cmd.CommandType = CommandType.Text
+            cmd.Connection = connPart
+            cmd.Transaction = tx
+            cmd.ExecuteNonQuery()
+            tx.Commit()
+        Catch
+            If tx IsNot Nothing Then tx.Rollback()
+            Throw
+        Finally
+            cmd.Transaction = Nothing
+            connPart.Close()
+        End Try
 
         Call SetDefaults()
         Call GetTaxInfo()
@@ -116,61 +128,76 @@ Public Class frmPreferences
 
     Private Sub GetTaxInfo()
         connPart.Open()
-        sSQL = "SELECT * FROM tax_authorities"
-        cmd.CommandText = sSQL
-        cmd.CommandType = CommandType.Text
-        cmd.Connection = connPart
-        reader = cmd.ExecuteReader
+        Try
+            sSQL = "SELECT * FROM tax_authorities"
+            cmd.CommandText = sSQL
+            cmd.CommandType = CommandType.Text
+            cmd.Connection = connPart
+            reader = cmd.ExecuteReader
 
-        If reader.HasRows Then
-            reader.Read()
-            txtTax1Name.Text = reader("first_tax_name")
-            txtTax1Number.Text = reader("first_tax_number")
-            Dim x As Double
-            x = reader("first_tax_rate")
-            txtTax1Rate.Text = x.ToString("p")
-            txtTax2Name.Text = reader("second_tax_name")
-            txtTax2Number.Text = reader("second_tax_number")
-            x = reader("second_tax_rate")
-            txtTax2Rate.Text = x.ToString("p")
-            If reader("piggyback") = 1 Then
-                chkPiggyBack.Checked = True
-            Else : chkPiggyBack.Checked = False
+            If reader.HasRows Then
+                reader.Read()
+                txtTax1Name.Text = reader("first_tax_name")
+                txtTax1Number.Text = reader("first_tax_number")
+                Dim x As Double
+                x = reader("first_tax_rate")
+                txtTax1Rate.Text = x.ToString("p")
+                txtTax2Name.Text = reader("second_tax_name")
+                txtTax2Number.Text = reader("second_tax_number")
+                x = reader("second_tax_rate")
+                txtTax2Rate.Text = x.ToString("p")
+                If reader("piggyback") = 1 Then
+                    chkPiggyBack.Checked = True
+                Else : chkPiggyBack.Checked = False
+                End If
+
             End If
-
-        End If
-        reader.Close()
-        connPart.Close()
+        Finally
+            If reader IsNot Nothing Then reader.Close()
+            connPart.Close()
+        End Try
 
 
     End Sub
 
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
+        Dim tx As IDbTransaction = Nothing
         connPart.Open()
-        sSQL = "DELETE FROM company_data"
-        cmd.CommandText = sSQL
-        cmd.CommandType = CommandType.Text
-        cmd.Connection = connPart
-        cmd.ExecuteNonQuery()
+        Try
+            tx = connPart.BeginTransaction()
+            sSQL = "DELETE FROM company_data"
+            cmd.CommandText = sSQL
+            cmd.CommandType = CommandType.Text
+            cmd.Connection = connPart
+            cmd.Transaction = tx
+            cmd.ExecuteNonQuery()
 
-        sSQL = "INSERT INTO company_data (company_name, company_address1, company_address2, company_city, company_province, company_postal_code,"
-        sSQL = sSQL & " company_phone, company_fax, company_email, company_website, charge_1_name, charge_2_name) VALUES ("
-        sSQL = sSQL & "'" & BlessSQL(txtName.Text) & "',"
-        sSQL = sSQL & "'" & BlessSQL(txtAddress.Text) & "',"
-        sSQL = sSQL & "'" & BlessSQL(txtAddress2.Text) & "',"
-        sSQL = sSQL & "'" & BlessSQL(txtCity.Text) & "',"
-        sSQL = sSQL & "'" & BlessSQL(txtProvince.Text) & "',"
-        sSQL = sSQL & "'" & BlessSQL(txtPCode.Text) & "',"
-        sSQL = sSQL & "'" & BlessSQL(txtPhone.Text) & "',"
-        sSQL = sSQL & "'" & BlessSQL(txtFax.Text) & "',"
-        sSQL = sSQL & "'" & BlessSQL(txtEmail.Text) & "',"
-        sSQL = sSQL & "'" & BlessSQL(txtWebsite.Text) & "',"
-        sSQL = sSQL & "'Admin Fee', 'Warehouse Fee')"
-        cmd.CommandText = sSQL
-        cmd.CommandType = CommandType.Text
-        cmd.Connection = connPart
-        cmd.ExecuteNonQuery()
-        connPart.Close()
+            sSQL = "INSERT INTO company_data (company_name, company_address1, company_address2, company_city, company_province, company_postal_code,"
+            sSQL = sSQL & " company_phone, company_fax, company_email, company_website, charge_1_name, charge_2_name) VALUES ("
+            sSQL = sSQL & "'" & BlessSQL(txtName.Text) & "',"
+            sSQL = sSQL & "'" & BlessSQL(txtAddress.Text) & "',"
+            sSQL = sSQL & "'" & BlessSQL(txtAddress2.Text) & "',"
+            sSQL = sSQL & "'" & BlessSQL(txtCity.Text) & "',"
+            sSQL = sSQL & "'" & BlessSQL(txtProvince.Text) & "',"
+            sSQL = sSQL & "'" & BlessSQL(txtPCode.Text) & "',"
+            sSQL = sSQL & "'" & BlessSQL(txtPhone.Text) & "',"
+            sSQL = sSQL & "'" & BlessSQL(txtFax.Text) & "',"
+            sSQL = sSQL & "'" & BlessSQL(txtEmail.Text) & "',"
+            sSQL = sSQL & "'" & BlessSQL(txtWebsite.Text) & "',"
+            sSQL = sSQL & "'Admin Fee', 'Warehouse Fee')"
+            cmd.CommandText = sSQL
+            cmd.CommandType = CommandType.Text
+            cmd.Connection = connPart
+            cmd.Transaction = tx
+            cmd.ExecuteNonQuery()
+            tx.Commit()
+        Catch
+            If tx IsNot Nothing Then tx.Rollback()
+            Throw
+        Finally
+            cmd.Transaction = Nothing
+            connPart.Close()
+        End Try
 
         CompName = txtName.Text
 
