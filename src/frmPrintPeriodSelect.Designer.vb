@@ -90,7 +90,7 @@ Partial Class frmPrintPeriodSelect
         '
         'cmbToPeriod
         '
-        Me.cmbToPeriod.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.PeriodsBindingSource, "ID", True))
+        Me.cmbToPeriod.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Periods2BindingSource, "ID", True))
         Me.cmbToPeriod.DataSource = Me.Periods2BindingSource
         Me.cmbToPeriod.DisplayMember = "period_end"
         Me.cmbToPeriod.FormatString = "MMM-yyyy"
