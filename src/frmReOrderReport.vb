@@ -11,25 +11,28 @@ Public Class frmReOrderReport
         Dim conn As OleDbConnection
 
         connPart.Open()
+        Try
 
-        sSQL = "SELECT * FROM re_order_report ORDER BY line_code, part_number"
+            sSQL = "SELECT * FROM re_order_report ORDER BY line_code, part_number"
 
-        conn = New OleDbConnection()
-        conn.ConnectionString = strConn
+            conn = New OleDbConnection()
+            conn.ConnectionString = strConn
 
-        ' Fill opens the closed conn itself and closes it again.
-        daOrderList = New OleDbDataAdapter(sSQL, conn)
-        ' Keeps Fill from throwing when rows break dsOrders constraints.
-        dsOrderList.EnforceConstraints = False
-        daOrderList.Fill(dsOrderList, "re_order_report")
+            ' Fill opens the closed conn itself and closes it again.
+            daOrderList = New OleDbDataAdapter(sSQL, conn)
+            ' Keeps Fill from throwing when rows break dsOrders constraints.
+            dsOrderList.EnforceConstraints = False
+            daOrderList.Fill(dsOrderList, "re_order_report")
 
-        'Write the company name into the report
-        crReOrder.DataDefinition.FormulaFields("CompanyName").Text = "'" & BlessSQL(CompName) & "'"
-        'Put the data into the report viewer
-        crReOrder.SetDataSource(dsOrderList)
+            'Write the company name into the report
+            crReOrder.DataDefinition.FormulaFields("CompanyName").Text = "'" & BlessSQL(CompName) & "'"
+            'Put the data into the report viewer
+            crReOrder.SetDataSource(dsOrderList)
 
-        connPart.Close()
-        conn.Close()
+        Finally
+            connPart.Close()
+            If conn IsNot Nothing Then conn.Close()
+        End Try
 
     End Sub
 End Class
