@@ -13,32 +13,35 @@ Public Class frmReportViewbyDate
     ''' </summary>
     Private Sub BuildPeriodRange()
         connPart.Open()
-        strPeriodRange = ""
-        sSQL = "SELECT period_end FROM periods WHERE ID = " & FromPeriod
-        cmd.CommandText = sSQL
-        cmd.CommandType = CommandType.Text
-        cmd.Connection = connPart
+        Try
+            strPeriodRange = ""
+            sSQL = "SELECT period_end FROM periods WHERE ID = " & FromPeriod
+            cmd.CommandText = sSQL
+            cmd.CommandType = CommandType.Text
+            cmd.Connection = connPart
 
-        reader = cmd.ExecuteReader
-        If reader.HasRows Then
-            reader.Read()
-            strPeriodRange = Format(reader.Item("period_end"), "MMM - yyyy")
-        End If
-        ' The reader must be closed before connPart runs the next command.
-        reader.Close()
+            reader = cmd.ExecuteReader
+            If reader.HasRows Then
+                reader.Read()
+                strPeriodRange = Format(reader.Item("period_end"), "MMM - yyyy")
+            End If
+            ' The reader must be closed before connPart runs the next command.
+            reader.Close()
 
-        sSQL = "SELECT period_end FROM periods WHERE ID = " & ToPeriod
-        cmd.CommandText = sSQL
-        cmd.CommandType = CommandType.Text
-        cmd.Connection = connPart
+            sSQL = "SELECT period_end FROM periods WHERE ID = " & ToPeriod
+            cmd.CommandText = sSQL
+            cmd.CommandType = CommandType.Text
+            cmd.Connection = connPart
 
-        reader = cmd.ExecuteReader
-        If reader.HasRows Then
-            reader.Read()
-            strPeriodRange = strPeriodRange & " to " & Format(reader.Item("period_end"), "MMM - yyyy")
-        End If
-        reader.Close()
-        connPart.Close()
+            reader = cmd.ExecuteReader
+            If reader.HasRows Then
+                reader.Read()
+                strPeriodRange = strPeriodRange & " to " & Format(reader.Item("period_end"), "MMM - yyyy")
+            End If
+        Finally
+            If reader IsNot Nothing Then reader.Close()
+            connPart.Close()
+        End Try
     End Sub
 
     Private Sub frmReportViewbyDate_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -54,28 +57,31 @@ Public Class frmReportViewbyDate
         ' already open connection throws.
         Call BuildPeriodRange()
         connPart.Open()
+        Try
 
-        ' BETWEEN includes both ends. If FromPeriod exceeds ToPeriod, no rows come back.
-        sSQL = "SELECT * FROM lost_sales WHERE period BETWEEN " & FromPeriod & " AND " & ToPeriod
-        sSQL = sSQL & " ORDER BY line_code, part_number"
+            ' BETWEEN includes both ends. If FromPeriod exceeds ToPeriod, no rows come back.
+            sSQL = "SELECT * FROM lost_sales WHERE period BETWEEN " & FromPeriod & " AND " & ToPeriod
+            sSQL = sSQL & " ORDER BY line_code, part_number"
 
-        conn = New OleDbConnection()
-        conn.ConnectionString = strConn
+            conn = New OleDbConnection()
+            conn.ConnectionString = strConn
 
-        daOrderList = New OleDbDataAdapter(sSQL, conn)
-        dsOrderList.EnforceConstraints = False
-        daOrderList.Fill(dsOrderList, "lost_sales")
+            daOrderList = New OleDbDataAdapter(sSQL, conn)
+            dsOrderList.EnforceConstraints = False
+            daOrderList.Fill(dsOrderList, "lost_sales")
 
-        'Write the company name into the report
-        crLostSales.DataDefinition.FormulaFields("CompanyName").Text = "'" & BlessSQL(CompName) & "'"
-        ' The range is quoted like the company name, as a string formula.
-        crLostSales.DataDefinition.FormulaFields("DateRange").Text = "'" & BlessSQL(strPeriodRange) & "'"
+            'Write the company name into the report
+            crLostSales.DataDefinition.FormulaFields("CompanyName").Text = "'" & BlessSQL(CompName) & "'"
+            ' The range is quoted like the company name, as a string formula.
+            crLostSales.DataDefinition.FormulaFields("DateRange").Text = "'" & BlessSQL(strPeriodRange) & "'"
 
-        'Put the data into the report viewer
-        crLostSales.SetDataSource(dsOrderList)
+            'Put the data into the report viewer
+            crLostSales.SetDataSource(dsOrderList)
 
-        connPart.Close()
-        conn.Close()
+        Finally
+            connPart.Close()
+            conn.Close()
+        End Try
     End Sub
 
 #End Region
