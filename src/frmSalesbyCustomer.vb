@@ -16,18 +16,21 @@ Public Class frmSalesbyCustomer
         Dim dataadapter As OleDb.OleDbDataAdapter
         sSQL = strSQL
         Dim cn As New OleDb.OleDbConnection
+        Try
 
-        cn.ConnectionString = strConn
-        dataadapter = New OleDb.OleDbDataAdapter(sSQL, cn)
-        ' Off so query rows that break the dataset's keys or constraints don't make Fill throw.
-        data.EnforceConstraints = False
-        dataadapter.Fill(data, "sales_analysis")
+            cn.ConnectionString = strConn
+            dataadapter = New OleDb.OleDbDataAdapter(sSQL, cn)
+            ' Off so query rows that break the dataset's keys or constraints don't make Fill throw.
+            data.EnforceConstraints = False
+            dataadapter.Fill(data, "sales_analysis")
 
-        crSalesbyCustomer.DataDefinition.FormulaFields("CompanyName").Text = "'" & BlessSQL(CompName) & "'"
-        crSalesbyCustomer.DataDefinition.FormulaFields("DateRange").Text = "'" & BlessSQL(DateRange) & "'"
-        crSalesbyCustomer.SetDataSource(data)
-        connPart.Close()                              ' Close the connection
-        cn.Close()
+            crSalesbyCustomer.DataDefinition.FormulaFields("CompanyName").Text = "'" & BlessSQL(CompName) & "'"
+            crSalesbyCustomer.DataDefinition.FormulaFields("DateRange").Text = "'" & BlessSQL(DateRange) & "'"
+            crSalesbyCustomer.SetDataSource(data)
+        Finally
+            connPart.Close()                              ' Close the connection
+            cn.Close()
+        End Try
 
     End Sub
 End Class
