@@ -12,21 +12,24 @@ Public Class frmSalesbyLine
         Dim dsReport As New dsOrders
 
         connPart.Open()
-        sSQL = strSQL
-        cnMain = New OleDbConnection()
-        cnMain.ConnectionString = strConn
-        daMain = New OleDbDataAdapter(sSQL, cnMain)
-        ' Off so rows that break the typed dataset's keys or relations do not make Fill throw.
-        dsReport.EnforceConstraints = False
-        daMain.Fill(dsReport, "sales_analysis")
+        Try
+            sSQL = strSQL
+            cnMain = New OleDbConnection()
+            cnMain.ConnectionString = strConn
+            daMain = New OleDbDataAdapter(sSQL, cnMain)
+            ' Off so rows that break the typed dataset's keys or relations do not make Fill throw.
+            dsReport.EnforceConstraints = False
+            daMain.Fill(dsReport, "sales_analysis")
 
-        crSalesbyLine.DataDefinition.FormulaFields("CompanyName").Text = "'" & BlessSQL(CompName) & "'"
-        crSalesbyLine.DataDefinition.FormulaFields("DateRange").Text = "'" & BlessSQL(DateRange) & "'"
+            crSalesbyLine.DataDefinition.FormulaFields("CompanyName").Text = "'" & BlessSQL(CompName) & "'"
+            crSalesbyLine.DataDefinition.FormulaFields("DateRange").Text = "'" & BlessSQL(DateRange) & "'"
 
-        crSalesbyLine.SetDataSource(dsReport)
+            crSalesbyLine.SetDataSource(dsReport)
 
-        connPart.Close()
-        cnMain.Close()
+            cnMain.Close()
+        Finally
+            connPart.Close()
+        End Try
 
     End Sub
 End Class
