@@ -3,9 +3,8 @@ Public Class frmServerSetup
 
     Private Sub btnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse.Click
         Dim strFolder As String
-        ' The dialog result is ignored; on Cancel, SelectedPath keeps its previous value, which
-        ' still replaces the typed text.
-        dlgFolder.ShowDialog()
+        ' On Cancel the typed text is kept.
+        If dlgFolder.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         strFolder = dlgFolder.SelectedPath
         txtDataLocation.Text = strFolder
     End Sub
@@ -32,10 +31,16 @@ Public Class frmServerSetup
         ' On a typical install this gives C:\ProgramData\braleno\braleno.srs.
         strSource &= "\braleno\braleno.srs"
         strDestination = txtDataLocation.Text & "\braleno.srs"
-        ' This is set before the copy, so if FileCopy throws, strConn and IsLAN keep their earlier
-        ' values.
+        Try
+            FileCopy(strSource, strDestination)
+        Catch
+            dgMessage.MessageText = "Please enter a valid location for data storage"
+            dgMessage.MessageType = "OK"
+            dgMessage.ShowDialog()
+            Exit Sub
+        End Try
+        ' This is set only after the copy succeeds.
         strDataLocation = strDestination
-        FileCopy(strSource, strDestination)
         strConn = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source="
         strConn += strDestination
         IsLAN = True
