@@ -24,35 +24,45 @@ Public Class frmSetupCompany
 
         connPart.ConnectionString = strConn
         connPart.Open()
+        Dim tx As IDbTransaction = Nothing
+        Try
+            tx = connPart.BeginTransaction()
+            cmd.Transaction = tx
 
-        ' Clearing the table first keeps company_data to one row, so rerunning this step replaces
-        ' the details rather than adding more.
-        sSQL = "DELETE FROM company_data"
-        cmd.CommandText = sSQL
-        cmd.CommandType = CommandType.Text
-        cmd.Connection = connPart
-        cmd.ExecuteNonQuery()
+            ' Clearing the table first keeps company_data to one row, so rerunning this step replaces
+            ' the details rather than adding more.
+            sSQL = "DELETE FROM company_data"
+            cmd.CommandText = sSQL
+            cmd.CommandType = CommandType.Text
+            cmd.Connection = connPart
+            cmd.ExecuteNonQuery()
 
-        sSQL = "INSERT INTO company_data (company_name, company_address1, company_address2, company_city, company_province, company_postal_code,"
-        sSQL = sSQL & " company_phone, company_fax, company_email, company_website, charge_1_name, charge_2_name) VALUES ("
-        sSQL = sSQL & "'" & BlessSQL(txtName.Text) & "',"
-        sSQL = sSQL & "'" & BlessSQL(txtAddress.Text) & "',"
-        sSQL = sSQL & "'" & BlessSQL(txtAddress2.Text) & "',"
-        sSQL = sSQL & "'" & BlessSQL(txtCity.Text) & "',"
-        sSQL = sSQL & "'" & BlessSQL(txtProvince.Text) & "',"
-        sSQL = sSQL & "'" & BlessSQL(txtPCode.Text) & "',"
-        sSQL = sSQL & "'" & BlessSQL(txtPhone.Text) & "',"
-        sSQL = sSQL & "'" & BlessSQL(txtFax.Text) & "',"
-        sSQL = sSQL & "'" & BlessSQL(txtEmail.Text) & "',"
-        sSQL = sSQL & "'" & BlessSQL(txtWebsite.Text) & "',"
-        ' Both fee names start with these defaults.
-        sSQL = sSQL & "'Admin Fee', 'Warehouse Fee')"
-        cmd.CommandText = sSQL
-        cmd.CommandType = CommandType.Text
-        cmd.Connection = connPart
-        cmd.ExecuteNonQuery()
-
-        connPart.Close()
+            sSQL = "INSERT INTO company_data (company_name, company_address1, company_address2, company_city, company_province, company_postal_code,"
+            sSQL = sSQL & " company_phone, company_fax, company_email, company_website, charge_1_name, charge_2_name) VALUES ("
+            sSQL = sSQL & "'" & BlessSQL(txtName.Text) & "',"
+            sSQL = sSQL & "'" & BlessSQL(txtAddress.Text) & "',"
+            sSQL = sSQL & "'" & BlessSQL(txtAddress2.Text) & "',"
+            sSQL = sSQL & "'" & BlessSQL(txtCity.Text) & "',"
+            sSQL = sSQL & "'" & BlessSQL(txtProvince.Text) & "',"
+            sSQL = sSQL & "'" & BlessSQL(txtPCode.Text) & "',"
+            sSQL = sSQL & "'" & BlessSQL(txtPhone.Text) & "',"
+            sSQL = sSQL & "'" & BlessSQL(txtFax.Text) & "',"
+            sSQL = sSQL & "'" & BlessSQL(txtEmail.Text) & "',"
+            sSQL = sSQL & "'" & BlessSQL(txtWebsite.Text) & "',"
+            ' Both fee names start with these defaults.
+            sSQL = sSQL & "'Admin Fee', 'Warehouse Fee')"
+            cmd.CommandText = sSQL
+            cmd.CommandType = CommandType.Text
+            cmd.Connection = connPart
+            cmd.ExecuteNonQuery()
+            tx.Commit()
+        Catch
+            If tx IsNot Nothing Then tx.Rollback()
+            Throw
+        Finally
+            cmd.Transaction = Nothing
+            connPart.Close()
+        End Try
 
         CompName = txtName.Text
 
