@@ -14,13 +14,15 @@ Public Class frmSetupComplete
         ' Opened read-only just to test whether the key exists.
         regkey = Registry.LocalMachine.OpenSubKey("Software\BRALENO", False)
         If Not regkey Is Nothing Then
+            regkey.Close()
             regkey = Registry.LocalMachine.OpenSubKey("Software", True)
             ' Removing the old key drops stale values, such as an earlier datalocation.
             regkey.DeleteSubKey("BRALENO")
         Else
             regkey = Registry.LocalMachine.OpenSubKey("Software", True)
         End If
-        regkey.CreateSubKey("BRALENO")
+        regkey.CreateSubKey("BRALENO").Close()
+        regkey.Close()
 
         regkey = Registry.LocalMachine.OpenSubKey("Software\BRALENO", True)
         ' version 1 marks a LAN install, 0 a single computer; datalocation is written only for
@@ -33,6 +35,7 @@ Public Class frmSetupComplete
             ' This is a single computer installation
             regkey.SetValue("version", 0)
         End If
+        regkey.Close()
 
     End Sub
 End Class
