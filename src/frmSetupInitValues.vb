@@ -50,70 +50,80 @@ Public Class frmSetupInitValues
         ' The connection stays open until all four tables are written. The shared command is
         ' pointed at it again before each statement.
         connPart.Open()
+        Try
+            cmd.Connection = connPart
+            cmd.Transaction = connPart.BeginTransaction()
 
-        ' Each table is emptied before its insert, so afterwards it holds exactly one row: the
-        ' value typed on this form.
-        sSQL = "DELETE FROM line_codes"
-        cmd.CommandText = sSQL
-        cmd.CommandType = CommandType.Text
-        cmd.Connection = connPart
-        cmd.ExecuteNonQuery()
-        sSQL = "INSERT INTO line_codes (line_code, description, level_a_discount, level_b_discount,"
-        sSQL = sSQL & " level_c_discount, level_d_discount, level_e_discount, charge_1, charge_2"
-        sSQL = sSQL & ") VALUES ("
-        sSQL = sSQL & "'" & BlessSQL(txtLineID.Text) & "', "
-        sSQL = sSQL & "'" & BlessSQL(txtLineDescription.Text) & "', "
-        ' The five level discounts and both charges all start at zero, in the same order as the
-        ' column list above.
-        sSQL = sSQL & "0,"
-        sSQL = sSQL & "0,"
-        sSQL = sSQL & "0,"
-        sSQL = sSQL & "0,"
-        sSQL = sSQL & "0,"
-        sSQL = sSQL & "0,"
-        sSQL = sSQL & "0)"
-        cmd.CommandText = sSQL
-        cmd.CommandType = CommandType.Text
-        cmd.Connection = connPart
-        cmd.ExecuteNonQuery()
+            ' Each table is emptied before its insert, so afterwards it holds exactly one row: the
+            ' value typed on this form.
+            sSQL = "DELETE FROM line_codes"
+            cmd.CommandText = sSQL
+            cmd.CommandType = CommandType.Text
+            cmd.Connection = connPart
+            cmd.ExecuteNonQuery()
+            sSQL = "INSERT INTO line_codes (line_code, description, level_a_discount, level_b_discount,"
+            sSQL = sSQL & " level_c_discount, level_d_discount, level_e_discount, charge_1, charge_2"
+            sSQL = sSQL & ") VALUES ("
+            sSQL = sSQL & "'" & BlessSQL(txtLineID.Text) & "', "
+            sSQL = sSQL & "'" & BlessSQL(txtLineDescription.Text) & "', "
+            ' The five level discounts and both charges all start at zero, in the same order as the
+            ' column list above.
+            sSQL = sSQL & "0,"
+            sSQL = sSQL & "0,"
+            sSQL = sSQL & "0,"
+            sSQL = sSQL & "0,"
+            sSQL = sSQL & "0,"
+            sSQL = sSQL & "0,"
+            sSQL = sSQL & "0)"
+            cmd.CommandText = sSQL
+            cmd.CommandType = CommandType.Text
+            cmd.Connection = connPart
+            cmd.ExecuteNonQuery()
 
-        sSQL = "DELETE FROM product_categories"
-        cmd.CommandText = sSQL
-        cmd.CommandType = CommandType.Text
-        cmd.Connection = connPart
-        cmd.ExecuteNonQuery()
-        sSQL = "INSERT INTO product_categories (description) VALUES ("
-        sSQL = sSQL & "'" & BlessSQL(txtCategory.Text) & "')"
-        cmd.CommandText = sSQL
-        cmd.CommandType = CommandType.Text
-        cmd.Connection = connPart
-        cmd.ExecuteNonQuery()
+            sSQL = "DELETE FROM product_categories"
+            cmd.CommandText = sSQL
+            cmd.CommandType = CommandType.Text
+            cmd.Connection = connPart
+            cmd.ExecuteNonQuery()
+            sSQL = "INSERT INTO product_categories (description) VALUES ("
+            sSQL = sSQL & "'" & BlessSQL(txtCategory.Text) & "')"
+            cmd.CommandText = sSQL
+            cmd.CommandType = CommandType.Text
+            cmd.Connection = connPart
+            cmd.ExecuteNonQuery()
 
-        sSQL = "DELETE FROM price_categories"
-        cmd.CommandText = sSQL
-        cmd.CommandType = CommandType.Text
-        cmd.Connection = connPart
-        cmd.ExecuteNonQuery()
-        sSQL = "INSERT INTO price_categories (description) VALUES ("
-        sSQL = sSQL & "'" & BlessSQL(txtPriceLevel.Text) & "')"
-        cmd.CommandText = sSQL
-        cmd.CommandType = CommandType.Text
-        cmd.Connection = connPart
-        cmd.ExecuteNonQuery()
+            sSQL = "DELETE FROM price_categories"
+            cmd.CommandText = sSQL
+            cmd.CommandType = CommandType.Text
+            cmd.Connection = connPart
+            cmd.ExecuteNonQuery()
+            sSQL = "INSERT INTO price_categories (description) VALUES ("
+            sSQL = sSQL & "'" & BlessSQL(txtPriceLevel.Text) & "')"
+            cmd.CommandText = sSQL
+            cmd.CommandType = CommandType.Text
+            cmd.Connection = connPart
+            cmd.ExecuteNonQuery()
 
-        sSQL = "DELETE FROM vendors"
-        cmd.CommandText = sSQL
-        cmd.CommandType = CommandType.Text
-        cmd.Connection = connPart
-        cmd.ExecuteNonQuery()
-        sSQL = "INSERT INTO vendors (name) VALUES ("
-        sSQL = sSQL & "'" & BlessSQL(txtVendor.Text) & "')"
-        cmd.CommandText = sSQL
-        cmd.CommandType = CommandType.Text
-        cmd.Connection = connPart
-        cmd.ExecuteNonQuery()
+            sSQL = "DELETE FROM vendors"
+            cmd.CommandText = sSQL
+            cmd.CommandType = CommandType.Text
+            cmd.Connection = connPart
+            cmd.ExecuteNonQuery()
+            sSQL = "INSERT INTO vendors (name) VALUES ("
+            sSQL = sSQL & "'" & BlessSQL(txtVendor.Text) & "')"
+            cmd.CommandText = sSQL
+            cmd.CommandType = CommandType.Text
+            cmd.Connection = connPart
+            cmd.ExecuteNonQuery()
 
-        connPart.Close()
+            cmd.Transaction.Commit()
+        Catch
+            If cmd.Transaction IsNot Nothing Then cmd.Transaction.Rollback()
+            Throw
+        Finally
+            cmd.Transaction = Nothing
+            connPart.Close()
+        End Try
         ' Opens the invoice numbering step, then closes this one.
         frmInvoiceNumber.Show()
         Me.Close()
