@@ -39,62 +39,66 @@ Public Class frmStockLookup
         ' connPart, cmd and reader are shared, so each reader is closed before the next query runs
         ' on the same connection, and parameters are cleared between queries.
         connPart.Open()
-        'Firstly get the line code information line
-        sSQL = "SELECT * FROM line_codes WHERE line_code = @line_code"
-        cmd.Parameters.Clear()
-        cmd.Parameters.AddWithValue("@line_code", If(LineCode, ""))
-        cmd.CommandText = sSQL
-        cmd.CommandType = CommandType.Text
-        cmd.Connection = connPart
-        reader = cmd.ExecuteReader()
+        Try
+            'Firstly get the line code information line
+            sSQL = "SELECT * FROM line_codes WHERE line_code = @line_code"
+            cmd.Parameters.Clear()
+            cmd.Parameters.AddWithValue("@line_code", If(LineCode, ""))
+            cmd.CommandText = sSQL
+            cmd.CommandType = CommandType.Text
+            cmd.Connection = connPart
+            reader = cmd.ExecuteReader()
 
-        If reader.HasRows Then
-            reader.Read()
-            ' Shown as "code - description"; FillCustomerPrice later reads the line code back out
-            ' of this text.
-            sCode = reader("line_code") & " - " & reader("description")
-        End If
-        reader.Close()
+            If reader.HasRows Then
+                reader.Read()
+                ' Shown as "code - description"; FillCustomerPrice later reads the line code back out
+                ' of this text.
+                sCode = reader("line_code") & " - " & reader("description")
+            End If
+            reader.Close()
 
-        sSQL = "SELECT * FROM inventory WHERE part_number = @part_number"
-        sSQL = sSQL & " AND line_code = @line_code"
-        cmd.Parameters.Clear()
-        cmd.Parameters.AddWithValue("@part_number", If(PartNumber, ""))
-        cmd.Parameters.AddWithValue("@line_code", If(LineCode, ""))
-        cmd.CommandText = sSQL
-        cmd.CommandType = CommandType.Text
-        cmd.Connection = connPart
-        reader = cmd.ExecuteReader()
+            sSQL = "SELECT * FROM inventory WHERE part_number = @part_number"
+            sSQL = sSQL & " AND line_code = @line_code"
+            cmd.Parameters.Clear()
+            cmd.Parameters.AddWithValue("@part_number", If(PartNumber, ""))
+            cmd.Parameters.AddWithValue("@line_code", If(LineCode, ""))
+            cmd.CommandText = sSQL
+            cmd.CommandType = CommandType.Text
+            cmd.Connection = connPart
+            reader = cmd.ExecuteReader()
 
-        If reader.HasRows Then
-            reader.Read()
-            txtDescription.Text = CType(reader("description"), String)
-            txtLineCode.Text = sCode
-            txtPartNumber.Text = reader("part_number")
-            dRetail = reader("retail_price")
-            txtRetailPrice.Text = dRetail.ToString("C")
-        End If
-        reader.Close()
+            If reader.HasRows Then
+                reader.Read()
+                txtDescription.Text = CType(reader("description"), String)
+                txtLineCode.Text = sCode
+                txtPartNumber.Text = reader("part_number")
+                dRetail = reader("retail_price")
+                txtRetailPrice.Text = dRetail.ToString("C")
+            End If
+            reader.Close()
 
-        sSQL = "SELECT qty_on_hand, qty_on_hold, qty_on_order FROM qtys WHERE part_number = @part_number"
-        sSQL = sSQL & " AND line_code = @line_code"
-        cmd.Parameters.Clear()
-        cmd.Parameters.AddWithValue("@part_number", If(PartNumber, ""))
-        cmd.Parameters.AddWithValue("@line_code", If(LineCode, ""))
-        cmd.CommandText = sSQL
-        cmd.CommandType = CommandType.Text
-        cmd.Connection = connPart
-        reader = cmd.ExecuteReader()
+            sSQL = "SELECT qty_on_hand, qty_on_hold, qty_on_order FROM qtys WHERE part_number = @part_number"
+            sSQL = sSQL & " AND line_code = @line_code"
+            cmd.Parameters.Clear()
+            cmd.Parameters.AddWithValue("@part_number", If(PartNumber, ""))
+            cmd.Parameters.AddWithValue("@line_code", If(LineCode, ""))
+            cmd.CommandText = sSQL
+            cmd.CommandType = CommandType.Text
+            cmd.Connection = connPart
+            reader = cmd.ExecuteReader()
 
-        If reader.HasRows Then
-            reader.Read()
-            txtOnHand.Text = reader("qty_on_hand")
-            txtOnHold.Text = reader("qty_on_hold")
-            txtOnOrder.Text = reader("qty_on_order")
-        End If
-        reader.Close()
-        cmd.Parameters.Clear()
-        connPart.Close()
+            If reader.HasRows Then
+                reader.Read()
+                txtOnHand.Text = reader("qty_on_hand")
+                txtOnHold.Text = reader("qty_on_hold")
+                txtOnOrder.Text = reader("qty_on_order")
+            End If
+            reader.Close()
+            cmd.Parameters.Clear()
+        Finally
+            If reader IsNot Nothing Then reader.Close()
+            connPart.Close()
+        End Try
 
         ' Clears any customer price left from an earlier part; it is worked out again only when
         ' the customer button is pressed.
@@ -118,104 +122,113 @@ Public Class frmStockLookup
         sLevel = ""
 
         connPart.Open()
-        'First get the price level of the customer
-        sSQL = "SELECT price_category FROM customers WHERE customer_id = @customer_id"
-        cmd.Parameters.Clear()
-        cmd.Parameters.AddWithValue("@customer_id", nCustomer)
-        cmd.CommandText = sSQL
-        cmd.CommandType = CommandType.Text
-        cmd.Connection = connPart
-        reader = cmd.ExecuteReader()
-        If reader.HasRows Then
-            reader.Read()
-            nPriceCat = CheckBlankInteger(reader("price_category").ToString)
-        Else
-            dgMessage.MessageText = "Customer Not Found!"
-            dgMessage.MessageType = "OK"
-            dgMessage.ShowDialog()
-        End If
-        reader.Close()
+        Try
+            'First get the price level of the customer
+            sSQL = "SELECT price_category FROM customers WHERE customer_id = @customer_id"
+            cmd.Parameters.Clear()
+            cmd.Parameters.AddWithValue("@customer_id", nCustomer)
+            cmd.CommandText = sSQL
+            cmd.CommandType = CommandType.Text
+            cmd.Connection = connPart
+            reader = cmd.ExecuteReader()
+            If reader.HasRows Then
+                reader.Read()
+                nPriceCat = CheckBlankInteger(reader("price_category").ToString)
+            Else
+                dgMessage.MessageText = "Customer Not Found!"
+                dgMessage.MessageType = "OK"
+                dgMessage.ShowDialog()
+                Exit Sub
+            End If
+            reader.Close()
 
-        'Next get the discount level the customer is on
-        sSQL = "SELECT discount_basis FROM customers WHERE customer_id = @customer_id"
-        ' The @customer_id parameter added for the previous query is still on cmd and is reused
-        ' here.
-        cmd.CommandText = sSQL
-        cmd.CommandType = CommandType.Text
-        cmd.Connection = connPart
-        reader = cmd.ExecuteReader()
-        If reader.HasRows Then
-            reader.Read()
-            sLevel = reader("discount_basis")
-        Else
-            dgMessage.MessageText = "Customer Not Found!"
-            dgMessage.MessageType = "OK"
-            dgMessage.ShowDialog()
-        End If
-        reader.Close()
+            'Next get the discount level the customer is on
+            sSQL = "SELECT discount_basis FROM customers WHERE customer_id = @customer_id"
+            ' The @customer_id parameter added for the previous query is still on cmd and is reused
+            ' here.
+            cmd.CommandText = sSQL
+            cmd.CommandType = CommandType.Text
+            cmd.Connection = connPart
+            reader = cmd.ExecuteReader()
+            If reader.HasRows Then
+                reader.Read()
+                sLevel = reader("discount_basis")
+            Else
+                dgMessage.MessageText = "Customer Not Found!"
+                dgMessage.MessageType = "OK"
+                dgMessage.ShowDialog()
+            End If
+            reader.Close()
 
-        Select Case sLevel
-            Case "A"
-                sSQL = "SELECT level_a_discount from line_codes"
-                sSQL = sSQL & " WHERE line_code = @line_code"
-            Case "B"
-                sSQL = "SELECT level_b_discount from line_codes"
-                sSQL = sSQL & " WHERE line_code = @line_code"
-            Case "C"
-                sSQL = "SELECT level_c_discount from line_codes"
-                sSQL = sSQL & " WHERE line_code = @line_code"
-            Case "D"
-                sSQL = "SELECT level_d_discount from line_codes"
-                sSQL = sSQL & " WHERE line_code = @line_code"
-            Case "E"
-                sSQL = "SELECT level_e_discount from line_codes"
-                sSQL = sSQL & " WHERE line_code = @line_code"
-        End Select
+            Select Case sLevel
+                Case "A"
+                    sSQL = "SELECT level_a_discount from line_codes"
+                    sSQL = sSQL & " WHERE line_code = @line_code"
+                Case "B"
+                    sSQL = "SELECT level_b_discount from line_codes"
+                    sSQL = sSQL & " WHERE line_code = @line_code"
+                Case "C"
+                    sSQL = "SELECT level_c_discount from line_codes"
+                    sSQL = sSQL & " WHERE line_code = @line_code"
+                Case "D"
+                    sSQL = "SELECT level_d_discount from line_codes"
+                    sSQL = sSQL & " WHERE line_code = @line_code"
+                Case "E"
+                    sSQL = "SELECT level_e_discount from line_codes"
+                    sSQL = sSQL & " WHERE line_code = @line_code"
+                Case Else
+                    sSQL = ""
+            End Select
 
-        cmd.Parameters.Clear()
-        cmd.Parameters.AddWithValue("@line_code", Trim(GetLineCode(txtLineCode.Text)))
-        cmd.CommandText = sSQL
-        cmd.CommandType = CommandType.Text
-        cmd.Connection = connPart
-        reader = cmd.ExecuteReader()
+            If sSQL <> "" Then
+                cmd.Parameters.Clear()
+                cmd.Parameters.AddWithValue("@line_code", Trim(GetLineCode(txtLineCode.Text)))
+                cmd.CommandText = sSQL
+                cmd.CommandType = CommandType.Text
+                cmd.Connection = connPart
+                reader = cmd.ExecuteReader()
 
-        If reader.HasRows Then
-            reader.Read()
-            nLevel = reader(0)
-        End If
-        reader.Close()
+                If reader.HasRows Then
+                    reader.Read()
+                    nLevel = reader(0)
+                End If
+                reader.Close()
+            End If
 
-        'We have the level that the customer is on
+            'We have the level that the customer is on
 
-        'Look up to see if there is a special price for this part for this customer
-        sSQL = "SELECT price FROM price_list WHERE price_category = @price_category"
-        sSQL = sSQL & " AND line_code = @line_code"
-        sSQL = sSQL & " AND part_number = @part_number"
-        cmd.Parameters.Clear()
-        cmd.Parameters.AddWithValue("@price_category", nPriceCat)
-        cmd.Parameters.AddWithValue("@line_code", Trim(sLineCode))
-        cmd.Parameters.AddWithValue("@part_number", txtPartNumber.Text)
-        cmd.CommandText = sSQL
-        cmd.CommandType = CommandType.Text
-        cmd.Connection = connPart
-        reader = cmd.ExecuteReader()
+            'Look up to see if there is a special price for this part for this customer
+            sSQL = "SELECT price FROM price_list WHERE price_category = @price_category"
+            sSQL = sSQL & " AND line_code = @line_code"
+            sSQL = sSQL & " AND part_number = @part_number"
+            cmd.Parameters.Clear()
+            cmd.Parameters.AddWithValue("@price_category", nPriceCat)
+            cmd.Parameters.AddWithValue("@line_code", Trim(sLineCode))
+            cmd.Parameters.AddWithValue("@part_number", txtPartNumber.Text)
+            cmd.CommandText = sSQL
+            cmd.CommandType = CommandType.Text
+            cmd.Connection = connPart
+            reader = cmd.ExecuteReader()
 
-        ' A special price for the customer's price category and this part takes precedence over
-        ' the discount level.
-        If reader.HasRows Then
-            reader.Read()
-            dSellPrice = reader("price")
-        Else
-            ' The discount is a fraction of retail, e.g. retail 20.00 at 0.15 gives 20.00 - 3.00 =
-            ' 17.00; with no discount row nLevel stays 0 and the retail price is shown.
-            dSellPrice = dRetail - (dRetail * nLevel)
-        End If
-        reader.Close()
+            ' A special price for the customer's price category and this part takes precedence over
+            ' the discount level.
+            If reader.HasRows Then
+                reader.Read()
+                dSellPrice = reader("price")
+            Else
+                ' The discount is a fraction of retail, e.g. retail 20.00 at 0.15 gives 20.00 - 3.00 =
+                ' 17.00; with no discount row nLevel stays 0 and the retail price is shown.
+                dSellPrice = dRetail - (dRetail * nLevel)
+            End If
+            reader.Close()
 
-        txtSellPrice.Text = dSellPrice.ToString("C")
+            txtSellPrice.Text = dSellPrice.ToString("C")
 
-        cmd.Parameters.Clear()
-        connPart.Close()
+            cmd.Parameters.Clear()
+        Finally
+            If reader IsNot Nothing Then reader.Close()
+            connPart.Close()
+        End Try
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
@@ -230,7 +243,7 @@ Public Class frmStockLookup
     End Sub
 
     Private Sub btnCustomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCustomer.Click
-        If txtPartNumberLookup.Text = "" Then
+        If txtPartNumber.Text = "" Then
             dgMessage.MessageText = "Please Select a Part Number First!"
             dgMessage.MessageType = "OK"
             dgMessage.ShowDialog()
