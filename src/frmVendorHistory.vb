@@ -14,27 +14,30 @@ Public Class frmVendorHistory
         Dim conn As OleDbConnection
 
         connPart.Open()
+        Try
 
-        sSQL = "SELECT * FROM purchase_orders where vendor = ? AND order_date >= ? AND order_date < ? ORDER BY line_code, part_number"
+            sSQL = "SELECT * FROM purchase_orders where vendor = ? AND order_date >= ? AND order_date < ? ORDER BY line_code, part_number"
 
-        conn = New OleDbConnection()
-        conn.ConnectionString = strConn
+            conn = New OleDbConnection()
+            conn.ConnectionString = strConn
 
-        daOrderList = New OleDbDataAdapter(sSQL, conn)
-        ' OLE DB binds parameters by position, not by the "?" name. A Nothing VendorName is sent
-        ' as an empty string.
-        daOrderList.SelectCommand.Parameters.AddWithValue("?", If(VendorName, ""))
-        daOrderList.SelectCommand.Parameters.AddWithValue("?", FromDate.Date)
-        daOrderList.SelectCommand.Parameters.AddWithValue("?", ToDate.Date.AddDays(1))
-        dsOrderList.EnforceConstraints = False
-        daOrderList.Fill(dsOrderList, "vendor_purchase_history")
+            daOrderList = New OleDbDataAdapter(sSQL, conn)
+            ' OLE DB binds parameters by position, not by the "?" name. A Nothing VendorName is sent
+            ' as an empty string.
+            daOrderList.SelectCommand.Parameters.AddWithValue("?", If(VendorName, ""))
+            daOrderList.SelectCommand.Parameters.AddWithValue("?", FromDate.Date)
+            daOrderList.SelectCommand.Parameters.AddWithValue("?", ToDate.Date.AddDays(1))
+            dsOrderList.EnforceConstraints = False
+            daOrderList.Fill(dsOrderList, "vendor_purchase_history")
 
-        'Write the company name into the report
-        crPurchaseHistory.DataDefinition.FormulaFields("CompanyName").Text = "'" & BlessSQL(CompName) & "'"
-        'Put the data into the report viewer
-        crPurchaseHistory.SetDataSource(dsOrderList)
+            'Write the company name into the report
+            crPurchaseHistory.DataDefinition.FormulaFields("CompanyName").Text = "'" & BlessSQL(CompName) & "'"
+            'Put the data into the report viewer
+            crPurchaseHistory.SetDataSource(dsOrderList)
 
-        connPart.Close()
-        conn.Close()
+        Finally
+            connPart.Close()
+            If conn IsNot Nothing Then conn.Close()
+        End Try
     End Sub
 End Class
