@@ -31,7 +31,14 @@ Module modSales
         cmd.CommandText = sSQL
         cmd.CommandType = CommandType.Text
         cmd.Connection = connPart
-        cmd.ExecuteNonQuery()
+        If cmd.ExecuteNonQuery() = 0 Then
+            ' With no row yet the row is made; the other counters start at 10001, as this one did.
+            cmd.CommandText = "INSERT INTO system_numbers (next_invoice, next_payment, next_po) VALUES (?, 10001, 10001)"
+            cmd.Parameters.Clear()
+            cmd.Parameters.AddWithValue("@next_invoice", intNextInvoice)
+            cmd.ExecuteNonQuery()
+            cmd.Parameters.Clear()
+        End If
         connPart.Close()
 
     End Function
@@ -63,7 +70,13 @@ Module modSales
         cmd.CommandText = sSQL
         cmd.CommandType = CommandType.Text
         cmd.Connection = connPart
-        cmd.ExecuteNonQuery()
+        If cmd.ExecuteNonQuery() = 0 Then
+            cmd.CommandText = "INSERT INTO system_numbers (next_invoice, next_payment, next_po) VALUES (10001, ?, 10001)"
+            cmd.Parameters.Clear()
+            cmd.Parameters.AddWithValue("@next_payment", intNextPayment)
+            cmd.ExecuteNonQuery()
+            cmd.Parameters.Clear()
+        End If
         connPart.Close()
 
     End Function
@@ -96,7 +109,10 @@ Module modSales
         cmd.CommandText = sSQL
         cmd.CommandType = CommandType.Text
         cmd.Connection = connPart
-        cmd.ExecuteNonQuery()
+        If cmd.ExecuteNonQuery() = 0 Then
+            cmd.CommandText = "INSERT INTO system_numbers (next_invoice, next_payment, next_po) VALUES (10001, 10001, ?)"
+            cmd.ExecuteNonQuery()
+        End If
         cmd.Parameters.Clear()
         connPart.Close()
 
