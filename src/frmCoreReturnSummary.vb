@@ -27,11 +27,11 @@ Public Class frmCoreReturnSummary
         ' first row is read.
         If reader.HasRows Then
             reader.Read()
-            sVendorName = reader.Item("name")
-            sVendorAddress = reader.Item("address1")
-            sVendorCity = reader.Item("city")
-            sVendorProvince = reader.Item("province")
-            sVendorPostalCode = reader.Item("postal_code")
+            sVendorName = reader.Item("name").ToString()
+            sVendorAddress = reader.Item("address1").ToString()
+            sVendorCity = reader.Item("city").ToString()
+            sVendorProvince = reader.Item("province").ToString()
+            sVendorPostalCode = reader.Item("postal_code").ToString()
         End If
         reader.Close()
         connPart.Close()
