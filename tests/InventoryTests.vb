@@ -217,6 +217,11 @@ Public Class InventoryTests
         Assert.Equal("Filter", f.txtDescription.Text)
         Assert.Equal("6", f.txtOnHand.Text)
 
+        ' With no customer chosen there is no customer price.
+        f.cmbCustomer.SelectedIndex = -1
+        f.btnCustomer.PerformClick()
+        Assert.Equal({"Customer Not Found!"}, Messages)
+        Assert.Equal("", f.txtSellPrice.Text)
         f.cmbCustomer.SelectedValue = 7
         f.btnCustomer.PerformClick()
         Assert.Equal(15.0, TrimDollar(f.txtSellPrice.Text))

@@ -73,6 +73,8 @@ Public Class MaintenanceTests
         f.Level_a_discountTextBox.Text = "5%"
         f.Line_codesBindingNavigatorSaveItem.PerformClick() : Application.DoEvents()
         Assert.Equal(0.05, CDbl(Scalar("SELECT level_a_discount FROM line_codes WHERE line_code = 'CD'")), 6)
+        ' The saved code is the key of the next save, so it can't be edited any more.
+        Assert.False(f.Line_codeTextBox.Enabled)
         ' Done closes after an add, and after a pick and an edit; the shown "10.00 %" stays 0.1.
         f.btnDone.PerformClick() : Application.DoEvents()
         Assert.True(f.IsDisposed)

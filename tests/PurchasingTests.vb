@@ -88,6 +88,10 @@ Public Class PurchasingTests
         Dim f As New frmReceivePO
         f.Show() : Application.DoEvents()
         f.btnOpen.PerformClick()
+        ' A typing slip in Received stops the receive and leaves the order as it was.
+        f.gridPO.Rows(0).Cells(7).Value = "8x"
+        Assert.ThrowsAny(Of Exception)(Sub() f.btnReceive.PerformClick())
+        Assert.Equal("700 8 0|701 1 0", Scalar("SELECT group_concat(po_number || ' ' || qty_ordered || ' ' || closed, '|') FROM (SELECT * FROM purchase_orders ORDER BY po_number)"))
         f.gridPO.Rows(0).Cells(7).Value = "8"
         f.btnReceive.PerformClick() : Application.DoEvents()
         Assert.Equal(13L, Scalar("SELECT qty_on_hand FROM qtys"))
@@ -120,15 +124,21 @@ Public Class PurchasingTests
     <Fact>
     Public Sub CoreAndDefectiveReturnsReachTheirSummaries()
         NewDatabase()
-        Exec("INSERT INTO vendors (name, city) VALUES ('Acme', 'Regina')")
+        ' Maintain Vendors stores the boxes left empty as nulls.
+        Exec("INSERT INTO vendors (name, address1, city) VALUES ('Acme', NULL, 'Regina')")
         Exec("INSERT INTO vendors (name, city) VALUES ('Bolt', 'Estevan')")
         AddPart("P1", 1, 0, 1, 0, 0, 0)
+        AddPart("P2", 1, 0, 1, 0, 0, 0)
         Exec("INSERT INTO core_inventory (line_code, part_number, description, quantity) VALUES ('AC', 'P1', 'Alt - Core Return', 3)")
+        Exec("INSERT INTO core_inventory (line_code, part_number, description, quantity) VALUES ('AC', 'P2', 'Alt - Core Return', 4)")
         Exec("INSERT INTO defective_parts (line_code, part_number, description, quantity) VALUES ('AC', 'P1', 'Alternator', 2)")
+        Exec("INSERT INTO defective_parts (line_code, part_number, description, quantity) VALUES ('AC', 'P2', 'Alternator', 1)")
 
         Dim core As New frmCoreReturn
         core.Show() : Application.DoEvents()
         core.gridReturn.Rows(0).Cells(6).Value = "2"
+        ' A Returned cell the user cleared holds a database null; its row is skipped.
+        core.gridReturn.Rows(1).Cells(6).Value = DBNull.Value
         core.btnProcess.PerformClick() : Application.DoEvents()
         Assert.Equal("Alt 2 7.5 15", Scalar("SELECT description || ' ' || quantity || ' ' || cost || ' ' || extended FROM product_returns"))
         Assert.Equal(1L, Scalar("SELECT quantity FROM core_inventory"))
@@ -139,9 +149,10 @@ Public Class PurchasingTests
 
         Dim defective As New frmDefectiveReturn
         defective.Show() : Application.DoEvents()
+        defective.gridReturn.Rows(1).Cells(6).Value = DBNull.Value
         defective.btnProcess.PerformClick() : Application.DoEvents()
         Assert.Equal("Alternator 2 20 40", Scalar("SELECT description || ' ' || quantity || ' ' || cost || ' ' || extended FROM product_returns"))
-        Assert.Equal(0L, Scalar("SELECT count(*) FROM defective_parts"))
+        Assert.Equal("P2", Scalar("SELECT group_concat(part_number) FROM defective_parts"))
         Dim defectiveSummary = BRALENO.My.MyProject.Forms.frmDefectiveReturnSummary
         Assert.Equal("'Acme'", defectiveSummary.crDefectiveReturnReport.DataDefinition.FormulaFields("VendorName").Text)
         Assert.Equal(1, defectiveSummary.crDefectiveReturnReport.Data.Tables("product_returns").Rows.Count)

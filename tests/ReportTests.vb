@@ -194,5 +194,14 @@ Public Class ReportTests
         Assert.Equal("1|2", Column(Rows(r.crvLostSales, "lost_sales"), "part_number"))
         Assert.Equal("'" & Format(#1/31/2026#, "MMM - yyyy") & " to " & Format(#2/28/2026#, "MMM - yyyy") & "'", Formula(r.crvLostSales, "DateRange"))
         r.Close()
+        ' To chosen first keeps its pick when From changes.
+        f = New frmPrintPeriodSelect With {.ReportName = "Lost Sales"}
+        f.Show() : Application.DoEvents()
+        f.cmbToPeriod.SelectedValue = 3
+        f.cmbFromPeriod.SelectedValue = 2
+        f.btnPrint.PerformClick() : Application.DoEvents()
+        r = BRALENO.My.MyProject.Forms.frmReportViewbyDate
+        Assert.Equal("2|3", Column(Rows(r.crvLostSales, "lost_sales"), "part_number"))
+        r.Close()
     End Sub
 End Class

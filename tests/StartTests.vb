@@ -108,6 +108,10 @@ Public Class StartTests
         IO.Directory.CreateDirectory(folder)
         Dim f As New frmServerSetup
         f.Show() : Application.DoEvents()
+        ' A folder that doesn't exist is refused, and the setup goes on.
+        f.txtDataLocation.Text = folder & "/missing"
+        f.btnNext.PerformClick() : Application.DoEvents()
+        Assert.Equal({"Please enter a valid location for data storage"}, Messages)
         f.txtDataLocation.Text = folder
         f.btnNext.PerformClick() : Application.DoEvents()
         If made Then IO.File.Delete(installed)
@@ -159,6 +163,12 @@ Public Class StartTests
         Assert.Equal("GST  # 123", Tax1Print)
         Assert.Equal("PST", Tax2Print)
         Assert.Equal("Thank you!", InvoiceMessage)
+        ' A rate that isn't a number keeps the stored taxes, and the other screens keep working.
+        p.btnTax.PerformClick() : Application.DoEvents()
+        p.txtTax1Rate.Text = "five"
+        Assert.ThrowsAny(Of Exception)(Sub() p.btnUpdateTaxes.PerformClick())
+        Assert.Equal("GST", Scalar("SELECT first_tax_name FROM tax_authorities"))
+        Assert.Equal(ConnectionState.Closed, connPart.State)
         p.Close()
     End Sub
 
