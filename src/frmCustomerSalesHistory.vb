@@ -15,33 +15,36 @@ Public Class frmCustomerSalesHistory
 
         'Open the local database connection
         connPart.Open()
+        Try
 
-        'Get the sales history for the customer
-        sSQL = "SELECT * FROM sales_analysis where customer_name = ? AND sale_date >= ? AND sale_date < ? ORDER BY line_code, part_number"
+            'Get the sales history for the customer
+            sSQL = "SELECT * FROM sales_analysis where customer_name = ? AND sale_date >= ? AND sale_date < ? ORDER BY line_code, part_number"
 
-        'Create an ADO.net connection for reading the report data
-        oleConnect = New OleDbConnection
-        oleConnect.ConnectionString = strConn
+            'Create an ADO.net connection for reading the report data
+            oleConnect = New OleDbConnection
+            oleConnect.ConnectionString = strConn
 
-        'Create the adapter that will go and get all of the parts based on the query clause passed into the adapter.
-        'Then, open and fill the dataset with the sales history information
-        oleCommand = New OleDbDataAdapter(sSQL, oleConnect)
-        ' OleDb binds the ? placeholder by position, not by name; a name that was never set is
-        ' sent as an empty string rather than Nothing.
-        oleCommand.SelectCommand.Parameters.AddWithValue("@customer_name", If(CustomerName, ""))
-        oleCommand.SelectCommand.Parameters.AddWithValue("@from_date", FromDate.Date)
-        oleCommand.SelectCommand.Parameters.AddWithValue("@to_date", ToDate.Date.AddDays(1))
-        dsOrders.EnforceConstraints = False
-        ' Rows from sales_analysis are stored under the dataset table name customer_sales_history,
-        ' not under their source table name.
-        oleCommand.Fill(dsOrders, "customer_sales_history")
+            'Create the adapter that will go and get all of the parts based on the query clause passed into the adapter.
+            'Then, open and fill the dataset with the sales history information
+            oleCommand = New OleDbDataAdapter(sSQL, oleConnect)
+            ' OleDb binds the ? placeholder by position, not by name; a name that was never set is
+            ' sent as an empty string rather than Nothing.
+            oleCommand.SelectCommand.Parameters.AddWithValue("@customer_name", If(CustomerName, ""))
+            oleCommand.SelectCommand.Parameters.AddWithValue("@from_date", FromDate.Date)
+            oleCommand.SelectCommand.Parameters.AddWithValue("@to_date", ToDate.Date.AddDays(1))
+            dsOrders.EnforceConstraints = False
+            ' Rows from sales_analysis are stored under the dataset table name customer_sales_history,
+            ' not under their source table name.
+            oleCommand.Fill(dsOrders, "customer_sales_history")
 
-        crSalesHistory.DataDefinition.FormulaFields("CompanyName").Text = "'" & BlessSQL(CompName) & "'"
+            crSalesHistory.DataDefinition.FormulaFields("CompanyName").Text = "'" & BlessSQL(CompName) & "'"
 
-        crSalesHistory.SetDataSource(dsOrders)
+            crSalesHistory.SetDataSource(dsOrders)
 
-        connPart.Close()
-        oleConnect.Close()
+            oleConnect.Close()
+        Finally
+            connPart.Close()
+        End Try
     End Sub
 
 End Class
