@@ -1,7 +1,7 @@
 Public Class frmInventorySalesReportOptions
 
     '<Summary> Setup the form to show available options </Summary>
-    Private Sub frmSalesReportOptions_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmInventorySalesReportOptions_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'Set Line Codes Connection String
         Line_codesTableAdapter.Connection.ConnectionString = strPartsConn

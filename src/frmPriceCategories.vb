@@ -1,6 +1,6 @@
 Public Class frmPriceCategories
 
-    Private Sub frmCategories_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmPriceCategories_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Must precede Fill, which opens this connection.
         Me.Price_categoriesTableAdapter.Connection.ConnectionString = strPartsConn
         Me.Price_categoriesTableAdapter.Fill(Me.DsLists.price_categories)
