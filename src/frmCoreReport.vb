@@ -7,7 +7,7 @@ Public Class frmCoreReport
     Private Sub frmCoreReport_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim oleConnect As OleDbConnection
-        Dim oleCommand As OleDbDataAdapter
+        Dim oleAdapter As OleDbDataAdapter
         Dim dsOrders As New dsOrders
 
         'Open the local database connection
@@ -27,11 +27,11 @@ Public Class frmCoreReport
 
             'Create the adapter that will go and get all of the parts based on the query clause passed into the adapter.
             'Then, open and fill the dataset with the core inventory information
-            oleCommand = New OleDbDataAdapter(sSQL, oleConnect)
+            oleAdapter = New OleDbDataAdapter(sSQL, oleConnect)
             dsOrders.EnforceConstraints = False
             ' Rows are stored in the dsOrders table named core_inventory; only parts with an inventory
             ' row matching on both line code and part number appear.
-            oleCommand.Fill(dsOrders, "core_inventory")
+            oleAdapter.Fill(dsOrders, "core_inventory")
 
             ' The formula text is a Crystal string literal, so the company name is wrapped in single
             ' quotes.

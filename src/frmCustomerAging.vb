@@ -53,7 +53,7 @@ Public Class frmCustomerAging
     Private Sub PrintReport()
 
         Dim oleConnect As OleDbConnection
-        Dim oleCommand As OleDbDataAdapter
+        Dim oleAdapter As OleDbDataAdapter
         Dim dsOrders As New dsOrders
 
         'Open the local database connection
@@ -68,9 +68,9 @@ Public Class frmCustomerAging
 
         'Create the adapter that will go and get all of the records based on the query clause passed into the adapter.
         'Then, open and fill the dataset with the aged report information
-        oleCommand = New OleDbDataAdapter(sSQL, oleConnect)
+        oleAdapter = New OleDbDataAdapter(sSQL, oleConnect)
         dsOrders.EnforceConstraints = False
-        oleCommand.Fill(dsOrders, "customer_aged_report")
+        oleAdapter.Fill(dsOrders, "customer_aged_report")
 
         crAgedReport.DataDefinition.FormulaFields("CompanyName").Text = "'" & BlessSQL(CompName) & "'"
 

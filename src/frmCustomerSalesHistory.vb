@@ -10,7 +10,7 @@ Public Class frmCustomerSalesHistory
 
     Private Sub frmCustomerSalesHistory_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim oleConnect As OleDbConnection
-        Dim oleCommand As OleDbDataAdapter
+        Dim oleAdapter As OleDbDataAdapter
         Dim dsOrders As New dsOrders
 
         'Open the local database connection
@@ -26,16 +26,16 @@ Public Class frmCustomerSalesHistory
 
             'Create the adapter that will go and get all of the parts based on the query clause passed into the adapter.
             'Then, open and fill the dataset with the sales history information
-            oleCommand = New OleDbDataAdapter(sSQL, oleConnect)
+            oleAdapter = New OleDbDataAdapter(sSQL, oleConnect)
             ' OleDb binds the ? placeholder by position, not by name; a name that was never set is
             ' sent as an empty string rather than Nothing.
-            oleCommand.SelectCommand.Parameters.AddWithValue("@customer_name", If(CustomerName, ""))
-            oleCommand.SelectCommand.Parameters.AddWithValue("@from_date", FromDate.Date)
-            oleCommand.SelectCommand.Parameters.AddWithValue("@to_date", ToDate.Date.AddDays(1))
+            oleAdapter.SelectCommand.Parameters.AddWithValue("@customer_name", If(CustomerName, ""))
+            oleAdapter.SelectCommand.Parameters.AddWithValue("@from_date", FromDate.Date)
+            oleAdapter.SelectCommand.Parameters.AddWithValue("@to_date", ToDate.Date.AddDays(1))
             dsOrders.EnforceConstraints = False
             ' Rows from sales_analysis are stored under the dataset table name customer_sales_history,
             ' not under their source table name.
-            oleCommand.Fill(dsOrders, "customer_sales_history")
+            oleAdapter.Fill(dsOrders, "customer_sales_history")
 
             crSalesHistory.DataDefinition.FormulaFields("CompanyName").Text = "'" & BlessSQL(CompName) & "'"
 

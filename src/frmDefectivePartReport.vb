@@ -18,17 +18,17 @@ Public Class frmDefectivePartReport
             sSQL += " ORDER BY defective_parts.line_code, defective_parts.part_number"
 
             'create our data objects
-            Dim conPart As New OleDbConnection
-            conPart.ConnectionString = strConn
+            Dim oleConnect As New OleDbConnection
+            oleConnect.ConnectionString = strConn
             ' The adapter opens and closes this connection itself during Fill, since it is passed
             ' closed.
-            Dim objDb As New OleDbDataAdapter(sSQL, conPart)
+            Dim oleAdapter As New OleDbDataAdapter(sSQL, oleConnect)
 
             ' Constraints are off so the typed dataset does not reject the joined rows.
             dsDtl.EnforceConstraints = False
 
             'fill the data table
-            objDb.Fill(dsDtl, "defective_parts")
+            oleAdapter.Fill(dsDtl, "defective_parts")
 
             'Set the CompanyName
             crDefectivePart.DataDefinition.FormulaFields("CompanyName").Text = "'" & BlessSQL(CompName) & "'"
@@ -36,7 +36,7 @@ Public Class frmDefectivePartReport
             'set the datasource
             crDefectivePart.SetDataSource(dsDtl)
 
-            conPart.Close()
+            oleConnect.Close()
         Finally
             'close the connection
             connPart.Close()

@@ -4,7 +4,7 @@ Public Class frmInventoryMaster
 
     Private Sub frmInventoryMaster_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim oleConnect As OleDbConnection
-        Dim oleCommand As OleDbDataAdapter
+        Dim oleAdapter As OleDbDataAdapter
         Dim dsReport As New dsInventoryReports
 
         'Get every part with its category, vendor, costs, prices and quantities
@@ -15,9 +15,9 @@ Public Class frmInventoryMaster
         oleConnect.ConnectionString = strConn
 
         'Fill the dataset with the master inventory listing
-        oleCommand = New OleDbDataAdapter(sSQL, oleConnect)
+        oleAdapter = New OleDbDataAdapter(sSQL, oleConnect)
         dsReport.EnforceConstraints = False
-        oleCommand.Fill(dsReport, "master_inventory")
+        oleAdapter.Fill(dsReport, "master_inventory")
 
         crInventoryMaster.DataDefinition.FormulaFields("CompanyName").Text = "'" & BlessSQL(CompName) & "'"
 

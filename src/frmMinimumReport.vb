@@ -4,7 +4,7 @@ Public Class frmMinimumReport
 
     Private Sub frmMinimumReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim oleConnect As OleDbConnection
-        Dim oleCommand As OleDbDataAdapter
+        Dim oleAdapter As OleDbDataAdapter
         Dim dsReport As New dsInventoryReports
 
         'Get every part with its minimums, multiple and re-order quantity
@@ -15,9 +15,9 @@ Public Class frmMinimumReport
         oleConnect.ConnectionString = strConn
 
         'Fill the dataset with the minimums and multiples
-        oleCommand = New OleDbDataAdapter(sSQL, oleConnect)
+        oleAdapter = New OleDbDataAdapter(sSQL, oleConnect)
         dsReport.EnforceConstraints = False
-        oleCommand.Fill(dsReport, "minimum_quantities")
+        oleAdapter.Fill(dsReport, "minimum_quantities")
 
         crMinimumReport.DataDefinition.FormulaFields("CompanyName").Text = "'" & BlessSQL(CompName) & "'"
 

@@ -9,15 +9,15 @@ Public Class frmOpenOrder
 
     Private Sub frmOpenOrder_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim oleConnect As OleDbConnection
-        Dim oleCommand As OleDbDataAdapter
+        Dim oleAdapter As OleDbDataAdapter
 
         oleConnect = New OleDbConnection
         oleConnect.ConnectionString = strConn
 
         sSQL = "SELECT * FROM order_header_list ORDER BY order_number"
-        oleCommand = New OleDbDataAdapter(sSQL, oleConnect)
+        oleAdapter = New OleDbDataAdapter(sSQL, oleConnect)
         DsOrders.EnforceConstraints = False
-        oleCommand.Fill(DsOrders, "order_header_list")
+        oleAdapter.Fill(DsOrders, "order_header_list")
         oleConnect.Close()
     End Sub
 

@@ -5,7 +5,7 @@ Public Class frmPrintStatements
     Private Sub frmPrintStatements_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim oleConnect As OleDbConnection
-        Dim oleCommand As OleDbDataAdapter
+        Dim oleAdapter As OleDbDataAdapter
 
         'List the period ends, the latest first
         sSQL = "SELECT ID, period_end, closed FROM periods ORDER BY period_end DESC"
@@ -13,8 +13,8 @@ Public Class frmPrintStatements
         oleConnect = New OleDbConnection
         oleConnect.ConnectionString = strConn
 
-        oleCommand = New OleDbDataAdapter(sSQL, oleConnect)
-        oleCommand.Fill(DsLists.periods)
+        oleAdapter = New OleDbDataAdapter(sSQL, oleConnect)
+        oleAdapter.Fill(DsLists.periods)
 
         oleConnect.Close()
 
@@ -45,7 +45,7 @@ Public Class frmPrintStatements
     Friend Sub CreateStatements(ByVal Period As Integer)
 
         Dim oleConnect As OleDbConnection
-        Dim oleCommand As OleDbDataAdapter
+        Dim oleAdapter As OleDbDataAdapter
         Dim dtCustomers As New DataTable
         Dim drCustomer As DataRow
 
@@ -53,8 +53,8 @@ Public Class frmPrintStatements
         sSQL = "SELECT customer_id, current_balance FROM customers ORDER BY customer_id"
         oleConnect = New OleDbConnection
         oleConnect.ConnectionString = strConn
-        oleCommand = New OleDbDataAdapter(sSQL, oleConnect)
-        oleCommand.Fill(dtCustomers)
+        oleAdapter = New OleDbDataAdapter(sSQL, oleConnect)
+        oleAdapter.Fill(dtCustomers)
         oleConnect.Close()
 
         connPart.Open()
@@ -164,7 +164,7 @@ Public Class frmPrintStatements
     Private Sub PrintStatements(ByVal Period As Integer)
 
         Dim oleConnect As OleDbConnection
-        Dim oleCommand As OleDbDataAdapter
+        Dim oleAdapter As OleDbDataAdapter
         Dim dsReport As New dsReport
 
         sSQL = "SELECT * FROM statement_print WHERE period = ? ORDER BY customer, transaction_date, transaction_number"
@@ -173,10 +173,10 @@ Public Class frmPrintStatements
         oleConnect = New OleDbConnection
         oleConnect.ConnectionString = strConn
 
-        oleCommand = New OleDbDataAdapter(sSQL, oleConnect)
-        oleCommand.SelectCommand.Parameters.AddWithValue("@period", Period)
+        oleAdapter = New OleDbDataAdapter(sSQL, oleConnect)
+        oleAdapter.SelectCommand.Parameters.AddWithValue("@period", Period)
         dsReport.EnforceConstraints = False
-        oleCommand.Fill(dsReport, "statement_print")
+        oleAdapter.Fill(dsReport, "statement_print")
 
         crStatement.DataDefinition.FormulaFields("CompanyName").Text = "'" & BlessSQL(CompName) & "'"
 

@@ -101,7 +101,7 @@ Public Class frmReceivedOnAccount
     Private Sub PrintReceipt(ByVal PaymentNumber As Integer)
 
         Dim oleConnect As OleDbConnection
-        Dim oleCommand As OleDbDataAdapter
+        Dim oleAdapter As OleDbDataAdapter
         Dim dsOrders As New dsOrders
 
         sSQL = "SELECT * FROM payment_print WHERE payment_number = ?"
@@ -110,10 +110,10 @@ Public Class frmReceivedOnAccount
         oleConnect = New OleDbConnection
         oleConnect.ConnectionString = strConn
 
-        oleCommand = New OleDbDataAdapter(sSQL, oleConnect)
-        oleCommand.SelectCommand.Parameters.AddWithValue("@payment_number", PaymentNumber)
+        oleAdapter = New OleDbDataAdapter(sSQL, oleConnect)
+        oleAdapter.SelectCommand.Parameters.AddWithValue("@payment_number", PaymentNumber)
         dsOrders.EnforceConstraints = False
-        oleCommand.Fill(dsOrders, "payment_print")
+        oleAdapter.Fill(dsOrders, "payment_print")
 
         crReceipt.DataDefinition.FormulaFields("CompanyName").Text = "'" & BlessSQL(CompName) & "'"
 

@@ -5,7 +5,7 @@ Public Class frmReprintInvoice
     Private Sub frmReprintInvoice_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim oleConnect As OleDbConnection
-        Dim oleCommand As OleDbDataAdapter
+        Dim oleAdapter As OleDbDataAdapter
 
         'List the invoices, the latest first
         sSQL = "SELECT * FROM invoice_header_reprint ORDER BY invoice_number DESC"
@@ -13,9 +13,9 @@ Public Class frmReprintInvoice
         oleConnect = New OleDbConnection
         oleConnect.ConnectionString = strConn
 
-        oleCommand = New OleDbDataAdapter(sSQL, oleConnect)
+        oleAdapter = New OleDbDataAdapter(sSQL, oleConnect)
         DsOrders.EnforceConstraints = False
-        oleCommand.Fill(DsOrders, "invoice_header_reprint")
+        oleAdapter.Fill(DsOrders, "invoice_header_reprint")
 
         oleConnect.Close()
 

@@ -212,17 +212,17 @@ Module modSales
     Public Sub FillInvoice(ByVal Invoice As crInvoice, ByVal InvoiceNumber As Integer)
 
         Dim oleConnect As OleDb.OleDbConnection
-        Dim oleCommand As OleDb.OleDbDataAdapter
+        Dim oleAdapter As OleDb.OleDbDataAdapter
         Dim dsInvoice As New dsOrders
 
         oleConnect = New OleDb.OleDbConnection
         oleConnect.ConnectionString = strConn
 
         sSQL = "SELECT * FROM invoice_print WHERE invoice_number = ? ORDER BY ID"
-        oleCommand = New OleDb.OleDbDataAdapter(sSQL, oleConnect)
-        oleCommand.SelectCommand.Parameters.AddWithValue("@invoice_number", InvoiceNumber)
+        oleAdapter = New OleDb.OleDbDataAdapter(sSQL, oleConnect)
+        oleAdapter.SelectCommand.Parameters.AddWithValue("@invoice_number", InvoiceNumber)
         dsInvoice.EnforceConstraints = False
-        oleCommand.Fill(dsInvoice, "invoice_print")
+        oleAdapter.Fill(dsInvoice, "invoice_print")
         oleConnect.Close()
 
         ' Formula texts are Crystal string literals, so each value is wrapped in single quotes.
