@@ -1,11 +1,7 @@
 Public Class frmReceivePO
 
     Private Sub frmReceivePO_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim PartsConn As String
-
-        PartsConn = strPartsConn
-
-        Purchase_order_listTableAdapter.Connection.ConnectionString = PartsConn
+        Purchase_order_listTableAdapter.Connection.ConnectionString = strPartsConn
         Purchase_order_listTableAdapter.Fill(DsPurchases.purchase_order_list)
         ' Mono drops the combo's selection when two or more rows arrive after binding.
         cmbPO.SelectedIndex = PurchaseorderlistBindingSource.Position
@@ -69,9 +65,7 @@ Public Class frmReceivePO
         Dim intQty As Integer
         Dim NewUnitCost As Double
         Dim NewCoreCharge As Double
-        Dim NewLineCode As String
-        Dim NewProductCode As String
-        Dim dteReceiveDate As Date
+        Dim dteOrderDate As Date
 
         connInsert.Open()
         Dim trans As IDbTransaction = Nothing
@@ -108,8 +102,8 @@ Public Class frmReceivePO
 
                 ' Changeable part of the SQL string adding the actual information being saved
                 sSQL = sSQL & CDbl(gridPO.Rows(intRows).Cells(0).Value) & ", "
-                dteReceiveDate = (gridPO.Rows(intRows).Cells(1).Value)
-                sSQL = sSQL & "'" & Format(dteReceiveDate, "yyyy-MM-dd") & "', "
+                dteOrderDate = (gridPO.Rows(intRows).Cells(1).Value)
+                sSQL = sSQL & "'" & Format(dteOrderDate, "yyyy-MM-dd") & "', "
                 sSQL = sSQL & "'" & BlessSQL(gridPO.Rows(intRows).Cells(2).Value) & "', "
                 sSQL = sSQL & "'" & BlessSQL(gridPO.Rows(intRows).Cells(3).Value) & "', "
                 sSQL = sSQL & "'" & BlessSQL(gridPO.Rows(intRows).Cells(4).Value) & "', "
@@ -127,8 +121,6 @@ Public Class frmReceivePO
                 cmdInsert.Connection = connInsert
                 cmdInsert.ExecuteNonQuery()
 
-                NewLineCode = gridPO.Rows(intRows).Cells(3).Value
-                NewProductCode = gridPO.Rows(intRows).Cells(4).Value
                 intQty = gridPO.Rows(intRows).Cells(7).Value
                 NewUnitCost = gridPO.Rows(intRows).Cells(8).Value
                 NewCoreCharge = gridPO.Rows(intRows).Cells(9).Value
