@@ -49,8 +49,8 @@ Public Class frmReportViewbyDate
     End Sub
 #Region "Static Reports"
     Private Sub LostSales()
-        Dim daOrderList As OleDbDataAdapter
-        Dim dsOrderList As New dsOrders
+        Dim daLostSales As OleDbDataAdapter
+        Dim dsLostSales As New dsOrders
         Dim conn As OleDbConnection
 
         ' BuildPeriodRange opens and closes connPart itself, so it must finish first. Opening an
@@ -66,9 +66,9 @@ Public Class frmReportViewbyDate
             conn = New OleDbConnection()
             conn.ConnectionString = strConn
 
-            daOrderList = New OleDbDataAdapter(sSQL, conn)
-            dsOrderList.EnforceConstraints = False
-            daOrderList.Fill(dsOrderList, "lost_sales")
+            daLostSales = New OleDbDataAdapter(sSQL, conn)
+            dsLostSales.EnforceConstraints = False
+            daLostSales.Fill(dsLostSales, "lost_sales")
 
             'Write the company name into the report
             crLostSales.DataDefinition.FormulaFields("CompanyName").Text = "'" & BlessSQL(CompName) & "'"
@@ -76,7 +76,7 @@ Public Class frmReportViewbyDate
             crLostSales.DataDefinition.FormulaFields("DateRange").Text = "'" & BlessSQL(strPeriodRange) & "'"
 
             'Put the data into the report viewer
-            crLostSales.SetDataSource(dsOrderList)
+            crLostSales.SetDataSource(dsLostSales)
 
         Finally
             connPart.Close()
