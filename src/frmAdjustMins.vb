@@ -27,14 +27,14 @@ Public Class frmAdjustMins
         Dim iLine As Integer
         Dim iQty As Integer
         Dim iTotal As Integer
-        Dim iSum As Integer
+        Dim iAverage As Integer
         Dim sPeriods As String = ""
         Dim iDivisor As Integer = 0
         Dim iMult As Integer
         Dim sLine As String = ""
         Dim sPart As String = ""
         Dim sDesc As String = ""
-        Dim iNewMin As Integer = 0
+        Dim iOrigMultiple As Integer = 0
         Dim iOldMin As Integer = 0
         Dim iAbs As Integer = 0
         Dim iInc As Integer = 0
@@ -116,7 +116,7 @@ Public Class frmAdjustMins
                         End If
                         ' Keeps the original multiple for the report's multiple column, because
                         ' the round-up loop below changes iMult.
-                        iNewMin = iMult
+                        iOrigMultiple = iMult
 
                         'select total sales for the part during the passed periods
                         sSQL = "SELECT sales AS total_sales FROM sales_history"
@@ -152,24 +152,24 @@ Public Class frmAdjustMins
                                 ' All periods are zero and zero periods are ignored, so the
                                 ' divisor is 0. The average is taken as 0, and the minimum becomes
                                 ' one multiple.
-                                iSum = 0
+                                iAverage = 0
                             Else
                                 ' CInt rounds halves to even. For example, sales of 10, 0 and 5
                                 ' with zero periods ignored give 15 / 2 = 7.5, which becomes 8.
                                 ' With zero periods counted they give 15 / 3 = 5.
-                                iSum = CInt(iTotal / iInc)
+                                iAverage = CInt(iTotal / iInc)
                             End If
 
                             'if the average is less than the mutiple or zero then just use a mutiple
                             'if the average is greater than the mutiple, round to the next mutiple
-                            If iSum < iMult Then
+                            If iAverage < iMult Then
                                 iQty = iMult
                             Else
                                 iDivisor = iMult
                                 ' Steps up in whole multiples until the average is reached. For
                                 ' example, with multiple 6 and average 14 it goes 6, 12, 18,
                                 ' giving 18. An average equal to the multiple stays unchanged.
-                                Do Until iMult >= iSum
+                                Do Until iMult >= iAverage
                                     iMult = iMult + iDivisor
                                 Loop
                                 iQty = iMult
@@ -209,7 +209,7 @@ Public Class frmAdjustMins
                                         sSQL = sSQL & "'" & BlessSQL(sLine) & "',"
                                         sSQL = sSQL & "'" & BlessSQL(sPart) & "',"
                                         sSQL = sSQL & "'" & BlessSQL(sDesc) & "',"
-                                        sSQL = sSQL & iNewMin.ToString & ","
+                                        sSQL = sSQL & iOrigMultiple.ToString & ","
                                         sSQL = sSQL & iAbs.ToString & ","
                                         sSQL = sSQL & iOldMin.ToString & ","
                                         sSQL = sSQL & iQty.ToString & ")"
@@ -233,7 +233,7 @@ Public Class frmAdjustMins
                                     sSQL = sSQL & "'" & BlessSQL(sLine) & "',"
                                     sSQL = sSQL & "'" & BlessSQL(sPart) & "',"
                                     sSQL = sSQL & "'" & BlessSQL(sDesc) & "',"
-                                    sSQL = sSQL & iNewMin.ToString & ","
+                                    sSQL = sSQL & iOrigMultiple.ToString & ","
                                     sSQL = sSQL & iAbs.ToString & ","
                                     sSQL = sSQL & iOldMin.ToString & ","
                                     sSQL = sSQL & iQty.ToString & ")"
