@@ -55,7 +55,7 @@ Public Class frmCoreReturn
         Dim iRow As Integer
         Dim dCost As Double
         Dim dExt As Double
-        Dim iTotReturns As Integer
+        Dim iCoreQty As Integer
         Dim iReturnQty As Integer
         Dim sDesc As String
 
@@ -77,7 +77,7 @@ Public Class frmCoreReturn
             For iRow = 0 To gridReturn.Rows.Count - 1
                 ' Blank cells are skipped. Text that is not a number throws when converted below.
                 If Convert.ToString(gridReturn.Rows(iRow).Cells(6).Value) <> "" Then
-                    iTotReturns = gridReturn.Rows(iRow).Cells(5).Value
+                    iCoreQty = gridReturn.Rows(iRow).Cells(5).Value
                     iReturnQty = gridReturn.Rows(iRow).Cells(6).Value
                     'insert return record
                     If iReturnQty > 0 Then
@@ -103,7 +103,7 @@ Public Class frmCoreReturn
                         End With
                         cmd.ExecuteNonQuery()
                         'update or delete core inventory
-                        If iTotReturns > iReturnQty Then
+                        If iCoreQty > iReturnQty Then
                             sSQL = "UPDATE core_inventory SET quantity = quantity - " & CStr(iReturnQty)
                             sSQL = sSQL & " WHERE line_code = '" & BlessSQL(gridReturn.Rows(iRow).Cells(2).Value) & "'"
                             sSQL = sSQL & " AND part_number = '" & BlessSQL(gridReturn.Rows(iRow).Cells(3).Value) & "'"
