@@ -35,7 +35,7 @@ Public Class frmCustomerSalesSelect
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
 
-        Dim test As Boolean = True
+        Dim blnNoneSelected As Boolean = True
 
         ' Commit the cell being edited so a checkbox just clicked is counted.
         gridCustomers.EndEdit()
@@ -43,11 +43,11 @@ Public Class frmCustomerSalesSelect
         Dim x As Integer
         For x = 0 To gridCustomers.Rows.Count - 1
             If CBool(gridCustomers.Rows(x).Cells(2).Value) = True Then
-                test = False
+                blnNoneSelected = False
             End If
         Next
 
-        If test = True Then
+        If blnNoneSelected = True Then
             dgMessage.MessageText = "Please Select at Least One Customer!"
             dgMessage.MessageType = "OK"
             dgMessage.ShowDialog()

@@ -36,7 +36,7 @@ Public Class frmInventorySalesReportOptions
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
 
-        Dim test As Boolean = True
+        Dim blnNoneSelected As Boolean = True
 
         ' Commit the cell being edited so a checkbox just clicked is counted.
         gridLineCodes.EndEdit()
@@ -44,11 +44,11 @@ Public Class frmInventorySalesReportOptions
         Dim x As Integer
         For x = 0 To gridLineCodes.Rows.Count - 1
             If CBool(gridLineCodes.Rows(x).Cells(2).Value) = True Then
-                test = False
+                blnNoneSelected = False
             End If
         Next
 
-        If test = True Then
+        If blnNoneSelected = True Then
             dgMessage.MessageText = "Please Select at Least One Line Code!"
             dgMessage.MessageType = "OK"
             dgMessage.ShowDialog()
