@@ -139,13 +139,13 @@ Public Class frmPreferences
                 reader.Read()
                 txtTax1Name.Text = reader("first_tax_name")
                 txtTax1Number.Text = reader("first_tax_number")
-                Dim x As Double
-                x = reader("first_tax_rate")
-                txtTax1Rate.Text = x.ToString("p")
+                Dim dblRate As Double
+                dblRate = reader("first_tax_rate")
+                txtTax1Rate.Text = dblRate.ToString("p")
                 txtTax2Name.Text = reader("second_tax_name")
                 txtTax2Number.Text = reader("second_tax_number")
-                x = reader("second_tax_rate")
-                txtTax2Rate.Text = x.ToString("p")
+                dblRate = reader("second_tax_rate")
+                txtTax2Rate.Text = dblRate.ToString("p")
                 If reader("piggyback") = 1 Then
                     chkPiggyBack.Checked = True
                 Else : chkPiggyBack.Checked = False
