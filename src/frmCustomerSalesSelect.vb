@@ -74,9 +74,7 @@ Public Class frmCustomerSalesSelect
         sSQL &= "))"
         sSQL &= " ORDER BY customer_name, sale_date, invoice_number"
 
-        Dim datestring As String = fromDate.Date & " to " & toDate.Date
-
-        frmSalesbyCustomer.DateRange = datestring
+        frmSalesbyCustomer.DateRange = fromDate.Date & " to " & toDate.Date
         frmSalesbyCustomer.strSQL = sSQL
 
         frmSalesbyCustomer.Show()

@@ -91,8 +91,7 @@ Public Class frmDefectiveReturn
                         sSQL = "INSERT INTO product_returns (line_code, part_number, description, quantity, cost, extended) VALUES ("
                         sSQL = sSQL & "'" & BlessSQL(gridReturn.Rows(Counter).Cells(2).Value) & "', "
                         sSQL = sSQL & "'" & BlessSQL(gridReturn.Rows(Counter).Cells(3).Value) & "', "
-                        Dim s As String = gridReturn.Rows(Counter).Cells(4).Value
-                        sSQL = sSQL & "'" & BlessSQL(s) & "', "
+                        sSQL = sSQL & "'" & BlessSQL(gridReturn.Rows(Counter).Cells(4).Value) & "', "
                         sSQL = sSQL & iRet & ", "
                         sSQL = sSQL & dUnit & ", "
                         sSQL = sSQL & dExt & ")"

@@ -2,11 +2,9 @@ Public Class frmInitialSetup
     Public SetupType As String
 
     Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click
-        Dim strInstallType As String
-        strInstallType = cmbInstallType.Text
         ' Cases must match combo item text exactly; the load placeholder or other typed text falls
         ' to Case Else.
-        Select Case strInstallType
+        Select Case cmbInstallType.Text
             Case "Stand-Alone Installation"
                 IsLAN = False
                 frmSetupCompany.Show()

@@ -75,9 +75,7 @@ Public Class frmInventorySalesReportOptions
         sSQL = sSQL.Substring(0, sSQL.Length - 2)
         sSQL &= "))"
 
-        Dim datestring As String = fromDate.Date & " to " & toDate.Date
-
-        frmSalesbyLine.DateRange = datestring
+        frmSalesbyLine.DateRange = fromDate.Date & " to " & toDate.Date
         frmSalesbyLine.strSQL = sSQL
 
         frmSalesbyLine.Show()

@@ -243,10 +243,7 @@ Public Class frmLineCodes
     End Sub
 
     Private Sub tscmbLineCodes_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tscmbLineCodes.SelectedIndexChanged
-        Dim sLineCode As String
-
-        sLineCode = GetLineCode(tscmbLineCodes.Text)
-        GetLineCodeDetails(sLineCode)
+        GetLineCodeDetails(GetLineCode(tscmbLineCodes.Text))
 
     End Sub
 

@@ -127,9 +127,8 @@ Public Class frmPercentPriceLevels
     End Sub
 
     Private Function PercentLiteral(ByVal text As String) As String
-        Dim value As Double = CDbl(TrimPercent(text))
         ' "R" with the invariant culture keeps full precision and a dot separator, so the SQL
         ' literal stays valid where the decimal separator is a comma; e.g. 0.15 becomes "0.15".
-        Return value.ToString("R", System.Globalization.CultureInfo.InvariantCulture)
+        Return TrimPercent(text).ToString("R", System.Globalization.CultureInfo.InvariantCulture)
     End Function
 End Class

@@ -2,11 +2,9 @@ Public Class frmServerSetup
 #Region " Event Handlers "
 
     Private Sub btnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse.Click
-        Dim strFolder As String
         ' On Cancel the typed text is kept.
         If dlgFolder.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
-        strFolder = dlgFolder.SelectedPath
-        txtDataLocation.Text = strFolder
+        txtDataLocation.Text = dlgFolder.SelectedPath
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click

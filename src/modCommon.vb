@@ -57,11 +57,9 @@ Module modCommon
     ''' </summary>
     Public Sub SetDefaults()
         Dim rkDefault As RegistryKey
-        Dim strTemp1 As String
         Dim blnFirst As Boolean
         Dim strLocal As String
         Dim blnNewPeriod As Boolean
-        Dim dtNow As Date
         Dim dtPeriodEnd As Date
 
         'Find out if installation is LAN or single user
@@ -150,9 +148,8 @@ Module modCommon
             iConnected = 1
         Catch exp As Exception
             iReady = 0
-            strTemp1 = "Unable to Connect to Database!" & vbCrLf
             dgMessage.MessageType = "Startup"
-            dgMessage.MessageText = strTemp1
+            dgMessage.MessageText = "Unable to Connect to Database!" & vbCrLf
             dgMessage.ShowDialog()
             If IsLAN Then
                 frmNetSetting.ShowDialog()
@@ -171,10 +168,9 @@ Module modCommon
         If reader.HasRows Then
             blnNewPeriod = False
         Else
-            dtNow = Now
             ' This gives the end of the current month. On 15 March, AddMonths gives 15 April, and
             ' subtracting 15 days gives 31 March. .Date drops the time part.
-            dtPeriodEnd = dtNow.AddMonths(1)
+            dtPeriodEnd = Now.AddMonths(1)
             dtPeriodEnd = dtPeriodEnd.AddDays(-dtPeriodEnd.Day)
             dtPeriodEnd = dtPeriodEnd.Date
             blnNewPeriod = True
@@ -299,11 +295,9 @@ Module modCommon
     ''' </summary>
     Public Function GetLineCode(ByVal FullString As String) As String
 
-        Dim LineTemp As String
-        Dim ArrTemp(2) As String
+        Dim ArrTemp() As String
 
-        LineTemp = FullString
-        ArrTemp = LineTemp.Split(New Char() {"-"c})
+        ArrTemp = FullString.Split(New Char() {"-"c})
         GetLineCode = Trim(ArrTemp(0))
 
     End Function
