@@ -76,17 +76,17 @@ Public Class StartTests
         Dim key = Registry.LocalMachine.CreateSubKey("Software\BRALENO")
         key.SetValue("version", 1)
         key.SetValue("datalocation", DbFile & ".moved")
-        Dim answer As New Timer With {.Interval = 50}
-        AddHandler answer.Tick, Sub()
-                                    Dim f = MyProject.Forms.frmNetSetting
-                                    If f.Visible Then
-                                        f.txtDataLocation.Text = DbFile
-                                        f.btnNext.PerformClick()
-                                    End If
-                                End Sub
-        answer.Start()
+        Dim tmrNetSetting As New Timer With {.Interval = 50}
+        AddHandler tmrNetSetting.Tick, Sub()
+                                           Dim f = MyProject.Forms.frmNetSetting
+                                           If f.Visible Then
+                                               f.txtDataLocation.Text = DbFile
+                                               f.btnNext.PerformClick()
+                                           End If
+                                       End Sub
+        tmrNetSetting.Start()
         SetDefaults()
-        answer.Stop()
+        tmrNetSetting.Stop()
         Assert.Equal("Unable to Connect to Database!" & vbCrLf, Messages(0))
         Assert.Equal(DbFile, key.GetValue("datalocation"))
         Assert.Equal("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & DbFile, connHistory.ConnectionString)
