@@ -6,7 +6,7 @@ Public Class frmCustomerAging
 
         Dim intCount As Integer
         Dim intCustNum As Object
-        Dim strCustomers(1) As Integer
+        Dim intCustomers(1) As Integer
 
         connPart.Open()
 
@@ -29,9 +29,9 @@ Public Class frmCustomerAging
 
         If reader.HasRows Then
             Do While reader.Read
-                strCustomers(intCount) = reader.Item(0)
+                intCustomers(intCount) = reader.Item(0)
                 intCount = intCount + 1
-                ReDim Preserve strCustomers(intCount)
+                ReDim Preserve intCustomers(intCount)
             Loop
         End If
         ' Each CreateCustomerAging call opens connPart again, so it must be closed before the
@@ -40,9 +40,9 @@ Public Class frmCustomerAging
 
         ' Each row leaves one spare slot at the end, so the array is trimmed to the row count;
         ' with no customers it becomes empty and no report rows are built.
-        ReDim Preserve strCustomers(intCount - 1)
+        ReDim Preserve intCustomers(intCount - 1)
 
-        For Each intCustNum In strCustomers
+        For Each intCustNum In intCustomers
             CreateCustomerAging(intCustNum)
         Next
 
