@@ -31,14 +31,7 @@ Module modSales
         cmd.CommandText = sSQL
         cmd.CommandType = CommandType.Text
         cmd.Connection = connPart
-        If cmd.ExecuteNonQuery() = 0 Then
-            ' With no row yet the row is made; the other counters start at 10001, as this one did.
-            cmd.CommandText = "INSERT INTO system_numbers (next_invoice, next_payment, next_po) VALUES (?, 10001, 10001)"
-            cmd.Parameters.Clear()
-            cmd.Parameters.AddWithValue("@next_invoice", intNextInvoice)
-            cmd.ExecuteNonQuery()
-            cmd.Parameters.Clear()
-        End If
+        If cmd.ExecuteNonQuery() = 0 Then AddNumbersRow(intNextInvoice, 10001, 10001)
         connPart.Close()
 
     End Function
@@ -70,13 +63,7 @@ Module modSales
         cmd.CommandText = sSQL
         cmd.CommandType = CommandType.Text
         cmd.Connection = connPart
-        If cmd.ExecuteNonQuery() = 0 Then
-            cmd.CommandText = "INSERT INTO system_numbers (next_invoice, next_payment, next_po) VALUES (10001, ?, 10001)"
-            cmd.Parameters.Clear()
-            cmd.Parameters.AddWithValue("@next_payment", intNextPayment)
-            cmd.ExecuteNonQuery()
-            cmd.Parameters.Clear()
-        End If
+        If cmd.ExecuteNonQuery() = 0 Then AddNumbersRow(10001, intNextPayment, 10001)
         connPart.Close()
 
     End Function
@@ -109,14 +96,27 @@ Module modSales
         cmd.CommandText = sSQL
         cmd.CommandType = CommandType.Text
         cmd.Connection = connPart
-        If cmd.ExecuteNonQuery() = 0 Then
-            cmd.CommandText = "INSERT INTO system_numbers (next_invoice, next_payment, next_po) VALUES (10001, 10001, ?)"
-            cmd.ExecuteNonQuery()
-        End If
+        If cmd.ExecuteNonQuery() = 0 Then AddNumbersRow(10001, 10001, intNextPO + 1)
         cmd.Parameters.Clear()
         connPart.Close()
 
     End Function
+
+    ''' <summary>
+    ''' Makes the system_numbers row when a counter's UPDATE found none, on the open connPart; a
+    ''' counter not yet used starts at 10001, as the readers above assume.
+    ''' </summary>
+    Private Sub AddNumbersRow(ByVal NextInvoice As Integer, ByVal NextPayment As Integer, ByVal NextPO As Integer)
+
+        cmd.CommandText = "INSERT INTO system_numbers (next_invoice, next_payment, next_po) VALUES (?, ?, ?)"
+        cmd.Parameters.Clear()
+        cmd.Parameters.AddWithValue("@next_invoice", NextInvoice)
+        cmd.Parameters.AddWithValue("@next_payment", NextPayment)
+        cmd.Parameters.AddWithValue("@next_po", NextPO)
+        cmd.ExecuteNonQuery()
+        cmd.Parameters.Clear()
+
+    End Sub
 
     Public Function TrimDollar(DollarString As String) As Double
 
