@@ -90,7 +90,7 @@ Public Class frmCustomerAging
 
         ' This is the last day of PeriodDate's month, e.g. any February date in a leap year gives
         ' the 29th; periods are matched on this end date.
-        dtmPeriod = CDate("#" & PeriodDate.Month & "/" & Date.DaysInMonth(PeriodDate.Year, PeriodDate.Month) & "/" & PeriodDate.Year & "#")
+        dtmPeriod = New Date(PeriodDate.Year, PeriodDate.Month, Date.DaysInMonth(PeriodDate.Year, PeriodDate.Month))
 
         sSQL = "SELECT * FROM periods WHERE period_end = #" & Format(dtmPeriod, "yyyy-MM-dd") & "#"
         cmd.CommandText = sSQL

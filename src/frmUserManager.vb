@@ -12,6 +12,20 @@ Public Class frmUserManager
         Return value.Replace("'", "''")
     End Function
 
+    ''' <summary>
+    ''' A salted hash of a password, as it is stored: 8 random salt bytes, then 20 PBKDF2 bytes, in
+    ''' Base64.
+    ''' </summary>
+    Private Function HashPassword(ByVal value As String) As String
+        Dim salt(7) As Byte
+        Using random As New Security.Cryptography.RNGCryptoServiceProvider
+            random.GetBytes(salt)
+        End Using
+        Using derive As New Security.Cryptography.Rfc2898DeriveBytes(value, salt, 10000)
+            Return Convert.ToBase64String(salt.Concat(derive.GetBytes(20)).ToArray())
+        End Using
+    End Function
+
     Private Sub PopulateUserList()
         lstUsers.Items.Clear()
         connPart.Open()
@@ -37,7 +51,7 @@ Public Class frmUserManager
     Private Sub lstUsers_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstUsers.SelectedIndexChanged
         connPart.Open()
         Dim sSelected As String
-        Dim tempUser As String, tempPass As String
+        Dim tempUser As String
         Try
             sSelected = lstUsers.SelectedItem.ToString()
 
@@ -50,11 +64,14 @@ Public Class frmUserManager
             If reader.HasRows = True Then
                 reader.Read()
                 tempUser = sSelected
-                tempPass = reader.Item("password")
+                ' The stored hash is not shown; boxes left blank keep the password on Update.
                 txtUserName.Text = tempUser
-                txtPass1.Text = tempPass
-                txtPass2.Text = tempPass
+                txtPass1.Text = ""
+                txtPass2.Text = ""
                 cmbAccess.SelectedIndex = reader.Item("access_level") - 1
+                ' Choosing an existing user leaves add mode.
+                bAddUser = False
+                txtUserName.Enabled = False
             End If
             reader.Close()
         Catch ex As Exception
@@ -107,7 +124,7 @@ Public Class frmUserManager
 
             sSQL = "INSERT INTO users (username, password, access_level) VALUES ('"
             sSQL = sSQL & SqlText(txtUserName.Text) & "', '"
-            sSQL = sSQL & SqlText(txtPass1.Text) & "', "
+            sSQL = sSQL & HashPassword(txtPass1.Text) & "', "
             sSQL = sSQL & iAccess.ToString & ")"
 
             cmd.CommandText = sSQL
@@ -119,7 +136,8 @@ Public Class frmUserManager
             txtUserName.Enabled = False
             PopulateUserList()
         Else
-            sSQL = "UPDATE users SET password = '" & SqlText(txtPass1.Text) & "',"
+            sSQL = "UPDATE users SET"
+            If txtPass1.Text <> "" Then sSQL = sSQL & " password = '" & HashPassword(txtPass1.Text) & "',"
             sSQL = sSQL & " access_level = " & iAccess.ToString
             sSQL = sSQL & " WHERE username = '" & SqlText(txtUserName.Text) & "'"
 

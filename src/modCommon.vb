@@ -309,15 +309,13 @@ Module modCommon
     ''' </summary>
     Public Function GetCurrentPeriod(ByVal PeriodDate As Date)
         Dim PeriodEnd As Date
-        Dim strDate As String
 
         ' Purpose: takes the invoice date and returns the current accounting period 
 
         connPart.Open()
 
-        ' E.g. 10 February 2024 gives 2/29/2024, since DaysInMonth handles leap years.
-        strDate = PeriodDate.Month & "/" & Date.DaysInMonth(PeriodDate.Year, PeriodDate.Month) & "/" & PeriodDate.Year
-        PeriodEnd = CDate(strDate)
+        ' E.g. 10 February 2024 gives 29 February 2024, since DaysInMonth handles leap years.
+        PeriodEnd = New Date(PeriodDate.Year, PeriodDate.Month, Date.DaysInMonth(PeriodDate.Year, PeriodDate.Month))
 
         ' Jet date literals go between # signs, and the year-month-day order avoids month and day
         ' mix-ups.

@@ -99,12 +99,25 @@ Public Class ImportExportTests
         u.txtPass2.Text = "pw"
         u.cmbAccess.SelectedIndex = 1
         u.btnUpdate.PerformClick() : Application.DoEvents()
-        Assert.Equal(2L, Scalar("SELECT access_level FROM users WHERE username = 'sam' AND password = 'pw'"))
+        ' The password is stored as a salted hash, not as typed.
+        Dim stored = Scalar("SELECT password FROM users WHERE username = 'sam' AND access_level = 2")
+        Assert.NotEqual("pw", stored)
+        Assert.NotEqual("", stored)
         Assert.Contains("sam", u.lstUsers.Items.Cast(Of String)())
         ' Once added, the user is updated by the next Update, not added again.
         u.cmbAccess.SelectedIndex = 2
         u.btnUpdate.PerformClick() : Application.DoEvents()
         Assert.Equal(3L, Scalar("SELECT access_level FROM users WHERE username = 'sam'"))
+        ' Add, then choosing an existing user, edits that user; the password isn't shown, and blank
+        ' boxes keep it.
+        stored = Scalar("SELECT password FROM users WHERE username = 'sam'")
+        u.btnAdd.PerformClick()
+        u.lstUsers.SelectedItem = "sam"
+        Assert.Equal("", u.txtPass1.Text)
+        u.cmbAccess.SelectedIndex = 0
+        u.btnUpdate.PerformClick() : Application.DoEvents()
+        Assert.Equal(1L, Scalar("SELECT access_level FROM users WHERE username = 'sam'"))
+        Assert.Equal(stored, Scalar("SELECT password FROM users WHERE username = 'sam'"))
         Assert.Empty(Messages)
         u.Close()
         p.Close()

@@ -19,6 +19,8 @@ Public Class ModuleTests
         Assert.Equal("BRALENO - Demo", BRALENO.My.MyProject.Forms.frmMain.Text)
         Dim period As Integer = GetCurrentPeriod(Today)
         Assert.True(period > 0)
+        ' A culture that puts the day before the month finds the same period.
+        InCulture("en-GB", Sub() Assert.Equal(period, GetCurrentPeriod(Today)))
         ' A second start finds the period and makes no other.
         SetDefaults()
         Assert.Equal(1L, Scalar("SELECT count(*) FROM periods"))

@@ -141,6 +141,13 @@ Public Class ReportTests
         Assert.Equal("Ann", Column(t, "customer_name"))
         Assert.Equal({40.0, 80, 0, 25, 145}, {"current_amount", "days_30", "days_60", "days_90", "customer_total"}.Select(Function(c) CDbl(t.Rows(0)(c))))
         f.Close()
+        ' A culture that puts the day before the month finds the same period.
+        InCulture("en-GB", Sub()
+                                 Dim g As New frmCustomerAging
+                                 g.Show() : Application.DoEvents()
+                                 Assert.Equal("145", Column(Rows(g.crvAged, "customer_aged_report"), "customer_total"))
+                                 g.Close()
+                             End Sub)
     End Sub
 
     ' frmDateSelect as the Reports menu opens it, with the range 1 Jan 2027 through 31 Jan 2027.

@@ -64,6 +64,17 @@ Public Module TestDb
         End Using
     End Function
 
+    ''' <summary>Runs action under the named culture, such as en-GB, which puts the day before the month.</summary>
+    Public Sub InCulture(ByVal name As String, ByVal action As Action)
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(name)
+        Try
+            action()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
     Private Sub tmrDialogs_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmrDialogs.Tick
         For Each f As Form In Application.OpenForms
             Dim dlg = TryCast(f, dgMessage)
